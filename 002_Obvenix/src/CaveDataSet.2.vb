@@ -1,0 +1,2 @@
+Partial Class CaveDataSet
+End Class

@@ -1,0 +1,61 @@
+Partial Class FORM_DétailCave
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents InfoBulle As System.Windows.Forms.ToolTip
+    Friend WithEvents CaveDataSet As Obvenix.CaveDataSet
+    Friend WithEvents bs_VinsConsom As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_CaveListeContenu As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_References As Obvenix.CaveDataSetTableAdapters.ta_References
+    Friend WithEvents ta_VinsConsom As Obvenix.CaveDataSetTableAdapters.ta_VinsConsom
+    Friend WithEvents ta_VinsAchat As Obvenix.CaveDataSetTableAdapters.ta_VinsAchat
+    Friend WithEvents ta_CaveListeContenu As Obvenix.CaveDataSetTableAdapters.ta_CaveListeContenu
+    Friend WithEvents ta_Vins As Obvenix.CaveDataSetTableAdapters.ta_Vins
+    Friend WithEvents ta_Appellations As Obvenix.CaveDataSetTableAdapters.ta_Appellations
+
+    Friend WithEvents DG_CaveListeContenu As System.Windows.Forms.DataGridView
+    Friend WithEvents BN_ContenuParent As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BN_ContenuParent_CountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BN_ContenuParent_MoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_ContenuParent_MovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_ContenuParent_PositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_ContenuParent_MoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_ContenuParent_MoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LB_NbBouteilles As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TXT_NB As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents LB_DétailDégustations As System.Windows.Forms.Label
+    Friend WithEvents LB_DétailAchats As System.Windows.Forms.Label
+    Friend WithEvents BN_VinsAchat As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BN_VinsAchat_AddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BN_VinsAchat_MoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsAchat_MovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsAchat_PositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsAchat_MoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsAchat_MoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsAchat_DeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DG_HistoriqueAchats As System.Windows.Forms.DataGridView
+    Friend WithEvents BN_VinsConsommés As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BN_VinsConsommés_AddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsConsommés_CountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BN_VinsConsommés_MoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsConsommés_MovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsConsommés_PositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsConsommés_MoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsConsommés_MoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsConsommés_DeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BN_VinsConsommés_Enregistrer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsConsommés_Annuler As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BN_VinsConsommés_ModifEnCours As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents LB_Mets As System.Windows.Forms.Label
+    Friend WithEvents TXT_Invités As System.Windows.Forms.TextBox
+    Friend WithEvents LB_NotesDégustation As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class FORM_DétailCave
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LB_Invités As System.Windows.Forms.Label
+    Friend WithEvents TXT_Mets As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_NotesDégustation As System.Windows.Forms.TextBox
+    Friend WithEvents NUM_QtéConsommée As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DTP_DateDégustation As System.Windows.Forms.DateTimePicker
+    Friend WithEvents LB_DateDégustation As System.Windows.Forms.Label
+    Friend WithEvents LB_QtéConsommée As System.Windows.Forms.Label
+    Friend WithEvents LB_ContenuCave As System.Windows.Forms.Label
+    Friend WithEvents ta_Pays As Obvenix.CaveDataSetTableAdapters.ta_Pays
+    Friend WithEvents ta_Regions As Obvenix.CaveDataSetTableAdapters.ta_Regions
+    Friend WithEvents ta_Couleurs As Obvenix.CaveDataSetTableAdapters.ta_Couleurs
+    Friend WithEvents bs_VinsAchat As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_Couleurs As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_Regions As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_Appellations As System.Windows.Forms.BindingSource
+    Friend WithEvents BT_GestionColonnesCaveListeContenu As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents PaysToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RégionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppellationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CouleurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DomaineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PropriétaireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComplémentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CuvéeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MillésimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApogéeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RéinitCaveListeContenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BT_GestionColonnesHistoriqueAchats As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents DateAchatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrixAchatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LieuAchatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QteAchatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RéinitHistoriqueAchatsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LB_ValeurCave As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TXT_Valeur As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMS_ContenuParent As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSI_ModifierReference As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_AjouterReference As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_SupprimerReference As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSI_ModifierVin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_AjouterVin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_SupprimerVin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+End Class

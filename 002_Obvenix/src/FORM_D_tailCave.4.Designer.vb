@@ -1,0 +1,51 @@
+Partial Class FORM_DétailCave
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QtéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DG_ListeDegust As System.Windows.Forms.DataGridView
+    Friend WithEvents ta_ListeDegust As Obvenix.CaveDataSetTableAdapters.ta_ListeDegust
+    Friend WithEvents bs_ListeDegust As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_ListeMets As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_ListeMets As Obvenix.CaveDataSetTableAdapters.ta_ListeMets
+    Friend WithEvents bs_ListeInvites As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_ListeInvites As Obvenix.CaveDataSetTableAdapters.ta_ListeInvites
+    Friend WithEvents BT_GestionColonnesListeDegust As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents DateDegust2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pays2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Region2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Appellation2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Couleur2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Domaine2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Cuvee2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Millesime2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mets2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Guests2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RéinitListeDegustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSI_Figer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_Libérer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Rating2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TC_Main As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_Statistiques As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Livredecave As System.Windows.Forms.TabPage
+    Friend WithEvents GB_CritèresCaveListeContenu As System.Windows.Forms.GroupBox
+    Friend WithEvents LB_FiltreActif As System.Windows.Forms.Label
+    Friend WithEvents LB_Couleur As System.Windows.Forms.Label
+    Friend WithEvents TXT_Apogée As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Appelation As System.Windows.Forms.Label
+    Friend WithEvents CB_Appellation As System.Windows.Forms.ComboBox
+    Friend WithEvents LB_Apogée As System.Windows.Forms.Label
+    Friend WithEvents CHK_RuptureDeStock As System.Windows.Forms.CheckBox
+    Friend WithEvents CB_ApogéeOpérateur As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_Couleur As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_MillésimeOpérateur As System.Windows.Forms.ComboBox
+    Friend WithEvents TXT_Millésime As System.Windows.Forms.TextBox
+    Friend WithEvents CB_AppellationOperateur As System.Windows.Forms.ComboBox
+    Friend WithEvents LB_Millésime As System.Windows.Forms.Label
+    Friend WithEvents CB_Région As System.Windows.Forms.ComboBox
+    Friend WithEvents LB_Région As System.Windows.Forms.Label
+    Friend WithEvents Menu_Main As System.Windows.Forms.MenuStrip
+    Friend WithEvents TSI_Configuration As System.Windows.Forms.ToolStripMenuItem
+End Class

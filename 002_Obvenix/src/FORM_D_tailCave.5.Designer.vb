@@ -1,0 +1,55 @@
+Partial Class FORM_DétailCave
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TS_Statistiques As System.Windows.Forms.ToolStrip
+    Friend WithEvents BT_stat_contenu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BT_stat_consom As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SR_Rating As CustomWinFormControls.StarRate
+    Friend WithEvents LB_QualitéPrix As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TS_Livredecave As System.Windows.Forms.ToolStrip
+    Friend WithEvents BT_Contenu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BT_HistoriqueDégustations As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BT_RéinitCritères As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CMS_Chart_Degust As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSI_SortBarASC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_SortBarDESC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_SortRegroupementDegust As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_Filtrer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMS_Chart_Contenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSI_SortByQty As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_SortRegroupementContenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Chart_Contenu As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LB_TitreGraphique As System.Windows.Forms.Label
+    Friend WithEvents LB_Ordonnée As System.Windows.Forms.Label
+    Friend WithEvents LB_Regroupement As System.Windows.Forms.Label
+    Friend WithEvents CB_Ordonnée As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_Regroupement As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents LB_DateMax As System.Windows.Forms.Label
+    Friend WithEvents LB_DateMin As System.Windows.Forms.Label
+    Friend WithEvents LB_PériodeAnalyse As System.Windows.Forms.Label
+    Friend WithEvents BT_AjouterVin As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents BT_Maximize As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CB_Plage As System.Windows.Forms.ComboBox
+    Friend WithEvents LB_Plage As System.Windows.Forms.Label
+    Friend WithEvents CB_Colonnes As System.Windows.Forms.ComboBox
+    Friend WithEvents DTP_MaxDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DTP_MinDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents LB_Colonnes As System.Windows.Forms.Label
+    Friend WithEvents BT_Minimize As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSI_ReinitDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ta_APPSETTINGS As Obvenix.CaveDataSetTableAdapters.ta_APPSETTINGS
+    Friend WithEvents TSI_HelpMain As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSI_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CHMFile As System.Windows.Forms.HelpProvider
+    Friend WithEvents TSI_Langue As System.Windows.Forms.ToolStripMenuItem
+End Class

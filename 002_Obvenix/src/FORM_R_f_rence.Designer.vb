@@ -1,0 +1,70 @@
+Partial Class FORM_Référence
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TXT_Domaine As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Domaine As System.Windows.Forms.Label
+    Friend WithEvents LB_Proprio As System.Windows.Forms.Label
+    Friend WithEvents TXT_Proprio As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Pays As System.Windows.Forms.Label
+    Friend WithEvents LB_Complements As System.Windows.Forms.Label
+    Friend WithEvents TXT_Complements As System.Windows.Forms.RichTextBox
+    Friend WithEvents CB_Couleur As System.Windows.Forms.ComboBox
+    Friend WithEvents TXT_Cuvee As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Region As System.Windows.Forms.Label
+    Friend WithEvents LB_Appellation As System.Windows.Forms.Label
+    Friend WithEvents LB_Couleur As System.Windows.Forms.Label
+    Friend WithEvents LB_Cuvee As System.Windows.Forms.Label
+    Friend WithEvents TXT_Millesime As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Millesime As System.Windows.Forms.Label
+    Friend WithEvents TXT_Apogee As System.Windows.Forms.TextBox
+    Friend WithEvents LB_Apogee As System.Windows.Forms.Label
+
+    Friend WithEvents LIST_Regions As System.Windows.Forms.ListBox
+    Friend WithEvents LIST_Appellations As System.Windows.Forms.ListBox
+    Friend WithEvents LB_ListeRegions As System.Windows.Forms.Label
+    Friend WithEvents LB_ListeAppellations As System.Windows.Forms.Label
+    Friend WithEvents CaveDataSet As Obvenix.CaveDataSet
+    Friend WithEvents bs_Regions As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_Regions As Obvenix.CaveDataSetTableAdapters.ta_Regions
+    Friend WithEvents bs_Appellations As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_Appellations As Obvenix.CaveDataSetTableAdapters.ta_Appellations
+    Friend WithEvents TXT_Appellation As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Region As System.Windows.Forms.TextBox
+    Friend WithEvents bs_Couleurs As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_Couleurs As Obvenix.CaveDataSetTableAdapters.ta_Couleurs
+    Friend WithEvents ta_Vins As Obvenix.CaveDataSetTableAdapters.ta_Vins
+    Friend WithEvents TS_Régions As System.Windows.Forms.ToolStrip
+    Friend WithEvents BT_AjouterRégion As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BT_ModifierRégion As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CMS_Régions As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS_Appellations As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSI_SupprimeAppellation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TS_Appellations As System.Windows.Forms.ToolStrip
+    Friend WithEvents BT_AjouterAppellation As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Bt_ModifierAppellation As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSI_SupprimerRegion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BT_OK As System.Windows.Forms.Button
+    Friend WithEvents BT_Annuler As System.Windows.Forms.Button
+    Friend WithEvents InfoBulle As System.Windows.Forms.ToolTip
+    Friend WithEvents ta_References As Obvenix.CaveDataSetTableAdapters.ta_References
+    Friend WithEvents CB_Format As System.Windows.Forms.ComboBox
+    Friend WithEvents LB_Format As System.Windows.Forms.Label
+    Friend WithEvents bs_Format As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_Format As Obvenix.CaveDataSetTableAdapters.ta_Format
+    Friend WithEvents LB_EnregistrementConfirmé As System.Windows.Forms.Label
+    Friend WithEvents CB_Pays As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CHMFile As System.Windows.Forms.HelpProvider
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ta_Pays As Obvenix.CaveDataSetTableAdapters.ta_Pays
+    Friend WithEvents bs_Pays As System.Windows.Forms.BindingSource
+    Friend WithEvents DG_Cepages As System.Windows.Forms.DataGridView
+    Friend WithEvents ta_RefCep As Obvenix.CaveDataSetTableAdapters.ta_RefCep
+    Friend WithEvents bs_Cepages As System.Windows.Forms.BindingSource
+    Friend WithEvents bs_RefCep As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_Cepages As Obvenix.CaveDataSetTableAdapters.ta_Cepages
+    Friend WithEvents LB_Cepages As System.Windows.Forms.Label
+
+End Class
