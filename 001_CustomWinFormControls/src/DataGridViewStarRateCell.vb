@@ -95,12 +95,6 @@ Public Class DataGridViewStarRateCell
     Protected Overrides Sub Paint(graphics As System.Drawing.Graphics, clipBounds As System.Drawing.Rectangle, cellBounds As System.Drawing.Rectangle, rowIndex As Integer, elementState As System.Windows.Forms.DataGridViewElementStates, value As Object, formattedValue As Object, errorText As String, cellStyle As System.Windows.Forms.DataGridViewCellStyle, advancedBorderStyle As System.Windows.Forms.DataGridViewAdvancedBorderStyle, paintParts As System.Windows.Forms.DataGridViewPaintParts)
         Dim x0 As Integer
         Dim y0 As Integer
-        ' Each star is scaled from the image's own size to StarWidth by StarHeight.
-        graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic 'Important for the resizing
-
-        Dim image As Drawing.Image = _image
-        Dim imageH As Integer = image.Height
-        Dim imageW As Integer = image.Width
 
         ' An empty value gives 0 and negative values give no stars. Fractions round to even,
         ' so 2.5 gives 2 and 3.5 gives 4.
@@ -165,22 +159,36 @@ Public Class DataGridViewStarRateCell
             MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, Nothing, Nothing, errorText, cellStyle, advancedBorderStyle, paintParts)
         End If
 
-        For i = 1 To stars
-            Dim destX As Integer = cellBounds.X + x0 + ((i - 1) * _starwidth)
+        DrawStars(graphics, _image, cellBounds, x0, y0, offset, 1, stars, _starwidth, _starheight)
+    End Sub
+
+    ''' <summary>
+    ''' Draws the stars first to last of a row that starts at x0, y0 inside cellBounds, cut before
+    ''' offset pixels on the right. Shared with StarRate, which draws its gold and gray stars with it.
+    ''' </summary>
+    Friend Shared Sub DrawStars(graphics As Graphics, image As Image, cellBounds As Rectangle, x0 As Integer, y0 As Integer, offset As Single, first As Integer, last As Integer, starwidth As Integer, starheight As Integer)
+        ' Each star is scaled from the image's own size to StarWidth by StarHeight.
+        graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic 'Important for the resizing
+
+        Dim imageH As Integer = image.Height
+        Dim imageW As Integer = image.Width
+
+        For i = first To last
+            Dim destX As Integer = cellBounds.X + x0 + ((i - 1) * starwidth)
             Dim destY As Integer = cellBounds.Y + y0
             ' Each slot is cut to the space left before the ellipsis, less 1 pixel that leaves
             ' a gap. Example: cell 70, star 20, offset 15, third star: 70 - 40 - 15 = 15, so
             ' destWidth is 14.
-            Dim destWidth As Integer = Math.Min(_starwidth, cellBounds.Width - ((i - 1) * _starwidth) - CInt(offset)) - 1
-            Dim destHeight As Integer = Math.Min(cellBounds.Height, _starheight) - 1
+            Dim destWidth As Integer = Math.Min(starwidth, cellBounds.Width - ((i - 1) * starwidth) - CInt(offset)) - 1
+            Dim destHeight As Integer = Math.Min(cellBounds.Height, starheight) - 1
 
             ' The source is cropped in the same ratio, so a cut star shows its left part
             ' without being squashed. Example: image 200 wide, star 20, destWidth 14 gives 140
             ' source pixels.
-            Dim srcWidth As Integer = CInt((imageW / _starwidth) * destWidth)
+            Dim srcWidth As Integer = CInt((imageW / starwidth) * destWidth)
             ' A cell lower than the star likewise takes only the top rows of the image.
             ' Example: cell 15, star 20, image 200 high gives 150.
-            Dim srcHeight As Integer = CInt(imageH * Math.Min(cellBounds.Height / _starheight, 1.0))
+            Dim srcHeight As Integer = CInt(imageH * Math.Min(cellBounds.Height / starheight, 1.0))
 
             Dim destinationRectangle As New Rectangle(destX, destY, destWidth, destHeight)
             Dim sourceRectangle As New Rectangle(0, 0, srcWidth, srcHeight)

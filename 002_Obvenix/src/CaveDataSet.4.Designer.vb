@@ -222,9 +222,9 @@ Partial Public Class CaveDataSet
             Me.columnN_vin.AllowDBNull = false
             Me.columnPays.AllowDBNull = false
             Me.columnPays.MaxLength = 40
-            Me.columnRegion.AllowDBNull = false
+            Me.columnRegion.AllowDBNull = true
             Me.columnRegion.MaxLength = 20
-            Me.columnAppellation.AllowDBNull = false
+            Me.columnAppellation.AllowDBNull = true
             Me.columnAppellation.MaxLength = 60
             Me.columnCouleur.AllowDBNull = false
             Me.columnCouleur.MaxLength = 2147483647

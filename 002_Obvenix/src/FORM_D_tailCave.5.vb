@@ -126,6 +126,23 @@ Partial Public Class FORM_DétailCave
     End Function
 
     ''' <summary>
+    ''' Called once per run on activation: an unregistered copy is told that it is the evaluation
+    ''' version (limited to 10 wines, see AllowAddWine). A registered copy says nothing.
+    ''' </summary>
+    Private Sub VerifierLicence()
+
+        Dim sErrMsg As String = Nothing
+
+        With LM
+            .sLogiciel = "Obvenix"
+            If .bVersionEnregistree(XMLfullpath, sErrMsg) = False Then
+                MessageBox.Show(RM.GetString("VerifierLicence1"), RM.GetString("VerifierLicence2"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End With
+
+    End Sub
+
+    ''' <summary>
     ''' Registered copies may always add a wine. Otherwise at most ten wines are allowed, and the
     ''' user is told how many remain. For example, with 7 wines the message shows 3 remaining. After
     ''' an error the function returns False.

@@ -42,8 +42,6 @@ Partial Public Class FORM_DétailCave
 
     'Filtre par défaut
     Private Const DEFAULT_CRITERE As String = "QuantiteDetenue<>0"
-    'Valeur limite d'affichage du pourcentage dans les libellés des diagrammes TAB1 ET TAB2 (QTE ET VALEUR).
-    Private Const SEUIL_MIN_AFFICHAGE_LABEL As Single = 0.02F
 
     'Variable permettant de différencier l'exécution du code au Load du Formulaire, de l'exécution lors des réaffichages du formulaire.
 

@@ -84,7 +84,7 @@ Partial Public Class FORM_Référence
                 Case "AddRef"
                     ' In add mode the wine number is read from the current row of the cave list,
                     ' so that grid must have a current row.
-                    sCassis = Form_Cave.DG_CaveListeContenu.CurrentRow.Cells("N_vin").Value
+                    sCassis = Init.f.DG_CaveListeContenu.CurrentRow.Cells("N_vin").Value
                 Case "N_vin="
                     ' For a Tag of "N_vin=42", IndexOf("=") + 1 = 6, so sCassis becomes "42".
                     Dim iIDStart As Integer = tempTag.IndexOf("=") + 1
@@ -427,7 +427,7 @@ Partial Public Class FORM_Référence
             Dim sTest As String = Strings.Left(sState, 6)
             If sTest = "Update" Then
                 ' In update mode the row is tied to the N_ref of the current row of the cave list.
-                Dim NrefEnCours As Integer = Form_Cave.DG_CaveListeContenu.CurrentRow.Cells("N_ref").Value
+                Dim NrefEnCours As Integer = Init.f.DG_CaveListeContenu.CurrentRow.Cells("N_ref").Value
                 DG_Cepages.CurrentRow.Cells("NrefDataGridViewTextBoxColumn").Value = NrefEnCours
             ElseIf sTest = "AddRef" OrElse sTest = "N_vin=" Then
                 ' Both add modes write 0 into the reference column.

@@ -9,7 +9,7 @@ Public Class Form_Pref
     Private Sub Form_Pref_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Try
-            Dim objXmlConfig As New SettingsManager.Xmlconfig(XMLfullpath, False)
+            Dim objXmlConfig As New Global.SettingsManager.Xmlconfig(XMLfullpath, False)
             TXT_Path.Text = objXmlConfig.Settings("Backup")("BackupPath").Value
             CHK_PeriodicBackup.Checked = objXmlConfig.Settings("Backup")("IsPeriodicBackup").Value
             ' NumericUpDown.Value throws if the stored number is outside the control's
@@ -85,7 +85,7 @@ Public Class Form_Pref
         ' Settings are written only once every step succeeds. An invalid backup folder returns
         ' before Save and leaves the dialog open.
         Try
-            Dim objXmlConfig As New SettingsManager.Xmlconfig(XMLfullpath, False)
+            Dim objXmlConfig As New Global.SettingsManager.Xmlconfig(XMLfullpath, False)
 
             'Enregistrement des paramètres
             If IsValidPath(TXT_Path.Text) Then

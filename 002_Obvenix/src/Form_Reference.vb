@@ -249,7 +249,7 @@ Partial Public Class FORM_Référence
                 ' region whose name equals the text is used, compared without case under Option
                 ' Compare Text. If no name matches, indexing (0) throws and the catch at the end
                 ' shows the exception.
-                RowReference("N_region") = If(TXT_Region.Text = "" Or TXT_Region.Text = RM.GetString("strVide"), DBNull.Value, CInt((From Rows In CaveDataSet.dt_Regions Where Rows.Region = TXT_Region.Text Select Rows.N_region)(0)))
+                RowReference("N_region") = If(TXT_Region.Text = "" Or TXT_Region.Text = RM.GetString("strVide"), DBNull.Value, CInt((From Rows In CaveDataSet.dt_Regions Where Rows._Region = TXT_Region.Text Select Rows.N_region)(0)))
 
                 ' Same rule as the region: blank or placeholder gives NULL, otherwise the id of
                 ' the matching name.

@@ -608,7 +608,7 @@ Partial Class FORM_Référence
         Me.CB_Format.Name = "CB_Format"
         Me.CHMFile.SetShowHelp(Me.CB_Format, CType(resources.GetObject("CB_Format.ShowHelp"), Boolean))
         Me.InfoBulle.SetToolTip(Me.CB_Format, resources.GetString("CB_Format.ToolTip"))
-        Me.CB_Format.ValueMember = "N_couleur"
+        Me.CB_Format.ValueMember = "Format"
         '
         'bs_Format
         '

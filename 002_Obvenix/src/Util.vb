@@ -259,9 +259,9 @@ Module Util
                                  Optional sDetailMsgErr As String = "")
 
         ' A leftover wait cursor is reset before the modal box appears.
-        If Not Cursor.Current.Equals(System.Windows.Forms.Cursors.Default) Then
+        If Not Windows.Forms.Cursor.Current.Equals(System.Windows.Forms.Cursors.Default) Then
 
-            Cursor.Current = Windows.Forms.Cursors.Default
+            Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 
         End If
 
