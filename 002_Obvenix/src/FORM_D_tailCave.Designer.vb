@@ -1757,13 +1757,11 @@ Partial Class FORM_DétailCave
         '
         Me.bs_ListeInvites.DataMember = "dt_ListeInvites"
         Me.bs_ListeInvites.DataSource = Me.CaveDataSet
-        Me.bs_ListeInvites.Sort = "Guests"
         '
         'bs_ListeMets
         '
         Me.bs_ListeMets.DataMember = "dt_ListeMets"
         Me.bs_ListeMets.DataSource = Me.CaveDataSet
-        Me.bs_ListeMets.Sort = "Mets"
         '
         'GB_CritèresCaveListeContenu
         '
@@ -1842,7 +1840,6 @@ Partial Class FORM_DétailCave
         '
         Me.bs_Appellations.DataMember = "dt_Appellations"
         Me.bs_Appellations.DataSource = Me.CaveDataSet
-        Me.bs_Appellations.Sort = "Appellation"
         '
         'LB_Apogée
         '
@@ -1896,7 +1893,6 @@ Partial Class FORM_DétailCave
         '
         Me.bs_Couleurs.DataMember = "dt_Couleurs"
         Me.bs_Couleurs.DataSource = Me.CaveDataSet
-        Me.bs_Couleurs.Sort = "Couleur"
         '
         'CB_MillésimeOpérateur
         '
@@ -2771,11 +2767,15 @@ Partial Class FORM_DétailCave
         Me.BN_VinsConsommés.PerformLayout()
         CType(Me.NUM_QtéConsommée, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.bs_ListeInvites, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_ListeInvites.Sort = "Guests"
         CType(Me.bs_ListeMets, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_ListeMets.Sort = "Mets"
         Me.GB_CritèresCaveListeContenu.ResumeLayout(False)
         Me.GB_CritèresCaveListeContenu.PerformLayout()
         CType(Me.bs_Appellations, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Appellations.Sort = "Appellation"
         CType(Me.bs_Couleurs, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Couleurs.Sort = "Couleur"
         CType(Me.bs_Regions, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GB_CritèresListeDegust.ResumeLayout(False)
         Me.GB_CritèresListeDegust.PerformLayout()

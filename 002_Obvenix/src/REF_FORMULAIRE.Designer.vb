@@ -215,7 +215,6 @@ Partial Class FORM_Référence
         '
         Me.bs_Couleurs.DataMember = "dt_Couleurs"
         Me.bs_Couleurs.DataSource = Me.CaveDataSet
-        Me.bs_Couleurs.Sort = "Couleur"
         '
         'CaveDataSet
         '
@@ -381,7 +380,6 @@ Partial Class FORM_Référence
         '
         Me.bs_Regions.DataMember = "dt_Regions"
         Me.bs_Regions.DataSource = Me.CaveDataSet
-        Me.bs_Regions.Sort = "Region"
         '
         'LIST_Appellations
         '
@@ -425,7 +423,6 @@ Partial Class FORM_Référence
         '
         Me.bs_Appellations.DataMember = "dt_Appellations"
         Me.bs_Appellations.DataSource = Me.CaveDataSet
-        Me.bs_Appellations.Sort = "Appellation"
         '
         'LB_ListeRegions
         '
@@ -614,7 +611,6 @@ Partial Class FORM_Référence
         '
         Me.bs_Format.DataMember = "dt_Format"
         Me.bs_Format.DataSource = Me.CaveDataSet
-        Me.bs_Format.Sort = ""
         '
         'LB_Format
         '
@@ -925,16 +921,20 @@ Partial Class FORM_Référence
         Me.ShowInTaskbar = False
         Me.InfoBulle.SetToolTip(Me, resources.GetString("$this.ToolTip"))
         CType(Me.bs_Couleurs, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Couleurs.Sort = "Couleur"
         CType(Me.CaveDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.CMS_Régions.ResumeLayout(False)
         CType(Me.bs_Regions, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Regions.Sort = "Region"
         Me.CMS_Appellations.ResumeLayout(False)
         CType(Me.bs_Appellations, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Appellations.Sort = "Appellation"
         Me.TS_Régions.ResumeLayout(False)
         Me.TS_Régions.PerformLayout()
         Me.TS_Appellations.ResumeLayout(False)
         Me.TS_Appellations.PerformLayout()
         CType(Me.bs_Format, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Format.Sort = ""
         CType(Me.bs_Pays, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TableLayoutPanel1.ResumeLayout(False)
         CType(Me.DG_Cepages, System.ComponentModel.ISupportInitialize).EndInit()
