@@ -1,6 +1,6 @@
 ''' <summary>
-''' Colonne dont les cellules se modifient avec un DateTimePicker. La valeur liée est du texte
-''' ("yyyy-MM-dd 00:00:00") ; l'affichage suit le format de DefaultCellStyle.
+''' A column whose cells are edited with a DateTimePicker. The bound value is text
+''' ("yyyy-MM-dd 00:00:00"); the display follows the DefaultCellStyle format.
 ''' </summary>
 Public Class DataGridViewDateTimePickerColumn
     Inherits DataGridViewColumn
@@ -12,16 +12,16 @@ Public Class DataGridViewDateTimePickerColumn
 End Class
 
 ''' <summary>
-''' Cellule texte dont l'éditeur est un DataGridViewDateTimePickerEditingControl.
+''' A text cell whose editor is a DataGridViewDateTimePickerEditingControl.
 ''' </summary>
 Public Class DataGridViewDateTimePickerCell
     Inherits DataGridViewTextBoxCell
 
     ''' <summary>
-    ''' L'éditeur part de la date du texte de la cellule, ou d'aujourd'hui si elle est vide (DBNull).
-    ''' Sous .NET la version de base place l'éditeur dans la grille. Sous Mono la grille l'y a déjà
-    ''' placé et la version de DataGridViewTextBoxCell le remplacerait par une zone de texte : elle
-    ''' n'y est donc pas appelée.
+    ''' The editor starts from the date in the cell's text, or today when it is empty (DBNull).
+    ''' On .NET the base version places the editor in the grid. On Mono the grid has already placed
+    ''' it and DataGridViewTextBoxCell's version would replace it with a text box, so it is not
+    ''' called there.
     ''' </summary>
     Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
         If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
@@ -38,14 +38,14 @@ Public Class DataGridViewDateTimePickerCell
 End Class
 
 ''' <summary>
-''' Éditeur de la cellule. Il valide la date au format de la base, que CDate relit.
+''' The cell's editor. It commits the date in the database's format, which CDate reads back.
 ''' </summary>
 Public Class DataGridViewDateTimePickerEditingControl
     Inherits DateTimePicker
     Implements IDataGridViewEditingControl
 
     ''' <summary>
-    ''' Date courte, comme l'affichage de la colonne (format "d").
+    ''' Short date, like the column's display (format "d").
     ''' </summary>
     Public Sub New()
         Format = DateTimePickerFormat.Short
@@ -85,7 +85,7 @@ Public Class DataGridViewDateTimePickerEditingControl
     End Sub
 
     ''' <summary>
-    ''' Les touches de déplacement restent au DateTimePicker ; les autres vont à la grille si elle les veut.
+    ''' Navigation keys stay with the DateTimePicker; the others go to the grid if it wants them.
     ''' </summary>
     Public Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
         Select Case keyData And Keys.KeyCode
@@ -100,7 +100,7 @@ Public Class DataGridViewDateTimePickerEditingControl
     End Sub
 
     ''' <summary>
-    ''' Signale à la grille que la cellule est modifiée, pour qu'elle valide la nouvelle date.
+    ''' Tells the grid that the cell changed, so that it commits the new date.
     ''' </summary>
     Protected Overrides Sub OnValueChanged(eventargs As EventArgs)
         EditingControlValueChanged = True

@@ -1,31 +1,30 @@
 ''' <summary>
-''' Contrôle de notation : StarCount étoiles, dorées jusqu'à Value et grises au-delà. Un clic sur
-''' l'étoile i donne la note i, sauf en DisplayOnly.
+''' A rating control: StarCount stars, gold up to Value and gray beyond. A click on star i sets
+''' the rating to i, unless DisplayOnly.
 ''' </summary>
 Public Class StarRate
     Inherits Control
 
     ''' <summary>
-    ''' Étoile de la bibliothèque et sa copie grisée, utilisées quand StarGold ou StarGray vaut Nothing.
+    ''' The library's star and its grayed copy, used when StarGold or StarGray is Nothing.
     ''' </summary>
-    Private Shared ReadOnly _etoileOr As Image = My.Resources.star_xxl
-    Private Shared ReadOnly _etoileGrise As Image = ToolStripRenderer.CreateDisabledImage(_etoileOr)
+    Private Shared ReadOnly _goldStar As Image = My.Resources.star_xxl
+    Private Shared ReadOnly _grayStar As Image = ToolStripRenderer.CreateDisabledImage(_goldStar)
 
     ''' <summary>
-    ''' Levé à chaque changement de Value ; la liaison de données (Binding) s'y abonne par son nom.
+    ''' Raised on each change of Value; data binding (Binding) subscribes to it by its name.
     ''' </summary>
     Public Event ValueChanged As EventHandler
 
     ''' <summary>
-    ''' Une note vide (DBNull, par exemple sur une nouvelle ligne) s'affiche comme 0. Sans cela le
-    ''' Binding ne sait pas convertir DBNull en Integer : .NET garde l'ancienne note et Mono lève
-    ''' une exception.
+    ''' An empty rating (DBNull, e.g. on a new row) shows as 0. Otherwise the Binding cannot
+    ''' convert DBNull to Integer: .NET keeps the old rating and Mono throws.
     ''' </summary>
     Public Sub New()
-        AddHandler DataBindings.CollectionChanged, Sub(sender, e) If e.Action = ComponentModel.CollectionChangeAction.Add Then AddHandler CType(e.Element, Binding).Format, AddressOf VideVautZéro
+        AddHandler DataBindings.CollectionChanged, Sub(sender, e) If e.Action = ComponentModel.CollectionChangeAction.Add Then AddHandler CType(e.Element, Binding).Format, AddressOf EmptyIsZero
     End Sub
 
-    Private Sub VideVautZéro(sender As Object, e As ConvertEventArgs)
+    Private Sub EmptyIsZero(sender As Object, e As ConvertEventArgs)
         If IsDBNull(e.Value) Then e.Value = 0
     End Sub
 
@@ -52,19 +51,19 @@ Public Class StarRate
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
-        DataGridViewStarRateCell.DrawStars(e.Graphics, If(StarGold, _etoileOr), ClientRectangle, 0, 0, 0, 1, _value, StarWidth, StarHeight)
-        DataGridViewStarRateCell.DrawStars(e.Graphics, If(StarGray, _etoileGrise), ClientRectangle, 0, 0, 0, _value + 1, StarCount, StarWidth, StarHeight)
+        DataGridViewStarRateCell.DrawStars(e.Graphics, If(StarGold, _goldStar), ClientRectangle, 0, 0, 0, 1, _value, StarWidth, StarHeight)
+        DataGridViewStarRateCell.DrawStars(e.Graphics, If(StarGray, _grayStar), ClientRectangle, 0, 0, 0, _value + 1, StarCount, StarWidth, StarHeight)
     End Sub
 
     ''' <summary>
-    ''' Le focus est pris avant de changer la note, pour que GotFocus précède ValueChanged.
+    ''' Focus is taken before the rating changes, so that GotFocus comes before ValueChanged.
     ''' </summary>
     Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
         MyBase.OnMouseClick(e)
         If DisplayOnly Then Return
         Focus()
-        Dim etoile As Integer = e.X \ StarWidth + 1
-        If etoile <= StarCount Then Value = etoile
+        Dim star As Integer = e.X \ StarWidth + 1
+        If star <= StarCount Then Value = star
     End Sub
 
 End Class

@@ -20,6 +20,9 @@ Public Class DétailChartContenu
             ' The designer gives this column no DataPropertyName; it is bound to Cepages here by
             ' its Name, so renaming the column breaks this line.
             DG_CaveListeContenu.Columns.Item("CepagesDataGridViewTextBoxColumn").DataPropertyName = "Cepages"
+            ' Mono maps the columns only when the grid gets its source, so the grid is bound again.
+            DG_CaveListeContenu.DataSource = Nothing
+            DG_CaveListeContenu.DataSource = bs_CaveListeContenu
             BT_Fermer.Select()
         End Try
     End Sub

@@ -20,6 +20,9 @@ Public Class DétailChartDegust
             DG_ListeDegust.DataSource = Me.bs_ListeDegust
             ' The designer binds this column to "N_consom"; it is rebound here to "Cepages".
             DG_ListeDegust.Columns.Item("CepagesDataGridViewTextBoxColumn").DataPropertyName = "Cepages"
+            ' Mono maps the columns only when the grid gets its source, so the grid is bound again.
+            DG_ListeDegust.DataSource = Nothing
+            DG_ListeDegust.DataSource = Me.bs_ListeDegust
 
             'Focus
             BT_Fermer.Select()

@@ -42,6 +42,7 @@ Partial Public Class FORM_DétailCave
             Case "en-US"
                 Me.TSI_English.Checked = True
         End Select
+        Me.TSI_AutomaticUpdate.Checked = IsAutomaticUpdateChecked()
 
         Try
             ' Every table adapter must get the connection string before any Fill call, since the

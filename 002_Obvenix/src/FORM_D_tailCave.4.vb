@@ -17,6 +17,7 @@ Partial Public Class FORM_DétailCave
 
     Private Sub ColumnsDisplay_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles _
+    QtéToolStripMenuItem.CheckedChanged, _
     PaysToolStripMenuItem.CheckedChanged, _
     RégionToolStripMenuItem.CheckedChanged, _
     AppellationToolStripMenuItem.CheckedChanged, _
@@ -57,6 +58,8 @@ Partial Public Class FORM_DétailCave
 
         Select Case True
 
+            Case sender Is QtéToolStripMenuItem
+                ColToToggle = QuantiteDetenue
             Case sender Is PaysToolStripMenuItem
                 ColToToggle = Pays
             Case sender Is RégionToolStripMenuItem
@@ -279,7 +282,7 @@ Partial Public Class FORM_DétailCave
 
     End Sub
 
-    Private Sub CB_Appellation_SelectedIndexChangedOrValidated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Appellation.SelectedIndexChanged, CB_ApogéeOpérateur.Validated
+    Private Sub CB_Appellation_SelectedIndexChangedOrValidated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Appellation.SelectedIndexChanged, CB_Appellation.Validated
 
         WriteTickToLog(bLogPerfON, Path_Log_Perfo, True, System.Reflection.MethodBase.GetCurrentMethod.Name)
 
@@ -349,6 +352,7 @@ Partial Public Class FORM_DétailCave
             InfoBulle.SetToolTip(GB_CritèresCaveListeContenu, "")
             ErrorProvider1.SetError(sender, RM.GetString("Année_ValidatingMsg1"))
             Beep()
+            sender.tag = Nothing
             e.Cancel = True
         Else
             ErrorProvider1.Clear()

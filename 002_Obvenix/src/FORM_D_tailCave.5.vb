@@ -208,7 +208,6 @@ Partial Public Class FORM_DétailCave
             ' With no tasting shown, entering any field starts a new one.
             If bs_VinsConsom.Count = 0 Then
                 BN_VinsConsommés_AddNewItem_Click(BN_VinsConsommés_AddNewItem, New EventArgs)
-                bs_VinsConsom.AddNew()
             End If
 
             If Not _IsNewDegust Then

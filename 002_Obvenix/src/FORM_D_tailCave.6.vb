@@ -370,7 +370,7 @@ Partial Public Class FORM_DétailCave
             BN_ContenuParent.BindingSource = bs_CaveListeContenu
             BN_ContenuParent.Tag = DG_CaveListeContenu
 
-            MAJ_DTGenfants(Init.f.DG_CaveListeContenu, DG_CaveListeContenu.CurrentRow.Index)
+            If IsNothing(DG_CaveListeContenu.CurrentRow) = False Then MAJ_DTGenfants(Init.f.DG_CaveListeContenu, DG_CaveListeContenu.CurrentRow.Index)
 
             LB_FiltreActif.Parent = Me.GB_CritèresCaveListeContenu
             ' The filter label is hidden only when the contents filter equals DEFAULT_CRITERE.

@@ -98,7 +98,9 @@ Partial Public Class FORM_DétailCave
             champ = " INNER JOIN (" & AQuery & ") r_PrixMoyen ON t_References.N_ref = r_PrixMoyen.N_ref "
         End If
 
-        Dim Query As String = "SELECT " & xField & " AS champdate, " & "COALESCE(" & paramètres(0) & ", " _
+        ' The grouping is read as text: the column's type follows the first row, so a vintage
+        ' year there would make the "(sans ...)" label of a later row fail to load.
+        Dim Query As String = "SELECT " & xField & " AS champdate, " & "COALESCE(CAST(" & paramètres(0) & " AS TEXT), " _
             & "'(" & RM.GetString("strSans") & " " & RegroupementCurrentItem.ToLower & ")')" _
             & " AS " & paramètres(0) & ", " _
             & paramètres(1) & " FROM t_References " _
@@ -294,21 +296,32 @@ Partial Public Class FORM_DétailCave
         AddHandler TSI_French.CheckedChanged, AddressOf TSI_French_CheckedChanged
     End Sub
 
+    Private Sub TSI_AutomaticUpdate_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSI_AutomaticUpdate.CheckedChanged
+
+        If Not _init Then
+            Dim config As New Xmlconfig(XMLfullpath, False)
+            config.Settings("Maintenance")("IsAutomaticUpdate").Value = TSI_AutomaticUpdate.Checked
+            config.Save(XMLfullpath)
+        End If
+
+    End Sub
+
     Private Sub TSI_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Options.Click
         Form_Pref.ShowDialog()
+        TSI_AutomaticUpdate.Checked = IsAutomaticUpdateChecked()
         Me.Refresh()
     End Sub
 
     Private Sub TSI_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Help.Click
-        System.Windows.Forms.Help.ShowHelp(Me, CHMFile.HelpNamespace)
+        System.Windows.Forms.Help.ShowHelp(Me, IO.Path.Combine(Application.StartupPath, CHMFile.HelpNamespace))
     End Sub
 
     Private Sub TSI_Web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Web.Click
-        System.Diagnostics.Process.Start("http://www.wine-guide.example")
+        Util.OuvrirLien("http://www.wine-guide.example")
     End Sub
 
     Private Sub TSI_Assistance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Assistance.Click
-        System.Diagnostics.Process.Start("http://www.wine-guide.example/forum")
+        Util.OuvrirLien("http://www.wine-guide.example/forum")
     End Sub
 
     Private Sub TSI_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Update.Click
@@ -339,6 +352,8 @@ Partial Public Class FORM_DétailCave
 
     Private Sub TSI_Buy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_Buy.Click
         Form_Licence.ShowDialog()
+        ' Libérer l'instance par défaut : à la prochaine ouverture, le contrat peut de nouveau être accepté.
+        Form_Licence.Dispose()
     End Sub
     Private Sub DownloadVersionAndInstall(LastVersion As String)
         Try

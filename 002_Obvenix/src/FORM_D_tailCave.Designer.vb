@@ -1174,6 +1174,7 @@ Partial Class FORM_DétailCave
         'TXT_NB
         '
         resources.ApplyResources(Me.TXT_NB, "TXT_NB")
+        Me.TXT_NB.TextBox.MinimumSize = CType(resources.GetObject("TXT_NB.Size"), System.Drawing.Size)
         Me.TXT_NB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TXT_NB.Name = "TXT_NB"
         Me.TXT_NB.ReadOnly = True
@@ -1192,6 +1193,7 @@ Partial Class FORM_DétailCave
         '
         Me.TXT_Valeur.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         resources.ApplyResources(Me.TXT_Valeur, "TXT_Valeur")
+        Me.TXT_Valeur.TextBox.MinimumSize = CType(resources.GetObject("TXT_Valeur.Size"), System.Drawing.Size)
         Me.TXT_Valeur.Name = "TXT_Valeur"
         Me.TXT_Valeur.ReadOnly = True
         '

@@ -24,10 +24,12 @@ Partial Public Class FORM_Référence
     Dim RM As System.Resources.ResourceManager = Nothing
 
     ''' <summary>
-    ''' These counters and indexes start at zero when the form is created.
+    ''' These counters and indexes start at zero when the form is created. They are Long like the
+    ''' N_region / N_appellation columns: Mono's ListControl.SelectedValue only finds a value of the
+    ''' same type.
     ''' </summary>
-    Dim iRegion, iAppellation As Integer
-    Dim iSelectedRegion, iSelectedAppellation As Integer
+    Dim iRegion, iAppellation As Long
+    Dim iSelectedRegion, iSelectedAppellation As Long
 
 
     ''' <summary>
@@ -50,6 +52,10 @@ Partial Public Class FORM_Référence
         InitializeComponent()
 
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
+        ' Only BT_Annuler_Click sets the result: Mono closes a modal form as soon as the button
+        ' sets it, which would hide the confirmation the handler shows first.
+        BT_Annuler.DialogResult = DialogResult.None
+        CepageDataGridViewComboBoxColumn.CellTemplate = New CepageCell With {.DataSource = bs_Cepages, .DisplayMember = "Cepage", .ValueMember = "N_cep"}
 
     End Sub
 

@@ -31,7 +31,7 @@ Public Class FORM_Vin
 
                     'Répertorier les champs de l'enregistrement dans le formulaire
                     Me.BT_OK.Text = "OK"
-                    Me.BT_Annuler.Text = "Annuler"
+                    Me.BT_Annuler.Text = RM.GetString("BT_Annuler_Reference")
                     TXT_Domaine.Text = f.DG_CaveListeContenu.CurrentRow.Cells("Domaine").Value
                     TXT_Proprio.Text = Coalesce(f.DG_CaveListeContenu.CurrentRow.Cells("Proprio").Value, "")
                     CB_Pays.Text = f.DG_CaveListeContenu.CurrentRow.Cells("Pays").Value
@@ -45,8 +45,8 @@ Public Class FORM_Vin
                     End Try
 
                 Case "AddVin"
-                    Me.BT_OK.Text = "Ajouter"
-                    Me.BT_Annuler.Text = "Fermer"
+                    Me.BT_OK.Text = RM.GetString("BT_Ajouter_Reference")
+                    Me.BT_Annuler.Text = RM.GetString("BT_Fermer_Reference")
                     TXT_Domaine.Clear()
                     TXT_Proprio.Clear()
                     ' -1 clears the selection, so a country must be picked again before saving.
@@ -320,7 +320,7 @@ Public Class FORM_Vin
 
     Private Sub Link_Clicked(sender As Object, e As LinkClickedEventArgs) Handles TXT_Complements.LinkClicked
         ' Opens the clicked link with the shell's default handler.
-        System.Diagnostics.Process.Start(e.LinkText)
+        Util.OuvrirLien(e.LinkText)
     End Sub
 
 #End Region

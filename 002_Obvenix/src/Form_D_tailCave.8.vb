@@ -140,11 +140,11 @@ Partial Public Class FORM_DétailCave
                 ParamètresChartDegust(0) = "Region"
             Case RM.GetString("CB_RegroupementMillésime")
                 ParamètresChartDegust(0) = "Millesime"
-            ' Other groupings use the displayed item text itself as the column name, so that text
-            ' must match the column.
+            ' Other groupings take the column chosen with the grouping (Pays, Appellation,
+            ' Couleur), since the displayed text differs from the column name in English.
             Case Else
                 '// On trie directement le graphique en utilisant la requête SQL
-                ParamètresChartDegust(0) = Regroupement
+                ParamètresChartDegust(0) = ParamètresChartContenu(0)
         End Select
 
         Binding_Chart_Degust(ParamètresChartDegust)

@@ -418,7 +418,7 @@ Partial Friend Class Form_Licence
     End Sub
 
     Private Sub BT_Acheter_Click(sender As System.Object, e As System.EventArgs) Handles BT_Acheter.Click
-        System.Diagnostics.Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_PAYPAL_BUTTON_ID")
+        Util.OuvrirLien("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_PAYPAL_BUTTON_ID")
         ' Index 1 is the contract page, so after buying the user lands on the accept button.
         CtrlOnglet.SelectedIndex = 1
         CmdAccepter.Select()

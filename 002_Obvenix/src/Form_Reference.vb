@@ -34,8 +34,10 @@ Partial Public Class FORM_Référence
             Me.ta_Pays.Fill(CaveDataSet.dt_Pays)
             Me.ta_References.Fill(CaveDataSet.dt_References)
             Me.ta_Format.Fill(CaveDataSet.dt_Format)
-            Me.ta_RefCep.Fill(CaveDataSet.dt_RefCep)
+            ' The grape names are loaded before the grape rows: Mono's grid throws on a row whose
+            ' grape is not yet in the list, and the remaining tables would then stay empty.
             Me.ta_Cepages.Fill(CaveDataSet.dt_Cepages)
+            Me.ta_RefCep.Fill(CaveDataSet.dt_RefCep)
 
         Catch ex As Exception
 
@@ -126,6 +128,9 @@ Partial Public Class FORM_Référence
                         CB_Format.Text = Util.Coalesce(Init.f.DG_CaveListeContenu.CurrentRow.Cells("Format").Value, "")
                         TXT_Apogee.Text = Util.Coalesce(Init.f.DG_CaveListeContenu.CurrentRow.Cells("Apogee").Value, "")
 
+                        ' A new grape row starts inside the filter: under Mono a row the filter hides
+                        ' makes the grid add rows without end (stack overflow).
+                        CaveDataSet.dt_RefCep.N_refColumn.DefaultValue = Init.f.DG_CaveListeContenu.CurrentRow.Cells("N_ref").Value
                         'Filtre les cépages de la référence en cours de modification
                         bs_RefCep.Filter = "N_ref = " & Init.f.DG_CaveListeContenu.CurrentRow.Cells("N_ref").Value
 
@@ -151,6 +156,7 @@ Partial Public Class FORM_Référence
                         TXT_Apogee.Clear()
 
                         ' Aucun cépage
+                        CaveDataSet.dt_RefCep.N_refColumn.DefaultValue = 0
                         bs_RefCep.Filter = "N_ref = 0"
 
                 End Select
@@ -164,8 +170,10 @@ Partial Public Class FORM_Référence
     End Sub
 
     Private Sub FORM_Référence_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The form is disposed on close, so an instance cannot be shown a second time.
-        Me.Dispose()
+        ' The form is disposed on close, so an instance cannot be shown a second time. The disposal
+        ' is posted, so it runs once ShowDialog has returned: Mono's modal loop never ends for a
+        ' form disposed inside it.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Dispose))
     End Sub
 
     Private Sub BT_Annuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Annuler.Click
@@ -381,16 +389,16 @@ Partial Public Class FORM_Référence
                 cmd.ExecuteNonQuery()
 
                 ' Reinsertion des cépages
-                For Each row As DataGridViewRow In DG_Cepages.Rows()
-                    ' Rows with an empty N_ref cell are skipped, which includes the grid's blank
-                    ' new row.
-                    If Not IsNothing(row.Cells("NrefDataGridViewTextBoxColumn").Value) Then
+                ' The rows are read from the grid's source: Mono's grid may not show the stored ones.
+                For Each row As DataRowView In bs_RefCep
+                    ' Rows with no grape are skipped (the empty rows Mono's grid adds).
+                    If Not IsDBNull(row("N_cep")) Then
                         sql = "INSERT INTO t_RefCep (N_ref, N_cep, TauxCep) VALUES (@ReferenceActive, @N_cep, @TauxCep)"
                         cmd = New SQLite.SQLiteCommand(sql, conn)
                         With cmd.Parameters
                             .AddWithValue("@ReferenceActive", ReferenceActive)
-                            .AddWithValue("@N_cep", row.Cells("CepageDataGridViewComboBoxColumn").Value)
-                            .AddWithValue("@TauxCep", row.Cells("TauxCepDataGridViewTextBoxColumn").Value)
+                            .AddWithValue("@N_cep", row("N_cep"))
+                            .AddWithValue("@TauxCep", row("TauxCep"))
                         End With
                         cmd.ExecuteNonQuery()
                     End If

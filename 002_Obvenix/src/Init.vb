@@ -203,7 +203,7 @@ Module Init
                         Dim strRowFuture As New Text.StringBuilder
                         For Each column As DataColumn In ds.Tables(TableName).Columns
                             If dsNewDB.Tables(TableName).Columns.Contains(column.ColumnName) Then
-                                strRowFuture.Append(If(IsDBNull(row(column.ColumnName)) = True, "NULL", "'" & (Replace(CStr(row(column.ColumnName)), "'", "''") & "'")) & ", ")
+                                strRowFuture.Append(If(IsDBNull(row(column.ColumnName)) = True, "NULL", "'" & (Replace(Convert.ToString(row(column.ColumnName), CultureInfo.InvariantCulture), "'", "''") & "'")) & ", ")
                             End If
                         Next
                         strRowFuture.Insert(0, " (")
@@ -377,11 +377,13 @@ Module Init
                     frmUpdate = New Form_Update
                     frmUpdate.Tag = lastversion
                     frmUpdate.ShowDialog()
-                    Dim strSetupFileName = Application.ProductName & "-" & lastversion & "-silent.exe"
+                    Dim strSetupFileName = Application.ProductName & "-" & lastversion & "-silent.exe.zip"
                     If frmUpdate.DialogResult = System.Windows.Forms.DialogResult.Cancel Then
                         Return True
                     Else
-                        System.Diagnostics.Process.Start(IO.Path.Combine(sMyDataBaseFolder, strSetupFileName))
+                        Dim strSetup As String = Util.Dezip(sMyDataBaseFolder, strSetupFileName)
+                        IO.File.Delete(IO.Path.Combine(sMyDataBaseFolder, strSetupFileName))
+                        System.Diagnostics.Process.Start(strSetup)
                         Return False
                     End If
                 Else

@@ -921,8 +921,8 @@ Partial Class FORM_Référence
         Me.ShowInTaskbar = False
         Me.InfoBulle.SetToolTip(Me, resources.GetString("$this.ToolTip"))
         CType(Me.bs_Couleurs, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.bs_Couleurs.Sort = "Couleur"
         CType(Me.CaveDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bs_Couleurs.Sort = "Couleur"
         Me.CMS_Régions.ResumeLayout(False)
         CType(Me.bs_Regions, System.ComponentModel.ISupportInitialize).EndInit()
         Me.bs_Regions.Sort = "Region"

@@ -232,7 +232,8 @@ Module Util
         Next
 
         ch.Series.Remove(SortSerie)
-        ch.Series.Remove(series(series.Count - 1))
+        ' The buffer series exists only if a swap happened; otherwise the last series is Total.
+        If series(series.Count - 1).Name = SortSerie.Name Then ch.Series.Remove(series(series.Count - 1))
 
     End Sub
 
@@ -337,6 +338,18 @@ Module Util
             End If
         End Try
     End Function
+
+    ''' <summary>
+    ''' Ouvre une adresse avec le programme par défaut. Sous Unix, Mono ne sait pas ouvrir une URL
+    ''' par Process.Start : l'ouvreur du bureau (xdg-open) est lancé directement.
+    ''' </summary>
+    Public Sub OuvrirLien(ByVal sUrl As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", sUrl)
+        Else
+            Process.Start(sUrl)
+        End If
+    End Sub
 
     Public Function Dezip(ByVal sTargetDir As String,
                           ByVal sZipFile As String) As String

@@ -1,5 +1,5 @@
-/* Stand-in for the few Windows functions (user32) that the program calls and Mono lacks.
-   Built by the program's build with the machine's C compiler; mapped by <dllmap> entries. */
+/* Stand-in for the few Windows functions (user32) that the program and the control library call
+   and Mono lacks. Built by their builds with the machine's C compiler; mapped by <dllmap> entries. */
 
 #define _GNU_SOURCE /* RTLD_DEFAULT */
 #include <dlfcn.h>
@@ -174,6 +174,5 @@ int GetComboBoxInfo(int hwndCombo, COMBOBOXINFO *info)
     memset(&info->rcItem, 0, sizeof(COMBOBOXINFO) - sizeof(int));
     info->rcItem.right = (int)w;
     info->rcItem.bottom = (int)h;
-    info->hwndCombo = (void *)(long)hwndCombo;
     return 1;
 }

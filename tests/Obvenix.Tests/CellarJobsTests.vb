@@ -1,0 +1,336 @@
+Imports System.Data.SQLite
+Imports System.Globalization
+Imports System.Reflection
+
+''' <summary>
+''' Saisie du livre de cave par les dialogues et la fiche principale (Init.f), comme l'utilisateur :
+''' vins, références (cépages, régions, appellations), achats et dégustations. Base vierge garnie de :
+''' 1 Domaine A, Bordeaux Margaux Rouge 2015 : 6 à 25,5 et 6 à 30 ;
+''' 2 Château B, Bourgogne Chablis Blanc 2018 : 12 à 15, une dégustation de 1.
+''' </summary>
+Public Class CellarJobsTests
+    Implements IDisposable
+
+    Private ReadOnly sDossier As String = IO.Path.Combine(IO.Path.GetTempPath(), "CellarJobsTests-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly sXMLAvant As String = Obvenix.Init.XMLfullpath
+    Private ReadOnly CultureAvant As CultureInfo = Threading.Thread.CurrentThread.CurrentUICulture
+    Private f As Obvenix.FORM_DétailCave
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(sDossier)
+        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo("fr-FR")
+        Obvenix.Init.XMLfullpath = IO.Path.Combine(sDossier, "BacchSetting.xml")
+        IO.File.WriteAllText(Obvenix.Init.XMLfullpath, "<Settings><DBfolder>" & sDossier & "</DBfolder><Backup><IsPeriodicBackup>False</IsPeriodicBackup>" &
+                             "<IsDeleteOldBackup>False</IsDeleteOldBackup><BackupPath>" & sDossier & "</BackupPath></Backup></Settings>")
+        Obvenix.SettingsManager.SetDefaultXmlValue(New Global.SettingsManager.Xmlconfig(Obvenix.Init.XMLfullpath, False))
+        Dim sBase As String = IO.Path.Combine(sDossier, "BacchData.db")
+        IO.File.WriteAllBytes(sBase, Obvenix.My.Resources.Resources.ObvenixDataInit)
+        Obvenix.Init.strDatabaseCon = "Data source = """ & sBase & """"
+        Sql("INSERT INTO t_Vins (N_pays, Domaine, Proprio, Complements) VALUES (1, 'Domaine A', '', ''), (1, 'Château B', '', '');
+             INSERT INTO t_References (N_vin, N_region, N_appellation, N_couleur, Cuvee, Millesime, Format) VALUES (1, 3, 12, 6, '', 2015, 'Bouteille 75 cl'), (2, 4, 20, 1, '', 2018, 'Bouteille 75 cl');
+             INSERT INTO t_VinsAchat (N_ref, DateAchat, Prix, LieuAchat, QteAchat) VALUES (1, '2020-01-10', 25.5, '', 6), (1, '2021-01-10', 30, '', 6), (2, '2020-05-01', 15, '', 12);
+             INSERT INTO t_VinsConsom (N_ref, DateDegust, QteConsom, Mets, Guests, Rating, Accord) VALUES (2, '2021-03-01 00:00:00', 1, 'Huîtres', 'Marie', 3, 4)")
+        f = New Obvenix.FORM_DétailCave
+        Obvenix.Init.f = f
+        Obvenix.modConstantes.glb_bLicenceVerifiee = True
+        f.Show()
+        Application.DoEvents()
+        Do While f.BackgroundWorker1.IsBusy
+            Application.DoEvents()
+        Loop
+        ' Au premier affichage, la fiche charge la table des vins (IsDBempty, après la licence).
+        f.GetType().GetMethod("IsDBempty", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            fm.Dispose()
+        Next
+        Obvenix.Init.XMLfullpath = sXMLAvant
+        Threading.Thread.CurrentThread.CurrentUICulture = CultureAvant
+        SQLiteConnection.ClearAllPools()
+        IO.Directory.Delete(sDossier, True)
+    End Sub
+
+    Private Shared Function Sql(s As String) As Object
+        Using cn As New SQLiteConnection(Obvenix.Init.strDatabaseCon), cmd As New SQLiteCommand(s, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Appeler(cible As Object, sMethode As String, ParamArray args() As Object)
+        cible.GetType().GetMethod(sMethode, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(cible, args)
+    End Sub
+
+    ''' <summary>
+    ''' Lance l'action ; chaque fenêtre modale qui devient active (dialogue ou boîte de message, la même
+    ''' fenêtre redevenue active comptant de nouveau) reçoit la réponse suivante, jouée hors du minuteur.
+    ''' Rend les titres des fenêtres vues.
+    ''' </summary>
+    Private Shared Function AvecDialogues(action As Action, ParamArray reponses() As Action(Of Form)) As List(Of String)
+        Dim vues As New List(Of Form)
+        Using t As New Timer With {.Interval = 150}
+            AddHandler t.Tick, Sub()
+                                   Dim fm As Form = If(Form.ActiveForm IsNot Nothing AndAlso Form.ActiveForm.Modal, Form.ActiveForm, Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal))
+                                   If fm Is Nothing OrElse (vues.Count > 0 AndAlso vues.Last() Is fm) OrElse vues.Count >= reponses.Length Then Return
+                                   vues.Add(fm)
+                                   Dim r As Action(Of Form) = reponses(vues.Count - 1)
+                                   fm.BeginInvoke(Sub() r(fm))
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return vues.Select(Function(x) x.GetType().Name).ToList()
+    End Function
+
+    Private Shared ReadOnly OK As Action(Of Form) = Sub(fm) fm.DialogResult = DialogResult.OK
+    Private Shared ReadOnly Annuler As Action(Of Form) = Sub(fm) fm.DialogResult = DialogResult.Cancel
+
+    Private Shared Function Reference(sMode As String) As Obvenix.FORM_Référence
+        Dim r As Obvenix.FORM_Référence = Obvenix.My.MyProject.Forms.FORM_Référence
+        r.Tag = sMode
+        r.Show()
+        Application.DoEvents()
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' Réponse au dialogue de région ou d'appellation : le nom saisi, puis OK.
+    ''' </summary>
+    Private Shared Function Nommer(sNom As String) As Action(Of Form)
+        Return Sub(fm)
+                   If TypeOf fm Is Obvenix.FORM_Region Then CType(fm, Obvenix.FORM_Region).TXT_Region.Text = sNom Else CType(fm, Obvenix.FORM_Appellation).TXT_Appellation.Text = sNom
+                   CType(fm.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ' ---- Vins ----
+
+    <Fact>
+    Public Sub Vin_Modifie_AvecNotesEnGras()
+        Dim v As New Obvenix.FORM_Vin With {.Tag = "UpdateVin"}
+        v.Show()
+        v.TXT_Proprio.Text = "Jean Martin"
+        v.TXT_Complements.Text = "Vin de garde"
+        v.TXT_Complements.SelectAll()
+        Appeler(v, "BoldToolStripMenuItem_Click", v, EventArgs.Empty)
+        v.BT_OK.PerformClick()
+        Assert.Equal("Jean Martin", Sql("SELECT Proprio FROM t_Vins WHERE N_vin = 1"))
+        Assert.Contains("\b Vin de garde", CStr(Sql("SELECT Complements FROM t_Vins WHERE N_vin = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Vin_Regles_NomPaysEtDoublon()
+        Dim v As New Obvenix.FORM_Vin With {.Tag = "AddVin"}
+        v.Show()
+        Assert.False(v.IsVinValid())
+        v.CB_Pays.SelectedIndex = 0
+        v.TXT_Domaine.Text = "  domaine A"
+        Assert.False(v.IsVinValid())
+        v.TXT_Domaine.Text = "domaine Z"
+        Assert.True(v.IsVinValid())
+    End Sub
+
+    <Fact>
+    Public Sub Vin_Nouveau_SansReference_AnnuleApresConfirmation()
+        Dim v As Obvenix.FORM_Vin = Obvenix.My.MyProject.Forms.FORM_Vin
+        v.Tag = "AddVin"
+        v.Show()
+        v.CB_Pays.SelectedIndex = 0
+        v.TXT_Domaine.Text = "domaine Z"
+        Dim bFermer As Action(Of Form) = Sub(fm) CType(fm, Obvenix.FORM_Référence).BT_Annuler.PerformClick()
+        ' Fermer, puis Annuler à la question : la référence reste ouverte ; Fermer de nouveau, OK.
+        Dim vues As List(Of String) = AvecDialogues(Sub() v.BT_OK.PerformClick(), bFermer, Annuler, bFermer, OK)
+        Assert.Equal({"FORM_Référence", "MessageBoxForm", "FORM_Référence", "MessageBoxForm"}, vues)
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_Vins"))
+        Assert.False(v.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Vin_Supprime_AvecSesReferences()
+        AvecDialogues(Sub() Appeler(f, "TSI_SupprimerVin_Click", f, EventArgs.Empty), OK)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_Vins"))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_References WHERE N_vin = 1"))
+        Assert.Equal("Château B", f.DG_CaveListeContenu.CurrentRow.Cells("Domaine").Value)
+    End Sub
+
+    <Fact>
+    Public Sub LienDesNotes_OuvertParLOuvreurDuBureau()
+        ' Un ouvreur de remplacement, premier du PATH, note l'adresse reçue.
+        Dim sTrace As String = IO.Path.Combine(sDossier, "ouvert.txt")
+        IO.File.WriteAllText(IO.Path.Combine(sDossier, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & sTrace & """" & vbLf)
+        Process.Start("chmod", "+x """ & IO.Path.Combine(sDossier, "xdg-open") & """").WaitForExit()
+        Dim sPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", sDossier & IO.Path.PathSeparator & sPath)
+        Try
+            Appeler(New Obvenix.FORM_Vin, "Link_Clicked", Nothing, New LinkClickedEventArgs("http://example.org/vin"))
+            Dim t As Date = Date.Now.AddSeconds(10)
+            Do Until IO.File.Exists(sTrace) AndAlso IO.File.ReadAllText(sTrace) <> "" OrElse Date.Now > t
+                Threading.Thread.Sleep(50)
+            Loop
+            Assert.Equal("http://example.org/vin", IO.File.ReadAllText(sTrace).Trim())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", sPath)
+        End Try
+    End Sub
+
+    ' ---- Références ----
+
+    <Fact>
+    Public Sub Reference_Modifiee_GardeRegionAppellationEtCepages()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 60, 14)") ' Merlot 60 %
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Assert.Equal("Bordeaux", r.TXT_Region.Text)
+        Assert.Equal("Margaux", r.TXT_Appellation.Text)
+        r.TXT_Cuvee.Text = "Grand vin"
+        r.BT_OK.PerformClick()
+        Assert.Equal("Grand vin", Sql("SELECT Cuvee FROM t_References WHERE N_ref = 1"))
+        Assert.Equal(3L, Sql("SELECT N_region FROM t_References WHERE N_ref = 1"))
+        Assert.Equal(14L, Sql("SELECT N_cep FROM t_RefCep WHERE N_ref = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Cepage_NomChoisiEnregistreSonNumero()
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Dim c As DataGridViewCell = r.DG_Cepages.Rows(r.DG_Cepages.NewRowIndex).Cells("CepageDataGridViewComboBoxColumn")
+        Assert.Equal(2L, c.ParseFormattedValue("Cabernet Franc", c.InheritedStyle, Nothing, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub Reference_Regles_CouleurFormatEtMillesime()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        Assert.False(r.IsReferenceValid())
+        r.CB_Couleur.SelectedValue = 6L
+        r.CB_Format.SelectedIndex = 0
+        r.TXT_Millesime.Text = "999"
+        Assert.False(r.IsReferenceValid())
+    End Sub
+
+    <Fact>
+    Public Sub Reference_Ajoutee_PuisAchatApresUnRefus()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        r.LIST_Regions.SelectedValue = 3L
+        Appeler(r, "LIST_Regions_DoubleClick", r, EventArgs.Empty)
+        r.LIST_Appellations.SelectedValue = 13L
+        Appeler(r, "LIST_Appellations_DoubleClick", r, EventArgs.Empty)
+        r.CB_Couleur.SelectedValue = 6L
+        r.CB_Format.SelectedIndex = 0
+        r.TXT_Millesime.Text = "2019"
+        Dim nApresRefus As Object = Nothing
+        Dim achat As Action(Of Form) = Sub(fm)
+                                           Dim a As Obvenix.FORM_Achat = fm
+                                           a.BT_AjouterAchat.PerformClick() ' quantité 0 : refusé
+                                           nApresRefus = Sql("SELECT COUNT(*) FROM t_VinsAchat")
+                                           a.NUM_Prix.Value = 12.5D
+                                           a.NUM_QteAchat.Value = 6
+                                           a.BT_AjouterAchat.PerformClick()
+                                           a.BT_FermerAchat.PerformClick()
+                                       End Sub
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), achat)
+        Assert.Equal(3L, nApresRefus)
+        Assert.Equal(13L, Sql("SELECT N_appellation FROM t_References WHERE N_vin = 1 AND Millesime = 2019"))
+        Assert.Equal("6 à 12.5", Sql("SELECT a.QteAchat || ' à ' || a.Prix FROM t_VinsAchat a JOIN t_References r ON a.N_ref = r.N_ref WHERE r.Millesime = 2019"))
+    End Sub
+
+    <Fact>
+    Public Sub Reference_Supprimee_AvecSesAchats()
+        AvecDialogues(Sub() Appeler(f, "TSI_SupprimerReference_Click", f, EventArgs.Empty), OK)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_References WHERE N_ref = 1"))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_VinsAchat WHERE N_ref = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Region_AjouteeModifieeSupprimee_DepuisLaReference()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        AvecDialogues(Sub() Appeler(r, "BT_AjouterRégion_Click", r, EventArgs.Empty),
+                      Nommer("cotes catalanes"))
+        Dim n As Long = Sql("SELECT N_region FROM t_Regions WHERE Region = 'Cotes catalanes' AND N_pays = 1")
+        r.LIST_Regions.SelectedValue = n
+        AvecDialogues(Sub() Appeler(r, "BT_ModifierRégion_Click", r, EventArgs.Empty),
+                      Nommer("Roussillon"))
+        Assert.Equal("Roussillon", Sql("SELECT Region FROM t_Regions WHERE N_region = " & n))
+        r.LIST_Regions.SelectedValue = n
+        AvecDialogues(Sub() Appeler(r, "TSI_SupprimerRegion_Click", r, EventArgs.Empty), OK)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_Regions WHERE N_region = " & n))
+    End Sub
+
+    <Fact>
+    Public Sub Appellation_AjouteeDansLaRegionChoisie_PuisSupprimee()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        r.LIST_Regions.SelectedValue = 3L
+        Appeler(r, "LIST_Regions_DoubleClick", r, EventArgs.Empty)
+        AvecDialogues(Sub() Appeler(r, "BT_AjouterAppellation_Click", r, EventArgs.Empty),
+                      Nommer("fronsac"))
+        Assert.Equal(3L, Sql("SELECT N_region FROM t_Appellations WHERE Appellation = 'Fronsac'"))
+        ' La région choisie reste sélectionnée, sa liste d'appellations montre la nouvelle.
+        Assert.Equal("Bordeaux", r.LIST_Regions.Text)
+        r.LIST_Appellations.SelectedIndex = r.LIST_Appellations.FindStringExact("Fronsac")
+        AvecDialogues(Sub() Appeler(r, "TSI_SupprimerAppellation_Click", r, EventArgs.Empty), OK)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_Appellations WHERE Appellation = 'Fronsac'"))
+    End Sub
+
+    ' ---- Achats de la grille ----
+
+    <Fact>
+    Public Sub Achat_SupprimeDansLaGrille_StockEtValeurMisAJour()
+        AvecDialogues(Sub() Appeler(f, "BN_VinsAchat_DeleteItem_Click", f, EventArgs.Empty), OK)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_VinsAchat WHERE N_ref = 1"))
+        Assert.Equal("17", f.TXT_NB.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Achat_ReglesDeSaisie_PrixEtQuantite()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        Dim cPrix As Integer = g.Columns("PrixAchat").Index, cQte As Integer = g.Columns("QteAchat").Index
+        g.Item(cPrix, 0).Value = -1D
+        Assert.True(f.Prix_Vérif(cPrix, 0))
+        g.Item(cPrix, 0).Value = 0D
+        Assert.False(f.Prix_Vérif(cPrix, 0))
+        g.Item(cQte, 0).Value = 0L
+        Assert.True(f.QtéAchat_Vérif(cQte, 0))
+        g.Item(cQte, 0).Value = 3L
+        Assert.False(f.QtéAchat_Vérif(cQte, 0))
+    End Sub
+
+    ' ---- Dégustations ----
+
+    <Fact>
+    Public Sub Degustation_Nouvelle_EnregistreeDansLaLimiteDuStock()
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        f.NUM_QtéConsommée.Value = 0
+        Dim vues As List(Of String) = AvecDialogues(Sub() Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty), OK)
+        f.NUM_QtéConsommée.Value = 13
+        vues.AddRange(AvecDialogues(Sub() Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty), OK))
+        Assert.Equal(2, vues.Count)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_VinsConsom WHERE N_ref = 1"))
+        f.NUM_QtéConsommée.Value = 12
+        f.TXT_Mets.Text = "  gibier"
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
+        Assert.Equal("Gibier", Sql("SELECT Mets FROM t_VinsConsom WHERE N_ref = 1 AND QteConsom = 12"))
+        Assert.Equal("11", f.TXT_NB.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Degustation_ChampSansDegustation_EnOuvreUneSeule()
+        Appeler(f, "ChampsVinsConsommés_GotFocus", f.TXT_Mets, EventArgs.Empty)
+        Assert.Equal(1, f.bs_VinsConsom.Count)
+        f.NUM_QtéConsommée.Value = 1
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_VinsConsom WHERE N_ref = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Degustation_ModifieeAuDelaDuStockPuisAnnuleeEtSupprimee()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        Appeler(f, "ChampsVinsConsommés_GotFocus", f.TXT_Mets, EventArgs.Empty)
+        f.NUM_QtéConsommée.Value = 13 ' 11 en stock + 1 déjà bue
+        AvecDialogues(Sub() Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty), OK)
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
+        Assert.Equal(1L, Sql("SELECT QteConsom FROM t_VinsConsom WHERE N_ref = 2"))
+        AvecDialogues(Sub() Appeler(f, "BN_VinsConsommés_DeleteItem_Click", f, EventArgs.Empty), OK)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM t_VinsConsom"))
+    End Sub
+
+End Class
