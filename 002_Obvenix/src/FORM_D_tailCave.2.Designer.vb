@@ -38,7 +38,7 @@ Partial Class FORM_DétailCave
     Friend WithEvents BN_VinsAchat_MoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BN_VinsAchat_DeleteItem As System.Windows.Forms.ToolStripButton
-    Friend WithEvents DG_HistoriqueAchats As System.Windows.Forms.DataGridView
+    Friend WithEvents DG_HistoriqueAchats As DataGridViewWithRowValidating
     Friend WithEvents BN_VinsConsommés As System.Windows.Forms.BindingNavigator
     Friend WithEvents BN_VinsConsommés_AddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BN_VinsConsommés_CountItem As System.Windows.Forms.ToolStripLabel

@@ -154,7 +154,7 @@ Partial Class FORM_DétailCave
         Me.BT_AjouterVin = New System.Windows.Forms.ToolStripButton()
         Me.LB_ContenuCave = New System.Windows.Forms.Label()
         Me.SplitContainer2 = New System.Windows.Forms.SplitContainer()
-        Me.DG_HistoriqueAchats = New System.Windows.Forms.DataGridView()
+        Me.DG_HistoriqueAchats = New DataGridViewWithRowValidating()
         Me.NachatDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NrefDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DateAchat = New CustomWinFormControls.DataGridViewDateTimePickerColumn()

@@ -279,6 +279,34 @@ Public Class CellarJobsTests
         Assert.Equal("17", f.TXT_NB.Text)
     End Sub
 
+    ''' <summary>
+    ''' Saisie d'une cellule comme au clavier : édition, valeur, validation de la cellule.
+    ''' </summary>
+    Private Shared Sub Saisir(g As DataGridView, sColonne As String, ligne As Integer, valeur As Object)
+        g.CurrentCell = g.Item(sColonne, ligne)
+        g.BeginEdit(True)
+        If TypeOf g.EditingControl Is DateTimePicker Then CType(g.EditingControl, DateTimePicker).Value = valeur Else g.EditingControl.Text = valeur
+        g.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub Achat_AjouteEtModifieDansLaGrille_ApresUnOubliDeQuantite()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
+        Saisir(g, "PrixAchat", 2, "20")
+        ' Sans quantité, la ligne est refusée ; OK laisse l'utilisateur dessus pour la corriger.
+        Assert.Single(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 0), OK))
+        Assert.Equal(2, g.CurrentCell.RowIndex)
+        Saisir(g, "QteAchat", 2, "4")
+        g.CurrentCell = g.Item(2, 0)
+        Assert.Equal(20.0, Sql("SELECT Prix FROM t_VinsAchat WHERE N_ref = 1 AND DateAchat LIKE '2022-03-12%' AND QteAchat = 4"))
+        Assert.Equal("27", f.TXT_NB.Text)
+        Saisir(g, "QteAchat", 0, "5")
+        g.CurrentCell = g.Item(2, 1)
+        Assert.Equal(5L, Sql("SELECT QteAchat FROM t_VinsAchat WHERE DateAchat LIKE '2020-01-10%'"))
+    End Sub
+
     <Fact>
     Public Sub Achat_ReglesDeSaisie_PrixEtQuantite()
         Dim g As DataGridView = f.DG_HistoriqueAchats
