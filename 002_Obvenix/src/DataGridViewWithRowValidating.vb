@@ -33,8 +33,6 @@ Public Class DataGridViewWithRowValidating
             End Try
             If e.Cancel Then Return False
             bRowDirty = False
-            ' Saving refills the grid, which may leave fewer rows than before.
-            If rowIndex >= RowCount Then Return False
         End If
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
