@@ -258,6 +258,8 @@ Partial Public Class FORM_DétailCave
     Private Sub BN_VinsConsommés_AddNewItem_Click(sender As Object, e As EventArgs) Handles BN_VinsConsommés_AddNewItem.Click
 
         _IsNewDegust = True
+        ' A new tasting has no earlier quantity to add back to the stock.
+        _QtéConsomméeBeforeChange = 0
 
         'Création de l'enregistrement
         bs_VinsConsom.AddNew()

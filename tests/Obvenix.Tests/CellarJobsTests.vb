@@ -340,6 +340,19 @@ Public Class CellarJobsTests
     End Sub
 
     <Fact>
+    Public Sub Degustation_NouvelleApresUneModification_ControleeSurLeStockSeul()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        Appeler(f, "ChampsVinsConsommés_GotFocus", f.TXT_Mets, EventArgs.Empty)
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty) ' 1 bouteille, inchangée
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        f.NUM_QtéConsommée.Value = 12 ' 11 en stock
+        Assert.Single(AvecDialogues(Sub() Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty), OK))
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_VinsConsom"))
+    End Sub
+
+    <Fact>
     Public Sub Degustation_ChampSansDegustation_EnOuvreUneSeule()
         Appeler(f, "ChampsVinsConsommés_GotFocus", f.TXT_Mets, EventArgs.Empty)
         Assert.Equal(1, f.bs_VinsConsom.Count)
