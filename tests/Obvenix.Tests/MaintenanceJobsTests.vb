@@ -347,6 +347,16 @@ Public Class MaintenanceJobsTests
     End Sub
 
     <Fact>
+    Public Sub Licence_CleMalTapee_Refusee()
+        Using l As New Obvenix.Form_Licence
+            l.Show()
+            l.TxtCleActivation1.Text = "clé mal tapée"
+            Assert.Single(AvecDialogues(Sub() l.GetType().GetMethod("CmdValiderCleActivation_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l, {l, EventArgs.Empty}), OK))
+            Assert.Null(Reglage("License/Key1"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub APropos_MontreLaVersion()
         Fiche()
         Dim sTexte As String = Nothing

@@ -321,6 +321,9 @@ public partial class LicenseManager
 			MessageBox.Show(tmp, "VerifySign");
 			VerifySignRet = false;
 			ProjectData.ClearProjectError();
+		} catch (FormatException) {
+			// A key that is not Base-64 (a typing slip) is refused like a wrong one.
+			VerifySignRet = false;
 		}
 		return VerifySignRet;
 	}
