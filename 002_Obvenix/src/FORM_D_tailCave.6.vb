@@ -202,6 +202,9 @@ Partial Public Class FORM_DétailCave
             End If
 
             CurMa_CaveListeContenu.Position = bs_CaveListeContenu.Find("N_ref", _N_ref)
+            ' As in TSI_ModifierReference_Click, row 0 may not change Position, so the child grids
+            ' are refreshed explicitly.
+            If CurMa_CaveListeContenu.Position = 0 Then MAJ_DTGenfants(DG_CaveListeContenu, 0)
 
 
         Catch ex As Exception

@@ -148,6 +148,13 @@ Public Class CellarJobsTests
     End Sub
 
     <Fact>
+    Public Sub Vin_ModifieEnPremiereLigne_PanneauxDeSaReference()
+        Assert.Equal(1, f.DG_CaveListeContenu.Rows(0).Cells("N_ref").Value)
+        AvecDialogues(Sub() Appeler(f, "TSI_ModifierVin_Click", f, EventArgs.Empty), Sub(fm) CType(fm, Obvenix.FORM_Vin).BT_OK.PerformClick())
+        Assert.Equal({2, 0}, {f.bs_VinsAchat.Count, f.bs_VinsConsom.Count})
+    End Sub
+
+    <Fact>
     Public Sub Vin_Supprime_AvecSesReferences()
         AvecDialogues(Sub() Appeler(f, "TSI_SupprimerVin_Click", f, EventArgs.Empty), OK)
         Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_Vins"))
