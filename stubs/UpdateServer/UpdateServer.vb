@@ -64,7 +64,12 @@ Module UpdateServer
 
     Private Sub Envoyer(ByVal rep As HttpListenerResponse, ByVal donnees() As Byte)
         rep.ContentLength64 = donnees.Length
-        rep.OutputStream.Write(donnees, 0, donnees.Length)
+        Try
+            rep.OutputStream.Write(donnees, 0, donnees.Length)
+        Catch ex As IOException
+            ' A cancelled download resets the connection; the server goes on with the next request.
+            Console.WriteLine("  " & ex.Message)
+        End Try
     End Sub
 
 End Module
