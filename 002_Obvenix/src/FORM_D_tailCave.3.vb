@@ -103,9 +103,12 @@ Partial Public Class FORM_DétailCave
                 End With
 
                 ' DataGrid
-                Me.DG_CaveListeContenu.DataSource = Me.bs_CaveListeContenu
                 ' Idem apogée il s'agit d'un champ calculé... lui aussi exclu du dataset=> lien avec les colonnes créées dans le dgv par designer
                 Me.DG_CaveListeContenu.Columns("Cepages").DataPropertyName = "Cepages"
+                ' The designer already binds the grid, before Fill adds Cepages; Mono maps the columns
+                ' only when the grid gets a new source, so the grid is unbound first.
+                Me.DG_CaveListeContenu.DataSource = Nothing
+                Me.DG_CaveListeContenu.DataSource = Me.bs_CaveListeContenu
 
                 ' Fill les DataTables
                 Me.ta_VinsConsom.Fill(Me.CaveDataSet.dt_VinsConsom)
@@ -130,11 +133,11 @@ Partial Public Class FORM_DétailCave
                     .DataSource = Me.CaveDataSet
                 End With
 
-                Me.DG_ListeDegust.DataSource = Me.bs_ListeDegust
-
                 ' Grid columns of the tasting list carry a "2" suffix, so the column is mapped to
-                ' the dataset field by hand, as for the contents grid.
+                ' the dataset field by hand, and the grid bound again, as for the contents grid.
                 Me.DG_ListeDegust.Columns("Cepages2").DataPropertyName = "Cepages"
+                Me.DG_ListeDegust.DataSource = Nothing
+                Me.DG_ListeDegust.DataSource = Me.bs_ListeDegust
 
                 ' Each list gets the empty entry first, then the "all" entry. The SelectedIndex =
                 ' 0 resets below are meant to land on the "all" entry, so keep this order. Couleur

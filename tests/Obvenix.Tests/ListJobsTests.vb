@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Livre de cave de la fiche principale, créée et chargée comme par Init.Main (Init.f), sur une
 ''' base vierge garnie de quatre références (21 bouteilles, 429,50) :
-''' 1 Domaine A, Bordeaux Margaux Rouge 2015, apogée 2030 : 6 à 25,5 et 6 à 30, 2 bues ;
+''' 1 Domaine A, Bordeaux Margaux Rouge 2015 (cabernet sauvignon 70 %, franc 30 %), apogée 2030 : 6 à 25,5 et 6 à 30, 2 bues ;
 ''' 2 Château B, Bourgogne Chablis Blanc 2018, 2025 : 12 à 15, 1 + 2 bues ;
 ''' 3 Château B, Bourgogne Pommard Rouge 2012, 2022 : 3 à 40, 3 bues (épuisée) ;
 ''' 4 Tenuta C, Italie sans région ni appellation, Rosé 2020, 2023 : 2 à 8,5.
@@ -35,7 +35,8 @@ Public Class ListJobsTests
                     (2, 4, 20, 1, 2018, 'Bouteille 75 cl', 2025), (2, 4, 25, 6, 2012, 'Magnum 1,5 l', 2022), (3, NULL, NULL, 5, 2020, 'Bouteille 75 cl', 2023);
                 INSERT INTO t_VinsAchat (N_ref, DateAchat, Prix, QteAchat) VALUES (1, '2020-01-10', 25.5, 6), (1, '2021-01-10', 30, 6), (2, '2020-05-01', 15, 12), (3, '2015-05-01', 40, 3), (4, '2021-07-01', 8.5, 2);
                 INSERT INTO t_VinsConsom (N_ref, DateDegust, QteConsom, Mets, Guests, Rating, Accord) VALUES (1, '2020-06-01 00:00:00', 2, 'Gibier', 'Paul, Marie', 4, 5),
-                    (2, '2021-03-01 00:00:00', 1, 'Huîtres', 'Marie', 3, 4), (2, '2022-01-01 00:00:00', 2, 'Poisson', 'Jean', 5, 2), (3, '2023-02-02 00:00:00', 3, 'Gibier', '', 2, 3)", cn)
+                    (2, '2021-03-01 00:00:00', 1, 'Huîtres', 'Marie', 3, 4), (2, '2022-01-01 00:00:00', 2, 'Poisson', 'Jean', 5, 2), (3, '2023-02-02 00:00:00', 3, 'Gibier', '', 2, 3);
+                INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 70, 3), (1, 30, 2)", cn)
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
@@ -120,6 +121,13 @@ Public Class ListJobsTests
         ' Sous Mono, la zone de texte d'une barre d'outils garde la largeur de la ressource.
         Assert.Equal(45, f.TXT_NB.TextBox.Width)
         Assert.Equal(80, f.TXT_Valeur.TextBox.Width)
+    End Sub
+
+    <Fact>
+    Public Sub Cepages_AffichesDansLesGrillesCaveEtDegustations()
+        Fiche(True)
+        Assert.Equal("Cabernet Sauvignon 70%, Cabernet Franc 30%", f.DG_CaveListeContenu.Rows(0).Cells("Cepages").Value)
+        Assert.Equal("Cabernet Sauvignon 70%, Cabernet Franc 30%", f.DG_ListeDegust.Rows(3).Cells("Cepages2").Value)
     End Sub
 
     <Fact>
