@@ -43,6 +43,9 @@ Partial Public Class FORM_DétailCave
                 Me.TSI_English.Checked = True
         End Select
         Me.TSI_AutomaticUpdate.Checked = IsAutomaticUpdateChecked()
+        ' Without compatible text rendering, Mono sizes this auto-sized label without its border and
+        ' then draws no line of text that does not fit: the label stayed an empty box.
+        Me.LB_FiltreActif.UseCompatibleTextRendering = True
 
         Try
             ' Every table adapter must get the connection string before any Fill call, since the

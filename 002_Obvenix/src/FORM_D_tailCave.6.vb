@@ -430,10 +430,6 @@ Partial Public Class FORM_DétailCave
                 MAJ_DTGenfants(Init.f.DG_ListeDegust, DG_ListeDegust.CurrentRow.Index)
             End If
 
-            LB_FiltreActif.Parent = Me.GB_CritèresListeDegust
-            ' In history view, any non-Nothing filter counts as active.
-            LB_FiltreActif.Visible = If(IsNothing(bs_ListeDegust.Filter), False, True)
-
             With GB_CritèresListeDegust
                 ' The history criteria box takes the position and size of the contents box so that
                 ' the two overlay each other.
@@ -441,6 +437,12 @@ Partial Public Class FORM_DétailCave
                 .Size = GB_CritèresCaveListeContenu.Size
                 .Show()
             End With
+
+            ' Moved once the box is shown: Mono moves the label's window only into a parent that
+            ' has its own, and the box gets it when first shown.
+            LB_FiltreActif.Parent = Me.GB_CritèresListeDegust
+            ' In history view, any non-Nothing filter counts as active.
+            LB_FiltreActif.Visible = If(IsNothing(bs_ListeDegust.Filter), False, True)
 
             GB_CritèresCaveListeContenu.Hide()
 

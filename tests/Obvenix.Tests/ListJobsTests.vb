@@ -243,6 +243,33 @@ Public Class ListJobsTests
     End Sub
 
     ''' <summary>
+    ''' Avec le rendu de texte du programme (Init.Main), le libellé « Filtre actif » montre son texte
+    ''' blanc sur un filtre de la cave ; sa fenêtre le suit dans les critères des dégustations, filtrées
+    ''' à leur tour ; la réinitialisation le cache.
+    ''' </summary>
+    <Fact>
+    Public Sub FiltreActif_LisibleCaveEtDegustations_CacheALaReinitialisation()
+        Application.SetCompatibleTextRenderingDefault(False)
+        Try
+            Fiche(True)
+        Finally
+            Application.SetCompatibleTextRenderingDefault(True)
+        End Try
+        Choisir(f.CB_Couleur, "Rouge")
+        Dim l As Label = f.LB_FiltreActif
+        Dim bmp As New Bitmap(l.Width, l.Height)
+        l.DrawToBitmap(bmp, l.ClientRectangle)
+        Assert.Contains(Color.White.ToArgb(), Enumerable.Range(0, l.Width * l.Height).Select(Function(i) bmp.GetPixel(i Mod l.Width, i \ l.Width).ToArgb()))
+        f.BT_HistoriqueDégustations.PerformClick()
+        Choisir(f.CB_Mets, "Gibier")
+        ' La fenêtre parente du libellé, pour Mono (XplatUI.GetParent).
+        Assert.Equal(f.GB_CritèresListeDegust.Handle, CType(GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {l.Handle, False}), IntPtr))
+        Assert.True(l.Visible)
+        f.BT_RéinitCritères.PerformClick()
+        Assert.False(l.Visible)
+    End Sub
+
+    ''' <summary>
     ''' Clic droit sur la région de Chablis, puis « Filtrer sur cette valeur » ; de même sur le mets
     ''' d'une dégustation.
     ''' </summary>
