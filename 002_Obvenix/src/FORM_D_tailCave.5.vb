@@ -260,12 +260,16 @@ Partial Public Class FORM_DétailCave
         _IsNewDegust = True
 
         'Création de l'enregistrement
-        bs_VinsConsom.AddNew()
+        Dim drv As DataRowView = bs_VinsConsom.AddNew()
 
         'initialisation des contrôles
-        DTP_DateDégustation.Value = Date.Today
-        SR_Accord.Value = 0
-        SR_Rating.Value = 0
+        ' The new row holds the date, quantity and stars, which Mono's bindings cannot show empty,
+        ' and the controls are moved to it: Mono's BindingSource stays on the previous row.
+        drv("DateDegust") = Date.Today.ToString("yyyy-MM-dd 00:00:00")
+        drv("QteConsom") = 0
+        drv("Accord") = 0
+        drv("Rating") = 0
+        bs_VinsConsom.Position = bs_VinsConsom.IndexOf(drv)
 
         'Visibilité des boutons navigation
         BN_VinsConsommés_MoveFirstItem.Enabled = False

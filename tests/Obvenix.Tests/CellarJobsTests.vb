@@ -340,6 +340,17 @@ Public Class CellarJobsTests
     End Sub
 
     <Fact>
+    Public Sub Degustation_Nouvelle_PartVideApresUneAutre()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        Assert.Equal({"", "", "", "0", Date.Today.ToString()}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.TXT_NotesDégustation.Text, f.NUM_QtéConsommée.Value.ToString(), f.DTP_DateDégustation.Value.ToString()})
+        f.NUM_QtéConsommée.Value = 1
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
+        Assert.Equal("|||00|1", Sql("SELECT Mets || '|' || Guests || '|' || NotesDegust || '|' || Rating || Accord || '|' || QteConsom FROM t_VinsConsom WHERE N_ref = 2 ORDER BY DateDegust DESC"))
+    End Sub
+
+    <Fact>
     Public Sub Degustation_ChampSansDegustation_EnOuvreUneSeule()
         Appeler(f, "ChampsVinsConsommés_GotFocus", f.TXT_Mets, EventArgs.Empty)
         Assert.Equal(1, f.bs_VinsConsom.Count)
