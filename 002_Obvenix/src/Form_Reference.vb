@@ -37,6 +37,9 @@ Partial Public Class FORM_Référence
             ' The grape names are loaded before the grape rows: Mono's grid throws on a row whose
             ' grape is not yet in the list, and the remaining tables would then stay empty.
             Me.ta_Cepages.Fill(CaveDataSet.dt_Cepages)
+            ' The grape grid is bound again once its rows are loaded and filtered (end of Load):
+            ' Mono's grid does not follow a refill or a new filter.
+            DG_Cepages.DataSource = Nothing
             Me.ta_RefCep.Fill(CaveDataSet.dt_RefCep)
 
         Catch ex As Exception
@@ -160,6 +163,7 @@ Partial Public Class FORM_Référence
                         bs_RefCep.Filter = "N_ref = 0"
 
                 End Select
+                DG_Cepages.DataSource = bs_RefCep
 
             Catch ex As Exception
                 MessageBox.Show(ex.ToString, "FORM_Référence_Load")

@@ -204,6 +204,51 @@ Public Class CellarJobsTests
         Assert.Equal(2L, c.ParseFormattedValue("Cabernet Franc", c.InheritedStyle, Nothing, Nothing))
     End Sub
 
+    ''' <summary>
+    ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
+    ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés.
+    ''' </summary>
+    <Fact>
+    Public Sub Reference_AjouteeAvecDeuxCepages_ParmiDAutres()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 60, 14), (1, 40, 2), (2, 100, 5)")
+        Dim r As Obvenix.FORM_Référence = Nothing
+        Assert.Empty(AvecDialogues(Sub() r = Reference("AddReference"), OK))
+        Dim g As DataGridView = r.DG_Cepages
+        r.CB_Couleur.SelectedValue = 6L
+        r.CB_Format.SelectedIndex = 0
+        r.TXT_Millesime.Text = "2019"
+        g.CurrentCell = g.Item(1, 0)
+        Saisir(g, "CepageDataGridViewComboBoxColumn", 0, "Merlot")
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "60")
+        g.CurrentCell = g.Item(1, 1)
+        Saisir(g, "CepageDataGridViewComboBoxColumn", 1, "Cabernet Franc")
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "40")
+        Dim achat As Action(Of Form) = Sub(fm)
+                                           Dim a As Obvenix.FORM_Achat = fm
+                                           a.NUM_QteAchat.Value = 6
+                                           a.BT_AjouterAchat.PerformClick()
+                                           a.BT_FermerAchat.PerformClick()
+                                       End Sub
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
+        Assert.Equal("14:60,2:40", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2019"))
+    End Sub
+
+    <Fact>
+    Public Sub Reference_Modifiee_CepagesAffichesPuisModifiesEtAjoutes()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 60, 14), (1, 40, 2), (2, 100, 5)")
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Dim g As DataGridView = r.DG_Cepages
+        Assert.Equal({14L, 2L}, g.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) x.Cells("CepageDataGridViewComboBoxColumn").Value))
+        g.CurrentCell = g.Item(2, 1)
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "30")
+        g.CurrentCell = g.Item(1, 2)
+        Saisir(g, "CepageDataGridViewComboBoxColumn", 2, "Petit Verdot")
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 2, "10")
+        r.BT_OK.PerformClick()
+        Assert.Equal("14:60,2:30,20:10", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_RefCep WHERE N_ref = 2"))
+    End Sub
+
     <Fact>
     Public Sub Reference_Regles_CouleurFormatEtMillesime()
         Dim r As Obvenix.FORM_Référence = Reference("AddReference")
