@@ -412,14 +412,20 @@ Partial Public Class FORM_Référence
                 conn.Close()
 
                 ' On efface les cépages dans la grid
-                With DG_Cepages.Rows
-                    ' Runs Count - 1 times and always removes row 0, so one row stays: the grid's
-                    ' blank new row, which cannot be removed. With three grape rows plus the new
-                    ' row, Count is 4 and three removals leave only the new row.
-                    For i As Integer = 1 To .Count - 1
-                        .Remove(.Item(0))
-                    Next
-                End With
+                ' They are removed from the grid's source, the grid unbound: Mono's grid would remove
+                ' only its own rows. Once its new row was edited, Mono's grid bound again shows no new
+                ' row; it then gets an empty grape row, added while it is unbound.
+                DG_Cepages.DataSource = Nothing
+                Do While bs_RefCep.Count > 0
+                    bs_RefCep.RemoveAt(0)
+                Loop
+                DG_Cepages.DataSource = bs_RefCep
+                If DG_Cepages.Rows.Count = 0 Then
+                    DG_Cepages.DataSource = Nothing
+                    bs_RefCep.AddNew()
+                    bs_RefCep.EndEdit()
+                    DG_Cepages.DataSource = bs_RefCep
+                End If
 
             Catch ex As Exception
                 MessageBox.Show(ex.ToString, "BT_OK_Click")

@@ -206,7 +206,7 @@ Public Class CellarJobsTests
 
     ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
-    ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés.
+    ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
     ''' </summary>
     <Fact>
     Public Sub Reference_AjouteeAvecDeuxCepages_ParmiDAutres()
@@ -214,23 +214,26 @@ Public Class CellarJobsTests
         Dim r As Obvenix.FORM_Référence = Nothing
         Assert.Empty(AvecDialogues(Sub() r = Reference("AddReference"), OK))
         Dim g As DataGridView = r.DG_Cepages
-        r.CB_Couleur.SelectedValue = 6L
-        r.CB_Format.SelectedIndex = 0
-        r.TXT_Millesime.Text = "2019"
-        g.CurrentCell = g.Item(1, 0)
-        Saisir(g, "CepageDataGridViewComboBoxColumn", 0, "Merlot")
-        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "60")
-        g.CurrentCell = g.Item(1, 1)
-        Saisir(g, "CepageDataGridViewComboBoxColumn", 1, "Cabernet Franc")
-        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "40")
         Dim achat As Action(Of Form) = Sub(fm)
                                            Dim a As Obvenix.FORM_Achat = fm
                                            a.NUM_QteAchat.Value = 6
                                            a.BT_AjouterAchat.PerformClick()
                                            a.BT_FermerAchat.PerformClick()
                                        End Sub
-        AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
+        For Each sMillesime As String In {"2019", "2020"}
+            r.CB_Couleur.SelectedValue = 6L
+            r.CB_Format.SelectedIndex = 0
+            r.TXT_Millesime.Text = sMillesime
+            g.CurrentCell = g.Item(1, 0)
+            Saisir(g, "CepageDataGridViewComboBoxColumn", 0, If(sMillesime = "2019", "Merlot", "Malbec"))
+            Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "60")
+            g.CurrentCell = g.Item(1, 1)
+            Saisir(g, "CepageDataGridViewComboBoxColumn", 1, "Cabernet Franc")
+            Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "40")
+            AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
+        Next
         Assert.Equal("14:60,2:40", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2019"))
+        Assert.Equal("11:60,2:40", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2020"))
     End Sub
 
     <Fact>
