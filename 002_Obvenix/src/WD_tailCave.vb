@@ -215,8 +215,12 @@ Partial Public Class FORM_DétailCave
                 e.Cancel = True
             Case Windows.Forms.DialogResult.Cancel
                 RemoveHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
+                ' The cell edit is cancelled first: Mono's grid would go on editing the removed row.
+                DG_HistoriqueAchats.CancelEdit()
                 Me.bs_VinsAchat.CancelEdit()
                 AddHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
+                _IsNewAchat = False
+                BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1)
         End Select
         With Me.DG_HistoriqueAchats
             ' The column tooltips are reset to their default help text after each data error.
@@ -227,7 +231,7 @@ Partial Public Class FORM_DétailCave
 
     End Sub
     Private Sub BN_VinsAchat_AddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_VinsAchat_AddNewItem.Click
-        ' Delete stays disabled until the new purchase has been inserted.
+        ' Delete stays disabled until the new purchase has been inserted or thrown away.
         _IsNewAchat = True
         BN_VinsAchat_DeleteItem.Enabled = False
     End Sub

@@ -308,6 +308,27 @@ Public Class CellarJobsTests
     End Sub
 
     <Fact>
+    Public Sub Achat_PrixInvalideAnnule_LaGrilleResteUtilisable()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
+        ' Annuler sur le message du prix invalide abandonne la nouvelle ligne.
+        Assert.Single(AvecDialogues(Sub() Saisir(g, "PrixAchat", 2, "abc"), Annuler, Annuler))
+        Assert.Equal(2, g.Rows.Count)
+        Assert.True(f.BN_VinsAchat_DeleteItem.Enabled)
+        Saisir(g, "QteAchat", 0, "5")
+        g.CurrentCell = g.Item(2, 1)
+        Assert.Equal(5L, Sql("SELECT QteAchat FROM t_VinsAchat WHERE DateAchat LIKE '2020-01-10%'"))
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_VinsAchat WHERE N_ref = 1"))
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
+        Saisir(g, "PrixAchat", 2, "20")
+        Saisir(g, "QteAchat", 2, "4")
+        g.CurrentCell = g.Item(2, 0)
+        Assert.Equal(20.0, Sql("SELECT Prix FROM t_VinsAchat WHERE N_ref = 1 AND DateAchat LIKE '2022-03-12%' AND QteAchat = 4"))
+    End Sub
+
+    <Fact>
     Public Sub Achat_ReglesDeSaisie_PrixEtQuantite()
         Dim g As DataGridView = f.DG_HistoriqueAchats
         Dim cPrix As Integer = g.Columns("PrixAchat").Index, cQte As Integer = g.Columns("QteAchat").Index
