@@ -221,6 +221,8 @@ Partial Public Class FORM_DétailCave
                 AddHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
                 _IsNewAchat = False
                 BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1)
+                ' The keys would otherwise go on to the editing box of the removed row.
+                DG_HistoriqueAchats.Focus()
         End Select
         With Me.DG_HistoriqueAchats
             ' The column tooltips are reset to their default help text after each data error.

@@ -371,6 +371,7 @@ Public Class CellarJobsTests
         Assert.Single(AvecDialogues(Sub() Saisir(g, "PrixAchat", 2, "abc"), Annuler, Annuler))
         Assert.Equal(2, g.Rows.Count)
         Assert.True(f.BN_VinsAchat_DeleteItem.Enabled)
+        Assert.True(g.Focused)
         Saisir(g, "QteAchat", 0, "5")
         g.CurrentCell = g.Item(2, 1)
         Assert.Equal(5L, Sql("SELECT QteAchat FROM t_VinsAchat WHERE DateAchat LIKE '2020-01-10%'"))
