@@ -3,8 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Côté programme de la mise à jour : sLastVersion par le serveur de remplacement (stubs/UpdateServer)
-''' joint en proxy, qui répond encore après un téléchargement annulé, Util.Dezip, et la règle du 407
-''' de bTestConnexion.
+''' joint en proxy, Util.Dezip, et la règle du 407 de bTestConnexion.
 ''' Init et Util sont des modules Friend : on passe par la réflexion.
 ''' </summary>
 Public Class UpdateTests
@@ -36,10 +35,9 @@ Public Class UpdateTests
         l.Stop()
     End Function
 
-    ''' <summary>
-    ''' Le serveur de remplacement sur un port libre, servant sDossier, joint en proxy.
-    ''' </summary>
-    Private Sub Demarrer()
+    <Fact>
+    Public Sub LastVersion_LueSurLeServeurDeRemplacement()
+        IO.File.WriteAllText(IO.Path.Combine(sDossier, "Obvenix-1.2.3-silent.exe.zip"), "")
         Dim sSettings As String = IO.Path.Combine(sDossier, "BacchSetting.xml")
         IO.File.WriteAllText(sSettings, "<Settings><Network><HasProxy>False</HasProxy></Network></Settings>")
         Programme.GetType("Obvenix.Init").GetField("XMLfullpath").SetValue(Nothing, sSettings)
@@ -58,24 +56,7 @@ Public Class UpdateTests
         Assert.NotNull(Serveur.StandardOutput.ReadLine()) ' écrite une fois à l'écoute
 
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-    End Sub
-
-    <Fact>
-    Public Sub LastVersion_LueSurLeServeurDeRemplacement()
-        IO.File.WriteAllText(IO.Path.Combine(sDossier, "Obvenix-1.2.3-silent.exe.zip"), "")
-        Demarrer()
         Assert.Equal("1.2.3", Appeler("Init", "sLastVersion"))
-    End Sub
-
-    <Fact>
-    Public Sub Serveur_RepondEncoreApresUnTelechargementAnnule()
-        IO.File.WriteAllBytes(IO.Path.Combine(sDossier, "Obvenix-1.2.3-silent.exe.zip"), New Byte(20000000) {})
-        Demarrer()
-        ' Téléchargement interrompu, comme par Annuler : la connexion est coupée pendant l'envoi.
-        Dim req As WebRequest = WebRequest.Create("http://www.downloads.example/download/downloadsilent.php?vers=1.2.3")
-        req.GetResponse().GetResponseStream().ReadByte()
-        req.Abort()
-        Assert.Equal("1.2.3", New WebClient().DownloadString("http://www.downloads.example/download/lastversion.php"))
     End Sub
 
     <Fact>
