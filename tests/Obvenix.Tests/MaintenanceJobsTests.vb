@@ -350,9 +350,12 @@ Public Class MaintenanceJobsTests
     Public Sub Licence_CleMalTapee_Refusee()
         Using l As New Obvenix.Form_Licence
             l.Show()
-            l.TxtCleActivation1.Text = "clé mal tapée"
-            Assert.Single(AvecDialogues(Sub() l.GetType().GetMethod("CmdValiderCleActivation_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l, {l, EventArgs.Empty}), OK))
-            Assert.Null(Reglage("License/Key1"))
+            ' Une clé qui n'est pas du Base-64, puis une clé 1 en Base-64 avec la clé 2 vide.
+            For Each sCle As String In {"clé mal tapée", Convert.ToBase64String(New Byte(127) {})}
+                l.TxtCleActivation1.Text = sCle
+                Assert.Single(AvecDialogues(Sub() l.GetType().GetMethod("CmdValiderCleActivation_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l, {l, EventArgs.Empty}), OK))
+                Assert.Null(Reglage("License/Key1"))
+            Next
         End Using
     End Sub
 

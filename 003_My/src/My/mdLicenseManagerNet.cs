@@ -321,8 +321,9 @@ public partial class LicenseManager
 			MessageBox.Show(tmp, "VerifySign");
 			VerifySignRet = false;
 			ProjectData.ClearProjectError();
-		} catch (FormatException) {
-			// A key that is not Base-64 (a typing slip) is refused like a wrong one.
+		} catch (Exception ex) when (ex is FormatException || ex is IndexOutOfRangeException) {
+			// A key that is not Base-64 (a typing slip), or an empty second key (Mono's VerifyData
+			// throws on an empty signature), is refused like a wrong one.
 			VerifySignRet = false;
 		}
 		return VerifySignRet;
