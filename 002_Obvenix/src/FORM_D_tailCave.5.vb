@@ -17,6 +17,10 @@ Partial Public Class FORM_DétailCave
 
         Try
 
+            ' Back to the first tasting before the filter: Mono's CurrencyManager keeps a later
+            ' position past the end of the filtered list, and setting Position then throws.
+            CurMa_VinsConsommés.Position = 0
+
             ' The parent grid picks the filter. The cellar list filters tastings by reference. The
             ' tasting list filters by tasting number, so there N_ref holds an N_consom.
             Select Case True
@@ -43,6 +47,8 @@ Partial Public Class FORM_DétailCave
                 ' The validation handler is detached while the purchase filter changes, so
                 ' refiltering does not raise row validation.
                 RemoveHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
+                ' A new purchase still pending is dropped first: the refilter would keep it.
+                If _IsNewAchat Then bs_VinsAchat.CancelEdit() : _IsNewAchat = False
                 bs_VinsAchat.Filter = "N_ref = " & N_ref
                 AddHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
 
@@ -266,12 +272,14 @@ Partial Public Class FORM_DétailCave
 
         'initialisation des contrôles
         ' The new row holds the date, quantity and stars, which Mono's bindings cannot show empty,
-        ' and the controls are moved to it: Mono's BindingSource stays on the previous row.
+        ' and the controls are moved to it: Mono's BindingSource stays on the previous row. When the
+        ' new row is the first, the position does not change, so the controls are refreshed.
         drv("DateDegust") = Date.Today.ToString("yyyy-MM-dd 00:00:00")
         drv("QteConsom") = 0
         drv("Accord") = 0
         drv("Rating") = 0
         bs_VinsConsom.Position = bs_VinsConsom.IndexOf(drv)
+        bs_VinsConsom.ResetCurrentItem()
 
         'Visibilité des boutons navigation
         BN_VinsConsommés_MoveFirstItem.Enabled = False

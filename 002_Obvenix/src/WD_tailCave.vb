@@ -175,11 +175,15 @@ Partial Public Class FORM_DétailCave
                 DG_HistoriqueAchats.ClearSelection()
             End Try
         Else
-            ' A clean row whose first cell is negative leaves new-purchase mode and makes delete
-            ' available again.
+            ' A clean row whose first cell is negative (a new purchase left untouched) is dropped,
+            ' as .NET's grid does and Mono's does not; new-purchase mode is left and delete follows
+            ' the rule that a wine keeps one purchase.
             If DG_HistoriqueAchats.Rows(e.RowIndex).Cells(0).Value < 0 Then
+                RemoveHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
+                Me.bs_VinsAchat.CancelEdit()
+                AddHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
                 _IsNewAchat = False
-                BN_VinsAchat_DeleteItem.Enabled = True
+                BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1)
             End If
         End If
     End Sub
@@ -236,6 +240,11 @@ Partial Public Class FORM_DétailCave
         ' Delete stays disabled until the new purchase has been inserted or thrown away.
         _IsNewAchat = True
         BN_VinsAchat_DeleteItem.Enabled = False
+    End Sub
+    Private Sub bs_VinsAchat_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles bs_VinsAchat.ListChanged
+        ' The navigator adds the row after the handler above, and Mono's BindingSource stays on the
+        ' previous row: the grid is moved to the new purchase, as under .NET.
+        If _IsNewAchat AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs_VinsAchat.Position = e.NewIndex
     End Sub
     Private Sub BN_VinsAchat_DeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_VinsAchat_DeleteItem.Click
         Dim strMessage As String = RM.GetString("BN_VinsAchat_DeleteItem_ClickMsg1") & vbLf & RM.GetString("BN_VinsAchat_DeleteItem_ClickMsg2") & vbCr & RM.GetString("BN_VinsAchat_DeleteItem_ClickMsg3")

@@ -385,6 +385,21 @@ Public Class CellarJobsTests
     End Sub
 
     <Fact>
+    Public Sub Achat_NouveauLaisseVide_AbandonneVersUnAutreAchatOuUnAutreVin()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        g.CurrentCell = g.Item(2, 0)
+        Assert.Equal(2, g.Rows.Count)
+        Assert.True(f.BN_VinsAchat_DeleteItem.Enabled)
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        Assert.Equal(1, g.Rows.Count)
+        Assert.False(f.BN_VinsAchat_DeleteItem.Enabled)
+        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM t_VinsAchat"))
+    End Sub
+
+    <Fact>
     Public Sub Achat_ReglesDeSaisie_PrixEtQuantite()
         Dim g As DataGridView = f.DG_HistoriqueAchats
         Dim cPrix As Integer = g.Columns("PrixAchat").Index, cQte As Integer = g.Columns("QteAchat").Index
@@ -438,6 +453,36 @@ Public Class CellarJobsTests
         f.NUM_QtéConsommée.Value = 1
         Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
         Assert.Equal("|||00|1", Sql("SELECT Mets || '|' || Guests || '|' || NotesDegust || '|' || Rating || Accord || '|' || QteConsom FROM t_VinsConsom WHERE N_ref = 2 ORDER BY DateDegust DESC"))
+    End Sub
+
+    <Fact>
+    Public Sub Degustation_AutreReferenceApresLaDerniereDUneAutre_LesSiennes()
+        Sql("INSERT INTO t_VinsConsom (N_ref, DateDegust, QteConsom, Mets, Guests, Rating, Accord) VALUES (2, '2022-03-01 00:00:00', 1, 'Gibier', '', 0, 0), (1, '2022-04-01 00:00:00', 1, 'Agneau', '', 0, 0)")
+        f.ta_VinsConsom.Fill(f.CaveDataSet.dt_VinsConsom)
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        f.BN_VinsConsommés_MoveLastItem.PerformClick()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 1)
+        Application.DoEvents()
+        Assert.Equal({"Agneau", "2"}, {f.TXT_Mets.Text, f.DG_HistoriqueAchats.Rows.Count.ToString()})
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        f.NUM_QtéConsommée.Value = 2
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_VinsConsom WHERE N_ref = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Degustation_NouvelleSurUneReferenceSansDegustation_PartVide()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Application.DoEvents()
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 1)
+        Application.DoEvents()
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        Assert.Equal({"", "", "0", Date.Today.ToString()}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.NUM_QtéConsommée.Value.ToString(), f.DTP_DateDégustation.Value.ToString()})
+        f.NUM_QtéConsommée.Value = 2
+        f.TXT_Invités.Text = "Paul"
+        Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
+        Assert.Equal(Date.Today.ToString("yyyy-MM-dd 00:00:00") & "|2|Paul", Sql("SELECT DateDegust || '|' || QteConsom || '|' || Guests FROM t_VinsConsom WHERE N_ref = 1"))
     End Sub
 
     <Fact>
