@@ -1,7 +1,8 @@
 ''' <summary>
-''' The purchases grid. Mono's DataGridView raises no RowValidating, and its IsCurrentRowDirty forgets
-''' a row's edits once each cell is committed. Under Mono this grid raises RowValidating before the
-''' current row changes, and keeps the row dirty from its first changed value until then.
+''' The purchases grid and the grape grid. Mono's DataGridView raises no RowValidating, and its
+''' IsCurrentRowDirty forgets a row's edits once each cell is committed. Under Mono this grid raises
+''' RowValidating before the current row changes or the focus leaves it, and keeps the row dirty from
+''' its first changed value until then.
 ''' </summary>
 Public Class DataGridViewWithRowValidating
     Inherits DataGridView
@@ -21,19 +22,30 @@ Public Class DataGridViewWithRowValidating
     End Sub
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-        ' A save in the handler refills the grid; the moves that makes are not validated again.
-        If bMono AndAlso Not bValidating AndAlso CurrentCell IsNot Nothing AndAlso rowIndex <> CurrentCell.RowIndex Then
-            If Not EndEdit() Then Return False
-            Dim e As New DataGridViewCellCancelEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex)
-            bValidating = True
-            Try
-                OnRowValidating(e)
-            Finally
-                bValidating = False
-            End Try
-            If e.Cancel Then Return False
-            bRowDirty = False
-        End If
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso rowIndex <> CurrentCell.RowIndex AndAlso Not IsRowValid() Then Return False
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+    ' Leaving the grid validates its row too, as .NET does: a cancel keeps the focus in the grid, and
+    ' a button clicked to leave it is not clicked.
+    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso Not IsRowValid() Then e.Cancel = True
+        MyBase.OnValidating(e)
+    End Sub
+
+    Private Function IsRowValid() As Boolean
+        ' A save in the handler refills the grid; the moves that makes are not validated again.
+        If bValidating Then Return True
+        If Not EndEdit() Then Return False
+        Dim e As New DataGridViewCellCancelEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex)
+        bValidating = True
+        Try
+            OnRowValidating(e)
+        Finally
+            bValidating = False
+        End Try
+        If e.Cancel Then Return False
+        bRowDirty = False
+        Return True
     End Function
 End Class

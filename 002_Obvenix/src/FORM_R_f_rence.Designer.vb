@@ -60,7 +60,7 @@ Partial Class FORM_Référence
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents ta_Pays As Obvenix.CaveDataSetTableAdapters.ta_Pays
     Friend WithEvents bs_Pays As System.Windows.Forms.BindingSource
-    Friend WithEvents DG_Cepages As System.Windows.Forms.DataGridView
+    Friend WithEvents DG_Cepages As DataGridViewWithRowValidating
     Friend WithEvents ta_RefCep As Obvenix.CaveDataSetTableAdapters.ta_RefCep
     Friend WithEvents bs_Cepages As System.Windows.Forms.BindingSource
     Friend WithEvents bs_RefCep As System.Windows.Forms.BindingSource

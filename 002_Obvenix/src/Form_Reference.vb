@@ -414,7 +414,9 @@ Partial Public Class FORM_Référence
                 ' On efface les cépages dans la grid
                 ' They are removed from the grid's source, the grid unbound: Mono's grid would remove
                 ' only its own rows. Once its new row was edited, Mono's grid bound again shows no new
-                ' row; it then gets an empty grape row, added while it is unbound.
+                ' row; it then gets an empty grape row, added while it is unbound. The row check is
+                ' detached meanwhile, so unbinding and binding again do not raise it.
+                RemoveHandler DG_Cepages.RowValidating, AddressOf DG_Cepages_RowValidating
                 DG_Cepages.DataSource = Nothing
                 Do While bs_RefCep.Count > 0
                     bs_RefCep.RemoveAt(0)
@@ -426,6 +428,7 @@ Partial Public Class FORM_Référence
                     bs_RefCep.EndEdit()
                     DG_Cepages.DataSource = bs_RefCep
                 End If
+                AddHandler DG_Cepages.RowValidating, AddressOf DG_Cepages_RowValidating
 
             Catch ex As Exception
                 MessageBox.Show(ex.ToString, "BT_OK_Click")

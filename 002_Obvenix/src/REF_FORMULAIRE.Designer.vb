@@ -63,7 +63,7 @@ Partial Class FORM_Référence
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
-        Me.DG_Cepages = New System.Windows.Forms.DataGridView()
+        Me.DG_Cepages = New DataGridViewWithRowValidating()
         Me.NrefDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CepageDataGridViewComboBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.bs_Cepages = New System.Windows.Forms.BindingSource(Me.components)

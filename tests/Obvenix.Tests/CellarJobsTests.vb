@@ -205,6 +205,24 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
+    ''' Un taux sans cépage : quitter la ligne, ou la grille pour Ajouter, montre le message et garde
+    ''' l'utilisateur sur la ligne.
+    ''' </summary>
+    <Fact>
+    Public Sub Cepage_TauxSansCepage_RefuseAvantDeQuitterLaLigne()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        Dim g As DataGridView = r.DG_Cepages
+        g.CurrentCell = g.Item(2, 0)
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "30")
+        Assert.Equal(2, AvecDialogues(Sub()
+                                          g.CurrentCell = g.Item(1, 1)
+                                          r.BT_OK.Select()
+                                      End Sub, OK, OK).Count)
+        Assert.Equal(0, g.CurrentCell.RowIndex)
+        Assert.Same(g, r.ActiveControl)
+    End Sub
+
+    ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
     ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
     ''' </summary>
