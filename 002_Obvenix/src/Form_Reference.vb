@@ -327,6 +327,11 @@ Partial Public Class FORM_Référence
                         ' entered for the same wine.
                         TXT_Region.Clear()
                         TXT_Appellation.Clear()
+                        ' Mono's box sets its list's position to the cleared selection (-1), which the
+                        ' list takes as 0, and then shows the item there; a list already at 0 (as in
+                        ' Load) does not move, so both lists are put there first.
+                        bs_Couleurs.Position = 0
+                        bs_Format.Position = 0
                         CB_Couleur.SelectedIndex = -1
                         TXT_Cuvee.Clear()
                         TXT_Millesime.Clear()

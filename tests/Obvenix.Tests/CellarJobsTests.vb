@@ -280,6 +280,29 @@ Public Class CellarJobsTests
         Assert.False(r.IsReferenceValid())
     End Sub
 
+    ''' <summary>
+    ''' Après un millésime ajouté, couleur et format repartent vides : le suivant, sans eux, est refusé.
+    ''' </summary>
+    <Fact>
+    Public Sub Reference_AjouteePuisSuivante_CouleurEtFormatAChoisir()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        Dim achat As Action(Of Form) = Sub(fm)
+                                           Dim a As Obvenix.FORM_Achat = fm
+                                           a.NUM_QteAchat.Value = 6
+                                           a.BT_AjouterAchat.PerformClick()
+                                           a.BT_FermerAchat.PerformClick()
+                                       End Sub
+        r.CB_Couleur.SelectedValue = 6L
+        r.CB_Format.SelectedIndex = 1
+        r.TXT_Millesime.Text = "2019"
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
+        Assert.Equal({"", ""}, {r.CB_Couleur.Text, r.CB_Format.Text})
+        r.TXT_Millesime.Text = "2020"
+        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat))
+        Assert.Equal({Obvenix.My.Resources.Lang.CouleurInvalide, Obvenix.My.Resources.Lang.FormatInvalide}, {r.ErrorProvider1.GetError(r.CB_Couleur), r.ErrorProvider1.GetError(r.CB_Format)})
+        Assert.Equal("6 " & r.CB_Format.Items(1)("Format"), Sql("SELECT group_concat(N_couleur || ' ' || Format) FROM t_References WHERE Millesime >= 2019"))
+    End Sub
+
     <Fact>
     Public Sub Reference_Ajoutee_PuisAchatApresUnRefus()
         Dim r As Obvenix.FORM_Référence = Reference("AddReference")
