@@ -205,6 +205,24 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
+    ''' Un taux sans cépage : quitter la ligne, ou la grille pour Ajouter, montre le message et garde
+    ''' l'utilisateur sur la ligne.
+    ''' </summary>
+    <Fact>
+    Public Sub Cepage_TauxSansCepage_RefuseAvantDeQuitterLaLigne()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        Dim g As DataGridView = r.DG_Cepages
+        g.CurrentCell = g.Item(2, 0)
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "30")
+        Assert.Equal(2, AvecDialogues(Sub()
+                                          g.CurrentCell = g.Item(1, 1)
+                                          r.BT_OK.Select()
+                                      End Sub, OK, OK).Count)
+        Assert.Equal(0, g.CurrentCell.RowIndex)
+        Assert.Same(g, r.ActiveControl)
+    End Sub
+
+    ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
     ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
     ''' </summary>
@@ -260,6 +278,29 @@ Public Class CellarJobsTests
         r.CB_Format.SelectedIndex = 0
         r.TXT_Millesime.Text = "999"
         Assert.False(r.IsReferenceValid())
+    End Sub
+
+    ''' <summary>
+    ''' Après un millésime ajouté, couleur et format repartent vides : le suivant, sans eux, est refusé.
+    ''' </summary>
+    <Fact>
+    Public Sub Reference_AjouteePuisSuivante_CouleurEtFormatAChoisir()
+        Dim r As Obvenix.FORM_Référence = Reference("AddReference")
+        Dim achat As Action(Of Form) = Sub(fm)
+                                           Dim a As Obvenix.FORM_Achat = fm
+                                           a.NUM_QteAchat.Value = 6
+                                           a.BT_AjouterAchat.PerformClick()
+                                           a.BT_FermerAchat.PerformClick()
+                                       End Sub
+        r.CB_Couleur.SelectedValue = 6L
+        r.CB_Format.SelectedIndex = 1
+        r.TXT_Millesime.Text = "2019"
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
+        Assert.Equal({"", ""}, {r.CB_Couleur.Text, r.CB_Format.Text})
+        r.TXT_Millesime.Text = "2020"
+        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat))
+        Assert.Equal({Obvenix.My.Resources.Lang.CouleurInvalide, Obvenix.My.Resources.Lang.FormatInvalide}, {r.ErrorProvider1.GetError(r.CB_Couleur), r.ErrorProvider1.GetError(r.CB_Format)})
+        Assert.Equal("6 " & r.CB_Format.Items(1)("Format"), Sql("SELECT group_concat(N_couleur || ' ' || Format) FROM t_References WHERE Millesime >= 2019"))
     End Sub
 
     <Fact>
