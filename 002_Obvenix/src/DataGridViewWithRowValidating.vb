@@ -9,6 +9,7 @@ Public Class DataGridViewWithRowValidating
 
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     Private bRowDirty, bValidating As Boolean
+    Private oEditeurAvant As Object
 
     Public Shadows ReadOnly Property IsCurrentRowDirty As Boolean
         Get
@@ -16,8 +17,16 @@ Public Class DataGridViewWithRowValidating
         End Get
     End Property
 
+    ' Mono's grid commits the cell and raises CellValueChanged when an edit ends with no change too:
+    ' an editor left as it was opened keeps the row clean.
+    Public Overrides Function BeginEdit(ByVal selectAll As Boolean) As Boolean
+        BeginEdit = MyBase.BeginEdit(selectAll)
+        If EditingControl IsNot Nothing Then oEditeurAvant = CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting)
+    End Function
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         MyBase.OnCellValueChanged(e)
+        If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso Equals(CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting), oEditeurAvant) Then Return
         bRowDirty = True
     End Sub
 
@@ -27,9 +36,10 @@ Public Class DataGridViewWithRowValidating
     End Function
 
     ' Leaving the grid validates its row too, as .NET does: a cancel keeps the focus in the grid, and
-    ' a button clicked to leave it is not clicked.
+    ' a button clicked to leave it is not clicked. Mono also validates it when its window is activated
+    ' again after a message, while the focus is not yet back in the grid: that is not leaving it.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso Not IsRowValid() Then e.Cancel = True
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso Not ContainsFocus) OrElse Not IsRowValid()) Then e.Cancel = True
         MyBase.OnValidating(e)
     End Sub
 

@@ -113,10 +113,14 @@ Partial Public Class FORM_DétailCave
                         e.Cancel = True
                     Case 2
                         ' The handler is detached while the edit is cancelled so that the cancel
-                        ' cannot re-enter this handler, then attached again.
+                        ' cannot re-enter this handler, then attached again. Mono's grid has
+                        ' already written the cells to the row: its changes are rejected too.
                         RemoveHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
                         Me.bs_VinsAchat.CancelEdit()
+                        CaveDataSet.dt_VinsAchat.RejectChanges()
                         AddHandler DG_HistoriqueAchats.RowValidating, AddressOf DG_HistoriqueAchats_RowValidating
+                        _IsNewAchat = False
+                        BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1)
                     Case 3
                         Dim SQLCon As New SQLiteConnection(strDatabaseCon)
 

@@ -216,6 +216,7 @@ Public Class CellarJobsTests
         Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "30")
         Assert.Equal(2, AvecDialogues(Sub()
                                           g.CurrentCell = g.Item(1, 1)
+                                          g.Focus() ' rendu à la grille quand la fenêtre redevient active
                                           r.BT_OK.Select()
                                       End Sub, OK, OK).Count)
         Assert.Equal(0, g.CurrentCell.RowIndex)
@@ -391,8 +392,12 @@ Public Class CellarJobsTests
         f.BN_VinsAchat_AddNewItem.PerformClick()
         Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
         Saisir(g, "PrixAchat", 2, "20")
-        ' Sans quantité, la ligne est refusée ; OK laisse l'utilisateur dessus pour la corriger.
-        Assert.Single(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 0), OK))
+        ' Sans quantité, la ligne est refusée ; OK laisse l'utilisateur dessus pour la corriger, sans second
+        ' message quand la fenêtre redevient active (Mono y resélectionne son contrôle actif).
+        Assert.Single(AvecDialogues(Sub()
+                                        g.CurrentCell = g.Item(2, 0)
+                                        f.ActiveControl = f.ActiveControl
+                                    End Sub, OK, OK))
         Assert.Equal(2, g.CurrentCell.RowIndex)
         Saisir(g, "QteAchat", 2, "4")
         g.CurrentCell = g.Item(2, 0)
@@ -429,7 +434,12 @@ Public Class CellarJobsTests
     Public Sub Achat_NouveauLaisseVide_AbandonneVersUnAutreAchatOuUnAutreVin()
         Dim g As DataGridView = f.DG_HistoriqueAchats
         f.BN_VinsAchat_AddNewItem.PerformClick()
-        g.CurrentCell = g.Item(2, 0)
+        ' Un éditeur ouvert puis quitté sans changement ne compte pas comme une saisie.
+        For Each sColonne As String In {"LieuAchat", "DateAchat"}
+            g.CurrentCell = g.Item(sColonne, 2)
+            g.BeginEdit(True)
+        Next
+        Assert.Empty(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 0), OK))
         Assert.Equal(2, g.Rows.Count)
         Assert.True(f.BN_VinsAchat_DeleteItem.Enabled)
         f.BN_VinsAchat_AddNewItem.PerformClick()
@@ -438,6 +448,24 @@ Public Class CellarJobsTests
         Assert.Equal(1, g.Rows.Count)
         Assert.False(f.BN_VinsAchat_DeleteItem.Enabled)
         Assert.Equal(3L, Sql("SELECT COUNT(*) FROM t_VinsAchat"))
+    End Sub
+
+    <Fact>
+    Public Sub Achat_RefuseAnnule_SaisieAbandonnee()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        ' Annuler sur le message du contrôle : le nouvel achat part sans rien écrire…
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "PrixAchat", 2, "20")
+        Assert.Single(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 1), Annuler))
+        Assert.Equal(2, g.Rows.Count)
+        Assert.True(f.BN_VinsAchat_DeleteItem.Enabled)
+        ' … et un achat existant reprend sa quantité enregistrée ; la saisie suivante le met à jour.
+        Saisir(g, "QteAchat", 0, "0")
+        Assert.Single(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 1), Annuler))
+        Assert.Equal("6", g.Item("QteAchat", 0).FormattedValue)
+        Saisir(g, "QteAchat", 1, "4")
+        g.CurrentCell = g.Item(2, 0)
+        Assert.Equal("6|4", Sql("SELECT group_concat(QteAchat, '|') FROM t_VinsAchat WHERE N_ref = 1"))
     End Sub
 
     <Fact>
