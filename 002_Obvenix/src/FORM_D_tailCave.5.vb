@@ -58,15 +58,8 @@ Partial Public Class FORM_DétailCave
 
         Catch ex As Exception
 
-            ' Without a current row the detail fields and filters are cleared instead of left
-            ' showing stale data.
+            ' Without a current row the filters are cleared instead of left showing stale data.
             If DTGparent.CurrentRow Is Nothing Then
-                TXT_Mets.Text = Nothing
-                TXT_Invités.Text = Nothing
-                TXT_NotesDégustation.Text = Nothing
-                NUM_QtéConsommée.Text = Nothing
-                SR_Rating.Value = 0
-                SR_Accord.Value = 0
                 If DTGparent Is DG_CaveListeContenu Then
                     bs_VinsAchat.Filter = False
                 End If
@@ -75,6 +68,18 @@ Partial Public Class FORM_DétailCave
             End If
 
         Finally
+
+            ' Without a tasting the detail fields are cleared (today's date, quantity 0) instead of
+            ' left showing stale data: Mono's bindings push nothing from an empty list.
+            If bs_VinsConsom.Count = 0 Then
+                DTP_DateDégustation.Value = Date.Today
+                TXT_Mets.Text = Nothing
+                TXT_Invités.Text = Nothing
+                TXT_NotesDégustation.Text = Nothing
+                NUM_QtéConsommée.Value = 0
+                SR_Rating.Value = 0
+                SR_Accord.Value = 0
+            End If
 
             'visibilité du bouton supprimer achat
             BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1) 'tjs au moins une ligne à la cave
@@ -273,13 +278,15 @@ Partial Public Class FORM_DétailCave
         'initialisation des contrôles
         ' The new row holds the date, quantity and stars, which Mono's bindings cannot show empty,
         ' and the controls are moved to it: Mono's BindingSource stays on the previous row. When the
-        ' new row is the first, the position does not change, so the controls are refreshed.
+        ' new row is the first, the position does not change, so the controls are refreshed from
+        ' the currency manager (Mono passes a reset item on only in its own edit state, which a
+        ' move of the navigator ends).
         drv("DateDegust") = Date.Today.ToString("yyyy-MM-dd 00:00:00")
         drv("QteConsom") = 0
         drv("Accord") = 0
         drv("Rating") = 0
         bs_VinsConsom.Position = bs_VinsConsom.IndexOf(drv)
-        bs_VinsConsom.ResetCurrentItem()
+        CurMa_VinsConsommés.Refresh()
 
         'Visibilité des boutons navigation
         BN_VinsConsommés_MoveFirstItem.Enabled = False
@@ -294,6 +301,8 @@ Partial Public Class FORM_DétailCave
 
         'verreouillage navigation
         AllowLeaveVinsConsommés(False)
+        ' Mono leaves the focus on the greyed grid, whose keys would still move the list.
+        If Not SplitContainer2.Panel2.ContainsFocus Then NUM_QtéConsommée.Select()
 
     End Sub
 

@@ -489,7 +489,9 @@ Public Class CellarJobsTests
     Public Sub Degustation_Nouvelle_PartVideApresUneAutre()
         f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
         Application.DoEvents()
+        f.DG_CaveListeContenu.Select()
         Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        Assert.True(f.NUM_QtéConsommée.Focused)
         Assert.Equal({"", "", "", "0", Date.Today.ToString()}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.TXT_NotesDégustation.Text, f.NUM_QtéConsommée.Value.ToString(), f.DTP_DateDégustation.Value.ToString()})
         f.NUM_QtéConsommée.Value = 1
         Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
@@ -518,6 +520,10 @@ Public Class CellarJobsTests
         Application.DoEvents()
         f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 1)
         Application.DoEvents()
+        Assert.Equal({"", "", "0"}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.NUM_QtéConsommée.Text})
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        f.NUM_QtéConsommée.Value = 7
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
         Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
         Assert.Equal({"", "", "0", Date.Today.ToString()}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.NUM_QtéConsommée.Value.ToString(), f.DTP_DateDégustation.Value.ToString()})
         f.NUM_QtéConsommée.Value = 2
