@@ -22,9 +22,35 @@ Public Class DataGridViewWithRowValidating
     End Sub
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        ' While a row is removed, the source has lost it before the grid: the moves Mono makes then are
+        ' not checked (the row left is gone). Its move to the new-row placeholder would start a new row
+        ' inside the removal: the current cell goes to the row above instead (none above the first), and
+        ' the move is refused, so that Mono neither selects nor scrolls to the placeholder.
+        If bMono AndAlso DataSource IsNot Nothing AndAlso Rows.Count - 1 > BindingContext(DataSource, DataMember).Count Then
+            bRowDirty = False
+            If rowIndex < 1 OrElse rowIndex <> NewRowIndex Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            MyBase.SetCurrentCellAddressCore(If(rowIndex > 1, columnIndex, -1), rowIndex - 2, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Return False
+        End If
         If bMono AndAlso CurrentCell IsNot Nothing AndAlso rowIndex <> CurrentCell.RowIndex AndAlso Not IsRowValid() Then Return False
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
+
+    ' Mono starts a new row by removing its placeholder row first: when that is the current row (an empty
+    ' grid, or the placeholder entered from the row above), leaving it cancels the new row, a second one
+    ' is started and the current cell is no longer the one clicked. The row is then added to the source
+    ' with the placeholder put aside, and the cell taken on it.
+    Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        If Not bMono OrElse CurrentCell.RowIndex <> NewRowIndex Then
+            MyBase.OnUserAddedRow(e)
+            Return
+        End If
+        Dim iColonne As Integer = CurrentCell.ColumnIndex
+        AllowUserToAddRows = False
+        BindingContext(DataSource, DataMember).AddNew()
+        AllowUserToAddRows = True
+        MyBase.SetCurrentCellAddressCore(iColonne, NewRowIndex - 1, True, False, False)
+    End Sub
 
     ' Leaving the grid validates its row too, as .NET does: a cancel keeps the focus in the grid, and
     ' a button clicked to leave it is not clicked.

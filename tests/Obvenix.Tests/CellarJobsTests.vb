@@ -223,6 +223,25 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
+    ''' La ligne courante supprimée (en-tête de ligne, puis Suppr) part seule ; la nouvelle ligne prise
+    ''' ensuite l'est à la cellule choisie, et Enregistrer garde les autres cépages, sans erreur.
+    ''' </summary>
+    <Fact>
+    Public Sub Cepage_LigneCouranteSupprimee_LesAutresEnregistres()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 15, 3), (1, 70, 14), (1, 15, 20)")
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Dim g As DataGridView = r.DG_Cepages
+        g.CurrentCell = g.Item(2, 2)
+        g.Rows(2).Selected = True
+        Appeler(g, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal(3, g.Rows.Count) ' Cabernet Sauvignon, Merlot, nouvelle ligne
+        g.CurrentCell = g.Item(2, 2)
+        Assert.Equal(New Point(2, 2), g.CurrentCellAddress)
+        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK))
+        Assert.Equal("3:15,14:70", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
+    End Sub
+
+    ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
     ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
     ''' </summary>
