@@ -338,11 +338,11 @@ Public Class CellarJobsTests
                                            a.BT_AjouterAchat.PerformClick() ' quantité 0 : refusé
                                            nApresRefus = Sql("SELECT COUNT(*) FROM t_VinsAchat")
                                            a.NUM_Prix.Value = 12.5D
-                                           a.NUM_QteAchat.Value = 6
+                                           a.NUM_QteAchat.Controls.OfType(Of TextBox)().Single().Text = "6" ' tapée
                                            a.BT_AjouterAchat.PerformClick()
                                            a.BT_FermerAchat.PerformClick()
                                        End Sub
-        AvecDialogues(Sub() r.BT_OK.PerformClick(), achat)
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), achat, OK)
         Assert.Equal(3L, nApresRefus)
         Assert.Equal(13L, Sql("SELECT N_appellation FROM t_References WHERE N_vin = 1 AND Millesime = 2019"))
         Assert.Equal("6 à 12.5", Sql("SELECT a.QteAchat || ' à ' || a.Prix FROM t_VinsAchat a JOIN t_References r ON a.N_ref = r.N_ref WHERE r.Millesime = 2019"))
