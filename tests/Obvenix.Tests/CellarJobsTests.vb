@@ -224,6 +224,25 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
+    ''' La ligne courante supprimée (en-tête de ligne, puis Suppr) part seule ; la nouvelle ligne prise
+    ''' ensuite l'est à la cellule choisie, et Enregistrer garde les autres cépages, sans erreur.
+    ''' </summary>
+    <Fact>
+    Public Sub Cepage_LigneCouranteSupprimee_LesAutresEnregistres()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 15, 3), (1, 70, 14), (1, 15, 20)")
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Dim g As DataGridView = r.DG_Cepages
+        g.CurrentCell = g.Item(2, 2)
+        g.Rows(2).Selected = True
+        Appeler(g, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal(3, g.Rows.Count) ' Cabernet Sauvignon, Merlot, nouvelle ligne
+        g.CurrentCell = g.Item(2, 2)
+        Assert.Equal(New Point(2, 2), g.CurrentCellAddress)
+        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK))
+        Assert.Equal("3:15,14:70", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
+    End Sub
+
+    ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
     ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
     ''' </summary>
@@ -320,11 +339,11 @@ Public Class CellarJobsTests
                                            a.BT_AjouterAchat.PerformClick() ' quantité 0 : refusé
                                            nApresRefus = Sql("SELECT COUNT(*) FROM t_VinsAchat")
                                            a.NUM_Prix.Value = 12.5D
-                                           a.NUM_QteAchat.Value = 6
+                                           a.NUM_QteAchat.Controls.OfType(Of TextBox)().Single().Text = "6" ' tapée
                                            a.BT_AjouterAchat.PerformClick()
                                            a.BT_FermerAchat.PerformClick()
                                        End Sub
-        AvecDialogues(Sub() r.BT_OK.PerformClick(), achat)
+        AvecDialogues(Sub() r.BT_OK.PerformClick(), achat, OK)
         Assert.Equal(3L, nApresRefus)
         Assert.Equal(13L, Sql("SELECT N_appellation FROM t_References WHERE N_vin = 1 AND Millesime = 2019"))
         Assert.Equal("6 à 12.5", Sql("SELECT a.QteAchat || ' à ' || a.Prix FROM t_VinsAchat a JOIN t_References r ON a.N_ref = r.N_ref WHERE r.Millesime = 2019"))
