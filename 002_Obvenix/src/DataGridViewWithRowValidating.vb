@@ -9,7 +9,7 @@ Public Class DataGridViewWithRowValidating
 
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     Private bRowDirty, bValidating As Boolean
-    Private oEditeurAvant As Object
+    Private oEditorValue As Object
 
     Public Shadows ReadOnly Property IsCurrentRowDirty As Boolean
         Get
@@ -21,12 +21,12 @@ Public Class DataGridViewWithRowValidating
     ' an editor left as it was opened keeps the row clean.
     Public Overrides Function BeginEdit(ByVal selectAll As Boolean) As Boolean
         BeginEdit = MyBase.BeginEdit(selectAll)
-        If EditingControl IsNot Nothing Then oEditeurAvant = CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting)
+        If EditingControl IsNot Nothing Then oEditorValue = CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting)
     End Function
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         MyBase.OnCellValueChanged(e)
-        If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso Equals(CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting), oEditeurAvant) Then Return
+        If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso Equals(CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting), oEditorValue) Then Return
         bRowDirty = True
     End Sub
 
@@ -62,10 +62,12 @@ Public Class DataGridViewWithRowValidating
     End Sub
 
     ' Leaving the grid validates its row too, as .NET does: a cancel keeps the focus in the grid, and
-    ' a button clicked to leave it is not clicked. Mono also validates it when its window is activated
-    ' again after a message, while the focus is not yet back in the grid: that is not leaving it.
+    ' a button clicked to leave it is not clicked. Mono also validates it while its window is activated
+    ' again after a message, before the window is active and the focus back in the grid: that is not
+    ' leaving it, and a row still to be corrected keeps the focus with no second message.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso Not ContainsFocus) OrElse Not IsRowValid()) Then e.Cancel = True
+        Dim bActivating As Boolean = Not ContainsFocus AndAlso Form.ActiveForm IsNot FindForm()
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso bActivating) OrElse Not IsRowValid()) Then e.Cancel = True
         MyBase.OnValidating(e)
     End Sub
 

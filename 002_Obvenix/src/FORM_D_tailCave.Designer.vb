@@ -217,7 +217,7 @@ Partial Class FORM_DétailCave
         Me.LB_NotesDégustation = New System.Windows.Forms.Label()
         Me.LB_Mets = New System.Windows.Forms.Label()
         Me.DTP_DateDégustation = New System.Windows.Forms.DateTimePicker()
-        Me.NUM_QtéConsommée = New System.Windows.Forms.NumericUpDown()
+        Me.NUM_QtéConsommée = New NumericUpDownWithUserEdit()
         Me.bs_ListeInvites = New System.Windows.Forms.BindingSource(Me.components)
         Me.bs_ListeMets = New System.Windows.Forms.BindingSource(Me.components)
         Me.GB_CritèresCaveListeContenu = New System.Windows.Forms.GroupBox()
