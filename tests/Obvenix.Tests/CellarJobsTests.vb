@@ -238,7 +238,10 @@ Public Class CellarJobsTests
         Assert.Equal(3, g.Rows.Count) ' Cabernet Sauvignon, Merlot, nouvelle ligne
         g.CurrentCell = g.Item(2, 2)
         Assert.Equal(New Point(2, 2), g.CurrentCellAddress)
-        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK))
+        ' Un taux hors de 0 à 100 y est refusé, la nouvelle ligne gardée ; vidé, il est accepté.
+        Assert.Single(AvecDialogues(Sub() Saisir(g, "TauxCepDataGridViewTextBoxColumn", 2, "150"), OK, OK))
+        Assert.Empty(AvecDialogues(Sub() Saisir(g, "TauxCepDataGridViewTextBoxColumn", 2, ""), OK))
+        Assert.Empty(AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, OK))
         Assert.Equal("3:15,14:70", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
     End Sub
 
