@@ -9,7 +9,7 @@ Public Class DataGridViewWithRowValidating
 
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     Private bRowDirty, bValidating As Boolean
-    Private oEditorValue As Object
+    Private sEditorText As String
 
     Public Shadows ReadOnly Property IsCurrentRowDirty As Boolean
         Get
@@ -21,12 +21,12 @@ Public Class DataGridViewWithRowValidating
     ' an editor left as it was opened keeps the row clean.
     Public Overrides Function BeginEdit(ByVal selectAll As Boolean) As Boolean
         BeginEdit = MyBase.BeginEdit(selectAll)
-        If EditingControl IsNot Nothing Then oEditorValue = CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting)
+        If EditingControl IsNot Nothing Then sEditorText = EditingControl.Text
     End Function
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         MyBase.OnCellValueChanged(e)
-        If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso Equals(CType(EditingControl, IDataGridViewEditingControl).GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting), oEditorValue) Then Return
+        If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso EditingControl.Text = sEditorText Then Return
         bRowDirty = True
     End Sub
 
