@@ -62,12 +62,12 @@ Public Class DataGridViewWithRowValidating
     End Sub
 
     ' Leaving the grid validates its row too, as .NET does: a cancel keeps the focus in the grid, and
-    ' a button clicked to leave it is not clicked. Mono also validates it while its window is activated
-    ' again after a message, before the window is active and the focus back in the grid: that is not
-    ' leaving it, and a row still to be corrected keeps the focus with no second message.
+    ' a button clicked to leave it is not clicked. Mono also validates it when its window selects its
+    ' active control again (Form.SelectActiveControl, as the window is activated after a message),
+    ' before the focus is back in the grid: that is not leaving it, and a row still to be corrected
+    ' keeps the focus with no second message.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        Dim bActivating As Boolean = Not ContainsFocus AndAlso Form.ActiveForm IsNot FindForm()
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso bActivating) OrElse Not IsRowValid()) Then e.Cancel = True
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True
         MyBase.OnValidating(e)
     End Sub
 

@@ -69,17 +69,7 @@ Partial Public Class FORM_DétailCave
 
         Finally
 
-            ' Without a tasting the detail fields are cleared (today's date, quantity 0) instead of
-            ' left showing stale data: Mono's bindings push nothing from an empty list.
-            If bs_VinsConsom.Count = 0 Then
-                DTP_DateDégustation.Value = Date.Today
-                TXT_Mets.Text = Nothing
-                TXT_Invités.Text = Nothing
-                TXT_NotesDégustation.Text = Nothing
-                NUM_QtéConsommée.Value = 0
-                SR_Rating.Value = 0
-                SR_Accord.Value = 0
-            End If
+            MAJ_ChampsSansDégustation()
 
             'visibilité du bouton supprimer achat
             BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1) 'tjs au moins une ligne à la cave
@@ -108,6 +98,21 @@ Partial Public Class FORM_DétailCave
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Without a tasting the detail fields are cleared (today's date, quantity 0) instead of left
+    ''' showing stale data: Mono's bindings push nothing from an empty list.
+    ''' </summary>
+    Private Sub MAJ_ChampsSansDégustation()
+        If bs_VinsConsom.Count <> 0 Then Return
+        DTP_DateDégustation.Value = Date.Today
+        TXT_Mets.Text = Nothing
+        TXT_Invités.Text = Nothing
+        TXT_NotesDégustation.Text = Nothing
+        NUM_QtéConsommée.Value = 0
+        SR_Rating.Value = 0
+        SR_Accord.Value = 0
     End Sub
 
     ''' <summary>
@@ -301,8 +306,13 @@ Partial Public Class FORM_DétailCave
 
         'verreouillage navigation
         AllowLeaveVinsConsommés(False)
-        ' Mono leaves the focus on the greyed grid, whose keys would still move the list.
-        If Not SplitContainer2.Panel2.ContainsFocus Then NUM_QtéConsommée.Select()
+        ' The quantity takes the focus (Mono leaves it on the greyed grid, whose keys would still move
+        ' the list), its text selected so that a number typed replaces it; a field whose focus started
+        ' the tasting keeps it.
+        If Not New Control() {TXT_Invités, TXT_Mets, TXT_NotesDégustation, DTP_DateDégustation, SR_Rating, SR_Accord}.Any(Function(c) c.ContainsFocus) Then
+            NUM_QtéConsommée.Select()
+            NUM_QtéConsommée.Select(0, NUM_QtéConsommée.Text.Length)
+        End If
 
     End Sub
 
@@ -585,9 +595,12 @@ Partial Public Class FORM_DétailCave
             BN_VinsConsommés_MoveLastItem.Enabled = True
             BN_VinsConsommés_AddNewItem.Enabled = True
             BN_VinsConsommés_Enregistrer.Enabled = False
-            BN_VinsConsommés_DeleteItem.Enabled = True
+            BN_VinsConsommés_DeleteItem.Enabled = (bs_VinsConsom.Count <> 0)
             BN_VinsConsommés_Annuler.Enabled = False
             BN_VinsConsommés_ModifEnCours.Visible = False
+            ' The move buttons follow the list again, and a vintage left with no tasting shows blank fields.
+            bs_VinsConsom.ResetBindings(False)
+            MAJ_ChampsSansDégustation()
 
             AllowLeaveVinsConsommés(True)
 

@@ -408,6 +408,22 @@ Public Class CellarJobsTests
         g.EndEdit()
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (sNom As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (d As IntPtr, w As IntPtr, iRevert As Integer, t As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (d As IntPtr) As Integer
+
+    ''' <summary>
+    ''' La fenêtre activée comme par le gestionnaire de fenêtres : le focus X lui est donné (elle est
+    ''' alors la fenêtre active), puis elle reçoit WM_ACTIVATE.
+    ''' </summary>
+    Private Shared Sub Activer(fm As Form)
+        Dim d As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(d, fm.Handle, 1, IntPtr.Zero)
+        XCloseDisplay(d)
+        Application.DoEvents()
+        Appeler(fm, "WndProc", Message.Create(fm.Handle, &H6, New IntPtr(1), IntPtr.Zero))
+    End Sub
+
     <Fact>
     Public Sub Achat_AjouteEtModifieDansLaGrille_ApresUnOubliDeQuantite()
         Dim g As DataGridView = f.DG_HistoriqueAchats
@@ -415,10 +431,10 @@ Public Class CellarJobsTests
         Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
         Saisir(g, "PrixAchat", 2, "20")
         ' Sans quantité, la ligne est refusée ; OK laisse l'utilisateur dessus pour la corriger, sans second
-        ' message quand la fenêtre redevient active (Mono y resélectionne son contrôle actif).
+        ' message quand la fenêtre, déjà active, est activée de nouveau (Mono y resélectionne son contrôle actif).
         Assert.Single(AvecDialogues(Sub()
                                         g.CurrentCell = g.Item(2, 0)
-                                        f.ActiveControl = f.ActiveControl
+                                        Activer(f)
                                     End Sub, OK, OK))
         Assert.Equal(2, g.CurrentCell.RowIndex)
         Saisir(g, "QteAchat", 2, "4")
@@ -546,6 +562,11 @@ Public Class CellarJobsTests
         f.NUM_QtéConsommée.Value = 1
         Appeler(f, "BN_VinsConsommés_Enregistrer_Click", f, EventArgs.Empty)
         Assert.Equal("|||00|1", Sql("SELECT Mets || '|' || Guests || '|' || NotesDegust || '|' || Rating || Accord || '|' || QteConsom FROM t_VinsConsom WHERE N_ref = 2 ORDER BY DateDegust DESC"))
+        ' Après Enregistrer (le focus reste au navigateur), Ajouter : le 0 de la quantité sélectionné, remplacé par la frappe.
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        Assert.True(f.NUM_QtéConsommée.Focused)
+        Assert.Equal("0", f.NUM_QtéConsommée.Controls.OfType(Of TextBox)().Single().SelectedText)
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
     End Sub
 
     <Fact>
@@ -573,7 +594,11 @@ Public Class CellarJobsTests
         Assert.Equal({"", "", "0"}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.NUM_QtéConsommée.Text})
         Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
         f.NUM_QtéConsommée.Value = 7
+        f.SR_Rating.Value = 2
+        f.TXT_Invités.Text = "Zoe"
         Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
+        ' Annulée, la dégustation laisse les champs vides, et rien à supprimer.
+        Assert.Equal({"", "0", "0", "False"}, {f.TXT_Invités.Text, f.NUM_QtéConsommée.Value.ToString(), f.SR_Rating.Value.ToString(), f.BN_VinsConsommés_DeleteItem.Enabled.ToString()})
         Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
         Assert.Equal({"", "", "0", Date.Today.ToString()}, {f.TXT_Mets.Text, f.TXT_Invités.Text, f.NUM_QtéConsommée.Value.ToString(), f.DTP_DateDégustation.Value.ToString()})
         f.NUM_QtéConsommée.Value = 2
