@@ -45,18 +45,24 @@ Public Class DataGridViewWithRowValidating
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
 
-    ' Mono starts a new row by removing its placeholder row first: when that is the current row (an empty
-    ' grid, or the placeholder entered from the row above), leaving it cancels the new row, a second one
-    ' is started and the current cell is no longer the one clicked. The row is then added to the source
-    ' with the placeholder put aside, and the cell taken on it.
+    ' Mono's own new row goes wrong: it is started by removing the placeholder row, which may be the
+    ' current row (leaving it cancels the new row and starts a second one); the current cell may already
+    ' have gone to the row above (Mono moves the source's position first); and the first value committed
+    ' moves on to a next new row. The row is added to the source instead, with the placeholder put aside,
+    ' and the cell clicked taken on it. The row is committed at once, that commit not passed on: Mono's
+    ' grid would take it for one more row, with no row of the source behind it.
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-        If Not bMono OrElse CurrentCell.RowIndex <> NewRowIndex Then
+        If Not bMono Then
             MyBase.OnUserAddedRow(e)
             Return
         End If
         Dim iColonne As Integer = CurrentCell.ColumnIndex
         AllowUserToAddRows = False
         BindingContext(DataSource, DataMember).AddNew()
+        Dim bs As BindingSource = DataSource
+        bs.RaiseListChangedEvents = False
+        bs.EndEdit()
+        bs.RaiseListChangedEvents = True
         AllowUserToAddRows = True
         MyBase.SetCurrentCellAddressCore(iColonne, NewRowIndex - 1, True, False, False)
     End Sub

@@ -247,10 +247,11 @@ Public Class CellarJobsTests
 
     ''' <summary>
     ''' Cépages d'autres références en base : la grille ne montre que ceux de la référence, et les cépages
-    ''' saisis (nouvelle ligne, puis la suivante) sont enregistrés, pour deux millésimes de suite.
+    ''' saisis (nouvelle ligne, puis la suivante au clic, puis une par Entrée après le taux) sont
+    ''' enregistrés, pour deux millésimes de suite.
     ''' </summary>
     <Fact>
-    Public Sub Reference_AjouteeAvecDeuxCepages_ParmiDAutres()
+    Public Sub Reference_AjouteeAvecTroisCepages_ParmiDAutres()
         Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 60, 14), (1, 40, 2), (2, 100, 5)")
         Dim r As Obvenix.FORM_Référence = Nothing
         Assert.Empty(AvecDialogues(Sub() r = Reference("AddReference"), OK))
@@ -270,11 +271,15 @@ Public Class CellarJobsTests
             Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "60")
             g.CurrentCell = g.Item(1, 1)
             Saisir(g, "CepageDataGridViewComboBoxColumn", 1, "Cabernet Franc")
-            Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "40")
+            Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "30")
+            Appeler(g, "ProcessEnterKey", Keys.Enter)
+            Saisir(g, "CepageDataGridViewComboBoxColumn", 2, "Petit Verdot")
+            Saisir(g, "TauxCepDataGridViewTextBoxColumn", 2, "10")
+            Appeler(g, "ProcessEnterKey", Keys.Enter)
             AvecDialogues(Sub() r.BT_OK.PerformClick(), OK, achat)
         Next
-        Assert.Equal("14:60,2:40", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2019"))
-        Assert.Equal("11:60,2:40", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2020"))
+        Assert.Equal("14:60,2:30,20:10", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2019"))
+        Assert.Equal("11:60,2:30,20:10", Sql("SELECT group_concat(c.N_cep || ':' || c.TauxCep) FROM t_RefCep c JOIN t_References r ON c.N_ref = r.N_ref WHERE r.Millesime = 2020"))
     End Sub
 
     <Fact>
@@ -285,11 +290,19 @@ Public Class CellarJobsTests
         Assert.Equal({14L, 2L}, g.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) x.Cells("CepageDataGridViewComboBoxColumn").Value))
         g.CurrentCell = g.Item(2, 1)
         Saisir(g, "TauxCepDataGridViewTextBoxColumn", 1, "30")
-        g.CurrentCell = g.Item(1, 2)
+        ' Une ligne ajoutée depuis la première, le cépage d'abord, puis une autre, le taux d'abord : chacune à
+        ' la cellule choisie, sans message.
+        g.CurrentCell = g.Item(1, 0)
         Saisir(g, "CepageDataGridViewComboBoxColumn", 2, "Petit Verdot")
+        Assert.Equal(New Point(1, 2), g.CurrentCellAddress)
         Saisir(g, "TauxCepDataGridViewTextBoxColumn", 2, "10")
+        Assert.Empty(AvecDialogues(Sub()
+                                       Saisir(g, "TauxCepDataGridViewTextBoxColumn", 3, "5")
+                                       Saisir(g, "CepageDataGridViewComboBoxColumn", 3, "Malbec")
+                                   End Sub, OK))
+        Assert.Equal(5, g.Rows.Count)
         r.BT_OK.PerformClick()
-        Assert.Equal("14:60,2:30,20:10", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
+        Assert.Equal("14:60,2:30,20:10,11:5", Sql("SELECT group_concat(N_cep || ':' || TauxCep) FROM t_RefCep WHERE N_ref = 1"))
         Assert.Equal(1L, Sql("SELECT COUNT(*) FROM t_RefCep WHERE N_ref = 2"))
     End Sub
 
