@@ -73,7 +73,7 @@ Public Class DataGridViewWithRowValidating
     ' before the focus is back in the grid: that is not leaving it, and a row still to be corrected
     ' keeps the focus with no second message.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True
         MyBase.OnValidating(e)
     End Sub
 
