@@ -446,9 +446,8 @@ Partial Public Class FORM_Référence
                    (iTempVariable < 0 Or iTempVariable > 100) Then
                     MessageBox.Show(RM.GetString("DG_Cepages_CellValidating1"), RM.GetString("DG_Cepages_CellValidating2"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     e.Cancel = True
-                    ' The pending edit is reverted as well as the cell kept in edit mode. A new row
-                    ' is kept: Mono's grid would go on showing it once it has left the source.
-                    If Not CType(bs_RefCep.Current, DataRowView).IsNew Then bs_RefCep.CancelEdit()
+                    ' The pending edit is reverted as well as the cell kept in edit mode.
+                    bs_RefCep.CancelEdit()
                 End If
             End If
         End If
