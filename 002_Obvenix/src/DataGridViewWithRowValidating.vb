@@ -10,6 +10,7 @@ Public Class DataGridViewWithRowValidating
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     Private bRowDirty, bValidating As Boolean
     Private sEditorText As String
+    Private cEntrée As Control
 
     Public Shadows ReadOnly Property IsCurrentRowDirty As Boolean
         Get
@@ -73,8 +74,32 @@ Public Class DataGridViewWithRowValidating
     ' before the focus is back in the grid: that is not leaving it, and a row still to be corrected
     ' keeps the focus with no second message.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True : cEntrée = Nothing
         MyBase.OnValidating(e)
+    End Sub
+
+    ' Mono's window validates the grid as it is left, before the control clicked has the focus, and that
+    ' control takes the mouse once its click is handled. The grid ends its edit as it is left: the editor
+    ' that had the focus is disposed, and then no control of the window has it, so that keys typed are
+    ' lost. A message of the check takes the click's release: the control clicked would keep the mouse,
+    ' and the next click, on the window's X too, would go to it. Once the row is found valid, the control
+    ' entered takes the focus, and lets the mouse go when no button is down.
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        cEntrée = FindForm()
+        While TypeOf cEntrée Is ContainerControl AndAlso CType(cEntrée, ContainerControl).ActiveControl IsNot Nothing
+            cEntrée = CType(cEntrée, ContainerControl).ActiveControl
+        End While
+        MyBase.OnLeave(e)
+    End Sub
+
+    Protected Overrides Sub OnValidated(ByVal e As EventArgs)
+        MyBase.OnValidated(e)
+        Dim c As Control = cEntrée
+        cEntrée = Nothing
+        If bMono AndAlso c IsNot Nothing Then BeginInvoke(Sub()
+                                                               c.Focus()
+                                                               If MouseButtons = MouseButtons.None Then c.Capture = False
+                                                           End Sub)
     End Sub
 
     Private Function IsRowValid() As Boolean

@@ -519,6 +519,45 @@ Public Class CellarJobsTests
         Assert.Equal("6|4", Sql("SELECT group_concat(QteAchat, '|') FROM t_VinsAchat WHERE N_ref = 1"))
     End Sub
 
+    ''' <summary>
+    ''' Le bouton de la souris pressé sur une ligne de la liste des vins, comme Mono le reçoit ; le relâcher
+    ''' n'est pas envoyé (après un message du contrôle, la boîte l'a pris).
+    ''' </summary>
+    Private Shared Sub Cliquer(l As DataGridView, ligne As Integer)
+        Dim r As Rectangle = l.GetCellDisplayRectangle(l.CurrentCell.ColumnIndex, ligne, False)
+        Appeler(l, "WndProc", Message.Create(l.Handle, &H201, New IntPtr(1), New IntPtr((r.Y + 5) << 16 Or (r.X + 5))))
+    End Sub
+
+    <Fact>
+    Public Sub Achat_EditeurOuvertQuitteParUnClicSurUnAutreVin_ClavierEtSourisSuivent()
+        Dim g As DataGridView = f.DG_HistoriqueAchats, l As DataGridView = f.DG_CaveListeContenu
+        ' Un nouvel achat de quantité 0, son éditeur ouvert, quitté d'un clic sur l'autre vin : Annuler l'abandonne, et
+        ' la liste ne garde pas la souris (le clic suivant, sur le X de la fenêtre, serait le sien).
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
+        g.CurrentCell = g.Item("QteAchat", 2)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "0"
+        g.EditingControl.Focus()
+        Assert.Single(AvecDialogues(Sub() Cliquer(l, 1), Annuler))
+        Application.DoEvents()
+        Assert.False(l.Capture)
+        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM t_VinsAchat"))
+        ' Un achat modifié, son éditeur ouvert, quitté de même : enregistré, et la liste a le clavier, qui suit jusqu'à
+        ' la quantité d'une nouvelle dégustation.
+        g.CurrentCell = g.Item("LieuAchat", 0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "Cave Q"
+        g.EditingControl.Focus()
+        Cliquer(l, 0)
+        Application.DoEvents()
+        Assert.Equal("Cave Q", Sql("SELECT LieuAchat FROM t_VinsAchat WHERE N_ref = 2"))
+        Assert.True(l.Focused)
+        Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
+        Assert.True(f.NUM_QtéConsommée.ContainsFocus)
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
+    End Sub
+
     <Fact>
     Public Sub Achat_ReglesDeSaisie_PrixEtQuantite()
         Dim g As DataGridView = f.DG_HistoriqueAchats
