@@ -8,7 +8,7 @@ Public Class DataGridViewWithRowValidating
     Inherits DataGridView
 
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
-    Private bRowDirty, bValidating As Boolean
+    Private bRowDirty, bValidating, bRefusé As Boolean
     Private sEditorText As String
     Private cEntrée As Control
 
@@ -72,9 +72,13 @@ Public Class DataGridViewWithRowValidating
     ' a button clicked to leave it is not clicked. Mono also validates it when its window selects its
     ' active control again (Form.SelectActiveControl, as the window is activated after a message),
     ' before the focus is back in the grid: that is not leaving it, and a row still to be corrected
-    ' keeps the focus with no second message.
+    ' keeps the focus with no second message. So does a row refused while the same message is handled:
+    ' Mono's text box selects itself twice for one click.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl")) OrElse Not IsRowValid()) Then e.Cancel = True : cEntrée = Nothing
+        If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso (bRefusé OrElse New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl"))) OrElse Not IsRowValid()) Then
+            e.Cancel = True : cEntrée = Nothing
+            If Not bRefusé Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+        End If
         MyBase.OnValidating(e)
     End Sub
 
@@ -101,6 +105,14 @@ Public Class DataGridViewWithRowValidating
                                                                If MouseButtons = MouseButtons.None Then c.Capture = False
                                                            End Sub)
     End Sub
+
+    ' Mono's grid cancels an edit (Escape) by disposing the editor, which has the focus, and gives the
+    ' focus to no control: the grid would not be left, nor its row checked, as another control is
+    ' clicked. The grid takes the focus back.
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        ProcessDataGridViewKey = MyBase.ProcessDataGridViewKey(e)
+        If bMono AndAlso ProcessDataGridViewKey AndAlso e.KeyCode = Keys.Escape Then Focus()
+    End Function
 
     Private Function IsRowValid() As Boolean
         ' A save in the handler refills the grid; the moves that makes are not validated again.

@@ -82,6 +82,10 @@ Partial Public Class FORM_DétailCave
         '--------------------------------------------------------------------------
         FORM_Référence.Tag = "AddReference"
         FORM_Référence.ShowDialog()
+        ' Under Mono the window can be taken as already active while the dialog is open (the purchase
+        ' dialog closed at once after its message); it then gets no activation when the dialog is gone,
+        ' and no control of it has the focus, so that keys go nowhere.
+        If Not ContainsFocus Then ActiveControl?.Focus()
 
         Try
             'Mise à jour des DataTataset

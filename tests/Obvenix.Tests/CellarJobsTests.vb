@@ -205,8 +205,9 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
-    ''' Un taux sans cépage : quitter la ligne, ou la grille pour Ajouter, montre le message et garde
-    ''' l'utilisateur sur la ligne.
+    ''' Un taux sans cépage : quitter la ligne, ou la grille pour Ajouter ou d'un clic sur une zone de texte
+    ''' (un message par clic), montre le message et garde l'utilisateur sur la ligne ; un taux retapé puis
+    ''' abandonné (Échap) n'y change rien.
     ''' </summary>
     <Fact>
     Public Sub Cepage_TauxSansCepage_RefuseAvantDeQuitterLaLigne()
@@ -220,6 +221,15 @@ Public Class CellarJobsTests
                                           r.BT_OK.Select()
                                       End Sub, OK, OK).Count)
         Assert.Equal(0, g.CurrentCell.RowIndex)
+        Assert.Same(g, r.ActiveControl)
+        Application.DoEvents()
+        Assert.Single(AvecDialogues(Sub() Appeler(r.TXT_Cuvee, "WndProc", Message.Create(r.TXT_Cuvee.Handle, &H201, New IntPtr(1), New IntPtr(&H50005))), OK, OK))
+        Application.DoEvents()
+        g.BeginEdit(True)
+        g.EditingControl.Text = "5"
+        g.EditingControl.Focus()
+        Appeler(g, "ProcessDialogKey", Keys.Escape)
+        Assert.Single(AvecDialogues(Sub() Appeler(r.BT_OK, "WndProc", Message.Create(r.BT_OK.Handle, &H201, New IntPtr(1), New IntPtr(&H50005))), OK, OK))
         Assert.Same(g, r.ActiveControl)
     End Sub
 
@@ -363,6 +373,28 @@ Public Class CellarJobsTests
         Assert.Equal(3L, nApresRefus)
         Assert.Equal(13L, Sql("SELECT N_appellation FROM t_References WHERE N_vin = 1 AND Millesime = 2019"))
         Assert.Equal("6 à 12.5", Sql("SELECT a.QteAchat || ' à ' || a.Prix FROM t_VinsAchat a JOIN t_References r ON a.N_ref = r.N_ref WHERE r.Millesime = 2019"))
+    End Sub
+
+    ''' <summary>
+    ''' Un millésime ajouté, son achat abandonné (Fermer quand même : le millésime est retiré), puis Fermer : la
+    ''' fenêtre principale, que Mono peut ne pas activer de nouveau, rend le clavier à la liste cliquée.
+    ''' </summary>
+    <Fact>
+    Public Sub Reference_AjouteePuisAchatAbandonne_ClavierALaListe()
+        Dim remplir As Action(Of Form) = Sub(fm)
+                                             Dim r As Obvenix.FORM_Référence = fm
+                                             r.CB_Couleur.SelectedValue = 6L
+                                             r.CB_Format.SelectedIndex = 0
+                                             r.TXT_Millesime.Text = "2019"
+                                             r.BT_OK.PerformClick()
+                                         End Sub
+        Dim vues As List(Of String) = AvecDialogues(Sub() Appeler(f, "TSI_AjouterReference_Click", f, EventArgs.Empty), remplir, OK,
+                                                    Sub(fm) CType(fm, Obvenix.FORM_Achat).BT_FermerAchat.PerformClick(), OK,
+                                                    Sub(fm) CType(fm, Obvenix.FORM_Référence).BT_Annuler.PerformClick())
+        Assert.Equal({"FORM_Référence", "MessageBoxForm", "FORM_Achat", "MessageBoxForm", "FORM_Référence"}, vues)
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_References"))
+        Cliquer(f.DG_CaveListeContenu, 1)
+        Assert.True(f.DG_CaveListeContenu.Focused)
     End Sub
 
     <Fact>
