@@ -81,6 +81,8 @@ Public Class CellarJobsTests
             t.Start()
             action()
         End Using
+        ' Finalisé avec son propriétaire (au déchargement des tests), un dialogue fermé le remet en page sous Mono, polices libérées : on l'en détache.
+        vues.ForEach(Sub(x) x.Owner = Nothing)
         Return vues.Select(Function(x) x.GetType().Name).ToList()
     End Function
 
