@@ -225,13 +225,13 @@ Public Class CellarJobsTests
         Assert.Equal(0, g.CurrentCell.RowIndex)
         Assert.Same(g, r.ActiveControl)
         Application.DoEvents()
-        Assert.Single(AvecDialogues(Sub() Appeler(r.TXT_Cuvee, "WndProc", Message.Create(r.TXT_Cuvee.Handle, &H201, New IntPtr(1), New IntPtr(&H50005))), OK, OK))
+        Assert.Single(AvecDialogues(Sub() Presser(r.TXT_Cuvee, 5, 5), OK, OK))
         Application.DoEvents()
         g.BeginEdit(True)
         g.EditingControl.Text = "5"
         g.EditingControl.Focus()
         Appeler(g, "ProcessDialogKey", Keys.Escape)
-        Assert.Single(AvecDialogues(Sub() Appeler(r.BT_OK, "WndProc", Message.Create(r.BT_OK.Handle, &H201, New IntPtr(1), New IntPtr(&H50005))), OK, OK))
+        Assert.Single(AvecDialogues(Sub() Presser(r.BT_OK, 5, 5), OK, OK))
         Assert.Same(g, r.ActiveControl)
     End Sub
 
@@ -554,12 +554,19 @@ Public Class CellarJobsTests
     End Sub
 
     ''' <summary>
-    ''' Le bouton de la souris pressé sur une ligne de la liste des vins, comme Mono le reçoit ; le relâcher
-    ''' n'est pas envoyé (après un message du contrôle, la boîte l'a pris).
+    ''' Le bouton de la souris pressé sur un contrôle, comme Mono le reçoit ; le relâcher n'est pas envoyé
+    ''' (après un message du contrôle, la boîte l'a pris).
+    ''' </summary>
+    Private Shared Sub Presser(c As Control, x As Integer, y As Integer)
+        Appeler(c, "WndProc", Message.Create(c.Handle, &H201, New IntPtr(1), New IntPtr(y << 16 Or x)))
+    End Sub
+
+    ''' <summary>
+    ''' Le bouton de la souris pressé sur une ligne de la liste des vins.
     ''' </summary>
     Private Shared Sub Cliquer(l As DataGridView, ligne As Integer)
         Dim r As Rectangle = l.GetCellDisplayRectangle(l.CurrentCell.ColumnIndex, ligne, False)
-        Appeler(l, "WndProc", Message.Create(l.Handle, &H201, New IntPtr(1), New IntPtr((r.Y + 5) << 16 Or (r.X + 5))))
+        Presser(l, r.X + 5, r.Y + 5)
     End Sub
 
     <Fact>
