@@ -82,6 +82,24 @@ Public Class DataGridViewWithRowValidating
         MyBase.OnValidating(e)
     End Sub
 
+    ' Mono's grid ends its edit as it is left, before the grid is validated, which ends it again: a value
+    ' refused once (its check, or a value that cannot be read, kept to be corrected) is refused again
+    ' with no second message while the same message is handled.
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        If bMono AndAlso bRefusé Then
+            e.Cancel = True
+            Return
+        End If
+        MyBase.OnCellValidating(e)
+        If bMono AndAlso e.Cancel Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+    End Sub
+
+    Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        If bMono AndAlso bRefusé AndAlso IsCurrentCellInEditMode Then Return
+        MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
+        If bMono AndAlso IsCurrentCellInEditMode AndAlso Not bRefusé Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+    End Sub
+
     ' Mono's window validates the grid as it is left, before the control clicked has the focus, and that
     ' control takes the mouse once its click is handled. The grid ends its edit as it is left: the editor
     ' that had the focus is disposed, and then no control of the window has it, so that keys typed are

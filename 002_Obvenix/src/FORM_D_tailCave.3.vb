@@ -21,6 +21,7 @@ Partial Public Class FORM_DétailCave
 
     Private WithEvents CurMa_VinsConsommés As CurrencyManager
     Private WithEvents CurMa_VinsAchat As CurrencyManager
+    Private bActivée As Boolean
 
 #End Region
 
@@ -410,6 +411,26 @@ Partial Public Class FORM_DétailCave
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "FORM_DétailCave_Activated")
         End Try
+    End Sub
+
+    ' Mono may activate the window again while it is active and one of its controls has the focus (after
+    ' a message, once the window manager tells it so). It then selects its active control, a split
+    ' container: the controls inside it are left (a grid ends its edit again, with its message), and the
+    ' split container inside it loses its own active control and takes the focus itself, so that keys
+    ' typed were lost. That activation changes nothing, and is not passed on.
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        If m.Msg = &H6 AndAlso m.WParam <> IntPtr.Zero AndAlso bActivée AndAlso ContainsFocus Then Return
+        MyBase.WndProc(m)
+    End Sub
+
+    Protected Overrides Sub OnActivated(ByVal e As EventArgs)
+        bActivée = True
+        MyBase.OnActivated(e)
+    End Sub
+
+    Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
+        bActivée = False
+        MyBase.OnDeactivate(e)
     End Sub
 
     Friend Sub FORM_DétailCave_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

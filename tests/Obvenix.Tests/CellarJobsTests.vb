@@ -107,6 +107,29 @@ Public Class CellarJobsTests
                End Sub
     End Function
 
+    ''' <summary>
+    ''' Le dialogue du vin ouvert pour un nouveau vin, son domaine et son pays saisis.
+    ''' </summary>
+    Private Shared Function NouveauVin() As Obvenix.FORM_Vin
+        Dim v As Obvenix.FORM_Vin = Obvenix.My.MyProject.Forms.FORM_Vin
+        v.Tag = "AddVin"
+        v.Show()
+        v.CB_Pays.SelectedIndex = 0
+        v.TXT_Domaine.Text = "domaine Z"
+        Return v
+    End Function
+
+    ''' <summary>
+    ''' Réponse au dialogue de la référence : Rouge, le premier format, 2019, puis Ajouter.
+    ''' </summary>
+    Private Shared ReadOnly Remplir2019 As Action(Of Form) = Sub(fm)
+                                                                 Dim r As Obvenix.FORM_Référence = fm
+                                                                 r.CB_Couleur.SelectedValue = 6L
+                                                                 r.CB_Format.SelectedIndex = 0
+                                                                 r.TXT_Millesime.Text = "2019"
+                                                                 r.BT_OK.PerformClick()
+                                                             End Sub
+
     ' ---- Vins ----
 
     <Fact>
@@ -136,16 +159,33 @@ Public Class CellarJobsTests
 
     <Fact>
     Public Sub Vin_Nouveau_SansReference_AnnuleApresConfirmation()
-        Dim v As Obvenix.FORM_Vin = Obvenix.My.MyProject.Forms.FORM_Vin
-        v.Tag = "AddVin"
-        v.Show()
-        v.CB_Pays.SelectedIndex = 0
-        v.TXT_Domaine.Text = "domaine Z"
+        Dim v As Obvenix.FORM_Vin = NouveauVin()
         Dim bFermer As Action(Of Form) = Sub(fm) CType(fm, Obvenix.FORM_Référence).BT_Annuler.PerformClick()
         ' Fermer, puis Annuler à la question : la référence reste ouverte ; Fermer de nouveau, OK.
         Dim vues As List(Of String) = AvecDialogues(Sub() v.BT_OK.PerformClick(), bFermer, Annuler, bFermer, OK)
         Assert.Equal({"FORM_Référence", "MessageBoxForm", "FORM_Référence", "MessageBoxForm"}, vues)
         Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_Vins"))
+        Assert.False(v.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' Un nouveau vin, son millésime ajouté puis son achat abandonné (Fermer quand même) : le vin, sans millésime,
+    ''' est retiré, et la boîte le dit.
+    ''' </summary>
+    <Fact>
+    Public Sub Vin_Nouveau_AchatAbandonne_VinRetireEtAnnonce()
+        Dim v As Obvenix.FORM_Vin = NouveauVin()
+        Dim sTitre As String = Nothing
+        Dim vues As List(Of String) = AvecDialogues(Sub() v.BT_OK.PerformClick(), Remplir2019, OK,
+                                                    Sub(fm) CType(fm, Obvenix.FORM_Achat).BT_FermerAchat.PerformClick(), OK,
+                                                    Sub(fm)
+                                                        sTitre = fm.Text
+                                                        OK(fm)
+                                                    End Sub)
+        Assert.Equal({"FORM_Référence", "MessageBoxForm", "FORM_Achat", "MessageBoxForm", "MessageBoxForm"}, vues)
+        Assert.Equal("Vin supprimé", sTitre)
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_Vins"))
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM t_References"))
         Assert.False(v.Visible)
     End Sub
 
@@ -233,6 +273,26 @@ Public Class CellarJobsTests
         Appeler(g, "ProcessDialogKey", Keys.Escape)
         Assert.Single(AvecDialogues(Sub() Presser(r.BT_OK, 5, 5), OK, OK))
         Assert.Same(g, r.ActiveControl)
+    End Sub
+
+    ''' <summary>
+    ''' Un taux de 150 laissé dans sa cellule ouverte : un clic sur une zone de texte montre un seul message (Mono
+    ''' termine l'édition en quittant la grille, puis la grille est validée) ; le taux corrigé est enregistré.
+    ''' </summary>
+    <Fact>
+    Public Sub Cepage_TauxInvalideLaisseOuvert_UnMessageParClicPuisCorrige()
+        Sql("INSERT INTO t_RefCep (N_ref, TauxCep, N_cep) VALUES (1, 70, 14)")
+        Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
+        Dim g As DataGridView = r.DG_Cepages
+        g.CurrentCell = g.Item("TauxCepDataGridViewTextBoxColumn", 0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "150"
+        g.EditingControl.Focus()
+        Assert.Single(AvecDialogues(Sub() Presser(r.TXT_Cuvee, 5, 5), OK, OK, OK, OK))
+        Application.DoEvents()
+        Saisir(g, "TauxCepDataGridViewTextBoxColumn", 0, "50")
+        r.BT_OK.PerformClick()
+        Assert.Equal("50", Sql("SELECT TauxCep FROM t_RefCep WHERE N_ref = 1"))
     End Sub
 
     ''' <summary>
@@ -383,14 +443,7 @@ Public Class CellarJobsTests
     ''' </summary>
     <Fact>
     Public Sub Reference_AjouteePuisAchatAbandonne_ClavierALaListe()
-        Dim remplir As Action(Of Form) = Sub(fm)
-                                             Dim r As Obvenix.FORM_Référence = fm
-                                             r.CB_Couleur.SelectedValue = 6L
-                                             r.CB_Format.SelectedIndex = 0
-                                             r.TXT_Millesime.Text = "2019"
-                                             r.BT_OK.PerformClick()
-                                         End Sub
-        Dim vues As List(Of String) = AvecDialogues(Sub() Appeler(f, "TSI_AjouterReference_Click", f, EventArgs.Empty), remplir, OK,
+        Dim vues As List(Of String) = AvecDialogues(Sub() Appeler(f, "TSI_AjouterReference_Click", f, EventArgs.Empty), Remplir2019, OK,
                                                     Sub(fm) CType(fm, Obvenix.FORM_Achat).BT_FermerAchat.PerformClick(), OK,
                                                     Sub(fm) CType(fm, Obvenix.FORM_Référence).BT_Annuler.PerformClick())
         Assert.Equal({"FORM_Référence", "MessageBoxForm", "FORM_Achat", "MessageBoxForm", "FORM_Référence"}, vues)
@@ -596,6 +649,32 @@ Public Class CellarJobsTests
         Assert.True(l.Focused)
         Appeler(f, "BN_VinsConsommés_AddNewItem_Click", f, EventArgs.Empty)
         Assert.True(f.NUM_QtéConsommée.ContainsFocus)
+        Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' L'éditeur de la quantité quitté d'un clic sur Invités, la fenêtre (active) activée de nouveau après le message
+    ''' comme le fait le gestionnaire de fenêtres : une quantité illisible donne un seul message, et OK garde l'éditeur ;
+    ''' 0 puis Annuler reprend 12, et Invités (dans deux conteneurs imbriqués) garde le clavier.
+    ''' </summary>
+    <Fact>
+    Public Sub Achat_RefuseParUnClicSurLesInvites_UnMessagePuisClavierAuxInvites()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        f.bs_CaveListeContenu.Position = f.bs_CaveListeContenu.Find("N_ref", 2)
+        Activer(f)
+        g.CurrentCell = g.Item("QteAchat", 0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "x"
+        g.EditingControl.Focus()
+        Dim clic As Action = Sub()
+                                 Presser(f.TXT_Invités, 5, 5)
+                                 Activer(f)
+                             End Sub
+        Assert.Single(AvecDialogues(clic, OK, OK, OK, OK))
+        g.EditingControl.Text = "0"
+        Assert.Single(AvecDialogues(clic, Annuler, Annuler))
+        Assert.True(f.TXT_Invités.Focused)
+        Assert.Equal(12L, Sql("SELECT QteAchat FROM t_VinsAchat WHERE N_ref = 2"))
         Appeler(f, "BN_VinsConsommés_Annuler_Click", f, EventArgs.Empty)
     End Sub
 
