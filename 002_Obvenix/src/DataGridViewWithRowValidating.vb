@@ -77,7 +77,7 @@ Public Class DataGridViewWithRowValidating
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
         If bMono AndAlso CurrentCell IsNot Nothing AndAlso ((bRowDirty AndAlso (bRefusé OrElse New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "SelectActiveControl"))) OrElse Not IsRowValid()) Then
             e.Cancel = True : cEntrée = Nothing
-            If Not bRefusé Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+            Refuser()
         End If
         MyBase.OnValidating(e)
     End Sub
@@ -91,13 +91,20 @@ Public Class DataGridViewWithRowValidating
             Return
         End If
         MyBase.OnCellValidating(e)
-        If bMono AndAlso e.Cancel Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+        If bMono AndAlso e.Cancel Then Refuser()
     End Sub
 
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         If bMono AndAlso bRefusé AndAlso IsCurrentCellInEditMode Then Return
         MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
-        If bMono AndAlso IsCurrentCellInEditMode AndAlso Not bRefusé Then bRefusé = True : BeginInvoke(Sub() bRefusé = False)
+        If bMono AndAlso IsCurrentCellInEditMode Then Refuser()
+    End Sub
+
+    ' A refusal holds until the message being handled is done.
+    Private Sub Refuser()
+        If bRefusé Then Return
+        bRefusé = True
+        BeginInvoke(Sub() bRefusé = False)
     End Sub
 
     ' Mono's window validates the grid as it is left, before the control clicked has the focus, and that
