@@ -161,7 +161,9 @@ Public Class ComboBoxWithBorder
     Private Sub OverrideControlBorder(ByVal g As Graphics, ByVal mycolor As Color, ByVal mypenwidth As SByte)
         Dim LeftWhiteArea As Rectangle = _
             New Rectangle(2, 2, Width - DropDownButtonWidth - 3, Height - 4)
-        g.DrawRectangle(New Pen(Color.White, 2), LeftWhiteArea)
+        Using whitePen As New Pen(Color.White, 2)
+            g.DrawRectangle(whitePen, LeftWhiteArea)
+        End Using
         Dim mypenwidth1 As SByte
         Dim mypenwidth2 As SByte
         Select Case mypenwidth
@@ -176,6 +178,15 @@ Public Class ComboBoxWithBorder
             New Rectangle(mypenwidth - mypenwidth1, mypenwidth - mypenwidth1, Width - mypenwidth2, Height - mypenwidth2)
         Dim _Mypen As New Pen(mycolor, mypenwidth)
         g.DrawRectangle(_Mypen, Myborder)
+        _Mypen.Dispose()
+    End Sub
+
+    Private Sub DrawCurrentBorder()
+        Dim hdc As IntPtr = GetWindowDC(Me.Handle.ToInt32)
+        Using g As Graphics = Graphics.FromHdc(hdc)
+            OverrideControlBorder(g, _currentcolor, _currentpenwidth)
+        End Using
+        ReleaseDC(Me.Handle.ToInt32, hdc.ToInt32)
     End Sub
 
 #End Region
@@ -187,7 +198,7 @@ Public Class ComboBoxWithBorder
         ' keeps it.
         _currentcolor = _bordercolorwhenfocus
         _currentpenwidth = _penWidthwhenfocus
-        OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+        DrawCurrentBorder()
         Me.Invalidate()
 
         _gotfocus = True
@@ -198,7 +209,7 @@ Public Class ComboBoxWithBorder
         ' MouseEnter.
         _currentcolor = _bordercolor
         _currentpenwidth = _penWidth
-        OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+        DrawCurrentBorder()
         Me.Invalidate()
 
         _gotfocus = False
@@ -209,7 +220,7 @@ Public Class ComboBoxWithBorder
         If _gotfocus = False Then
             _currentcolor = _bordercolorwhenmouseenter
             _currentpenwidth = _penWidthwhenmouseenter
-            OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+            DrawCurrentBorder()
             Me.Invalidate()
         End If
     End Sub
@@ -218,7 +229,7 @@ Public Class ComboBoxWithBorder
         If _gotfocus = False Then
             _currentcolor = _bordercolor
             _currentpenwidth = _penWidth
-            OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+            DrawCurrentBorder()
             Me.Invalidate()
         End If
     End Sub

@@ -33,8 +33,8 @@ static int (*pXGetGeometry)(Display *, XID, XID *, int *, int *, unsigned int *,
 static int (*pGdipCreateFromXDrawable)(XID, Display *, void **);
 static int (*pGdipDeleteGraphics)(void *);
 
-/* One graphics per window at most: the control's focus and mouse handlers take a DC without
-   releasing it, so the previous one of the same window is freed when a new one is asked for. */
+/* One graphics per window at most: a DC asked for again before it is released frees the
+   previous one of the same window. */
 #define NSLOTS 64
 static struct { XID window; void *graphics; } slots[NSLOTS];
 
