@@ -195,6 +195,14 @@ Public Property BorderColorOnMouseEnter As Color
         g.Dispose()
     End Sub
 
+    Private Sub DrawCurrentBorder()
+        Dim hdc As IntPtr = GetWindowDC(Me.Handle.ToInt32)
+        Using g As Graphics = Graphics.FromHdc(hdc)
+            OverrideControlBorder(g, _currentcolor, _currentpenwidth)
+        End Using
+        ReleaseDC(Me.Handle.ToInt32, hdc.ToInt32)
+    End Sub
+
     Private Shared DropDownButtonWidth As Integer = 17
 
     Private Sub OverrideDropDown(ByVal g As Graphics)
@@ -216,7 +224,9 @@ Public Property BorderColorOnMouseEnter As Color
         ' button, which starts at x 103.
         Dim LeftWhiteArea As Rectangle = _
             New Rectangle(1, 1, Width - DropDownButtonWidth - 2, Height - 3)
-        g.DrawRectangle(New Pen(Color.White, 1), LeftWhiteArea)
+        Using whitePen As New Pen(Color.White, 1)
+            g.DrawRectangle(whitePen, LeftWhiteArea)
+        End Using
         Dim mypenwidth1 As SByte
         Dim mypenwidth2 As SByte
         Select Case mypenwidth
@@ -231,6 +241,7 @@ Public Property BorderColorOnMouseEnter As Color
             New Rectangle(mypenwidth - mypenwidth1, mypenwidth - mypenwidth1, Width - mypenwidth2, Height - mypenwidth2)
         Dim _Mypen As New Pen(mycolor, mypenwidth)
         g.DrawRectangle(_Mypen, Myborder)
+        _Mypen.Dispose()
     End Sub
 
     Dim DroppedDown As Boolean = False
@@ -317,7 +328,7 @@ Public Property BorderColorOnMouseEnter As Color
         ' so later WM_PAINT passes keep it.
         _currentcolor = _bordercolorwhenfocus
         _currentpenwidth = _penWidthwhenfocus
-        OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+        DrawCurrentBorder()
         Me.Invalidate()
 
         _gotfocus = True
@@ -328,7 +339,7 @@ Public Property BorderColorOnMouseEnter As Color
         ' MouseEnter.
         _currentcolor = _bordercolor
         _currentpenwidth = _penWidth
-        OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+        DrawCurrentBorder()
         Me.Invalidate()
 
         _gotfocus = False
@@ -339,7 +350,7 @@ Public Property BorderColorOnMouseEnter As Color
         If _gotfocus = False Then
             _currentcolor = _bordercolorwhenmouseenter
             _currentpenwidth = _penWidthwhenmouseenter
-            OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+            DrawCurrentBorder()
             Me.Invalidate()
         End If
     End Sub
@@ -348,7 +359,7 @@ Public Property BorderColorOnMouseEnter As Color
         If _gotfocus = False Then
             _currentcolor = _bordercolor
             _currentpenwidth = _penWidth
-            OverrideControlBorder(Graphics.FromHdc(GetWindowDC(Me.Handle)), _currentcolor, _currentpenwidth)
+            DrawCurrentBorder()
             Me.Invalidate()
         End If
     End Sub
