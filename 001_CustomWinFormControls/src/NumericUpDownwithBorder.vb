@@ -26,6 +26,8 @@ Public Class NumericUpDownwithBorder
 
     Private Declare Function GetWindowDC Lib "user32.dll" (ByVal hwnd As Integer) As IntPtr
 
+    Private Declare Function ReleaseDC Lib "user32.dll" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
+
 #End Region
 
     Sub New()
@@ -149,7 +151,9 @@ Public Property BorderColorOnMouseEnter As Color
         Dim _Mypen As New Pen(mycolor, mypenwidth)
         g.DrawRectangle(_Mypen, Myborder)
 
+        _Mypen.Dispose()
         g.Dispose()
+        ReleaseDC(Me.Handle, handle)
     End Sub
 
 
