@@ -6,10 +6,11 @@ Public Class DétailChartContenu
         RM = New System.Resources.ResourceManager(Application.ProductName & ".Lang", GetType(DétailChartContenu).Assembly)
 
         Try
-            ' If the fill throws, the error is dropped and Finally still binds the grid, so the
+            ' If the fill throws, the error is shown and Finally still binds the grid, so the
             ' window opens anyway.
             Call Util.Fill_DataTable(CaveDataSet, "r_Cave_Liste_Contenu", "dt_CaveListeContenu")
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, "DétailChartContenu_Load")
         Finally
             'ON AFFICHE LES RESULTATS DANS LE DATAGRID ET ON POSITIONNE LA FOCUS SUR LE BT FERMER
             With bs_CaveListeContenu
