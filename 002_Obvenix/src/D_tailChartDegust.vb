@@ -7,10 +7,11 @@ Public Class DétailChartDegust
         ' colour column.
         RM = New Resources.ResourceManager(Application.ProductName + ".Lang", GetType(DétailChartDegust).Assembly)
         Try
-            ' If the fill throws, the error is dropped and the Finally block still binds the grid
+            ' If the fill throws, the error is shown and the Finally block still binds the grid
             ' and sets focus.
             Fill_DataTable(CaveDataSet, "r_ListeDegust", "dt_ListeDegust")
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, "DétailChartDegust_Load")
         Finally
             With Me.bs_ListeDegust
                 .DataMember = "dt_ListeDegust"
