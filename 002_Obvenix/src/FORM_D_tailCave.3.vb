@@ -28,7 +28,7 @@ Partial Public Class FORM_DétailCave
 #Region "Evènements Form"
 
     ''' <summary>
-    ''' Runs once per form. Any exception in the first Try is discarded, and the Finally block still
+    ''' Runs once per form. Any exception in the first Try is shown, and the Finally block still
     ''' binds, fills and resets everything. The grids therefore get wired even if a connection
     ''' string or the first fill did not go through.
     ''' </summary>
@@ -95,6 +95,7 @@ Partial Public Class FORM_DétailCave
             Util.Fill_DataTable(Me.CaveDataSet, "r_Cave_Liste_Contenu", "dt_CaveListeContenu")
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, "FORM_DétailCave_Load")
 
         Finally
             Try
@@ -474,12 +475,15 @@ Partial Public Class FORM_DétailCave
             ' Select
             g.FillRectangle(BrushBackgroundSelected, e.Bounds)
             ' e.Bounds donne aussi la taille de la partie non remplie... mais on ne remplira que ce qui est avec le brush SystemBrushes.Control
-            g.DrawString(LstTabTitle(e.Index), FontTabTitleSelected, New SolidBrush(Color.Black), CSng(e.Bounds.X + TC_Main.ItemSize.Width / 2), CSng(e.Bounds.Y + 4), sf)
+            g.DrawString(LstTabTitle(e.Index), FontTabTitleSelected, Brushes.Black, CSng(e.Bounds.X + TC_Main.ItemSize.Width / 2), CSng(e.Bounds.Y + 4), sf)
         Else
             ' UnSelect
             g.FillRectangle(BrushBackgroundEnabled, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height + 2)
-            g.DrawString(LstTabTitle(e.Index), FontTabTitle, New SolidBrush(Color.Black), CSng(e.Bounds.X + TC_Main.ItemSize.Width / 2), CSng(e.Bounds.Y + 3), sf)
+            g.DrawString(LstTabTitle(e.Index), FontTabTitle, Brushes.Black, CSng(e.Bounds.X + TC_Main.ItemSize.Width / 2), CSng(e.Bounds.Y + 3), sf)
         End If
+        FontTabTitle.Dispose()
+        FontTabTitleSelected.Dispose()
+        sf.Dispose()
 
         ' Choisit en fonction de l'index de l'onglet
         ' Permet de mettre une image à chaque onglet
