@@ -11,6 +11,10 @@ Partial Public Class FORM_DétailCave
 
 #Region "Déclaration des variables, constantes et enum"
 
+    ' The icon is kept with the cursor made from its handle.
+    Private Shared m_LoupeIcon As Icon
+    Private Shared m_LoupeCursor As System.Windows.Forms.Cursor
+
 #End Region
 
 #Region "Propriétés"
@@ -22,6 +26,14 @@ Partial Public Class FORM_DétailCave
 
 
 #Region "Méthodes"
+
+    Private Shared Function LoupeCursor() As System.Windows.Forms.Cursor
+        If m_LoupeCursor Is Nothing Then
+            m_LoupeIcon = My.Resources.cursor_loupe16
+            m_LoupeCursor = New System.Windows.Forms.Cursor(m_LoupeIcon.Handle)
+        End If
+        Return m_LoupeCursor
+    End Function
 
     Private Sub Chart_Contenu_Customize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chart_Contenu.Customize
         'Pour chaque point du chart, on modifie les couleurs de la serie "couleur" et on conserve l'apparence du chart dans l'autre
@@ -128,7 +140,7 @@ Partial Public Class FORM_DétailCave
             PE_C.BorderWidth = 3
             PE_C.BorderColor = Color.Black
             sender.Series(0).SetCustomProperty("PieLineColor", "black")
-            sender.Cursor = New System.Windows.Forms.Cursor(My.Resources.cursor_loupe16.Handle)
+            sender.Cursor = LoupeCursor()
         Else
             sender.Cursor = Cursors.Default
         End If
@@ -265,7 +277,7 @@ Partial Public Class FORM_DétailCave
             Dim srs2 As Series = result.Series
             srs2.BorderWidth = 3
 
-            sender.Cursor = New System.Windows.Forms.Cursor(My.Resources.cursor_loupe16.Handle)
+            sender.Cursor = LoupeCursor()
         Else
             sender.Cursor = Cursors.Default
         End If
