@@ -145,6 +145,7 @@ Partial Public Class FORM_Référence
         iSelectedRegion = LIST_Regions.SelectedValue
         ' The appellation is cleared because it may belong to the previously chosen region.
         TXT_Appellation.Clear()
+        iSelectedAppellation = -1
     End Sub
     Private Sub LIST_Regions_SelectedValueChanged(sender As Object, e As EventArgs) Handles LIST_Regions.SelectedValueChanged
         If Not IsNothing(LIST_Regions.SelectedValue) Then
@@ -335,7 +336,12 @@ Partial Public Class FORM_Référence
                 ' ta_Regions.Update sends the deletion to the database.
                 dr = dt.Rows.Find(iRegion)
                 dr.Delete()
-                ta_Regions.Update(dt)
+                Try
+                    ta_Regions.Update(dt)
+                Catch
+                    dr.RejectChanges()
+                    Throw
+                End Try
                 ' When the region in use is deleted, both region and appellation fall back to the
                 ' blank entry. Otherwise the previous selections are restored after the list
                 ' change.
@@ -373,7 +379,12 @@ Partial Public Class FORM_Référence
                 ' ta_Appellations.Update sends the deletion to the database.
                 dr = dt.Rows.Find(iAppellation)
                 dr.Delete()
-                ta_Appellations.Update(dt)
+                Try
+                    ta_Appellations.Update(dt)
+                Catch
+                    dr.RejectChanges()
+                    Throw
+                End Try
                 ' When the appellation in use is deleted, it falls back to the blank entry.
                 ' Otherwise the previous selections are restored.
                 If iSelectedAppellation <> iAppellation Then
