@@ -87,6 +87,7 @@ Public Class FORM_Region
     Private Sub BT_Annuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Annuler.Click
         Me.Tag = Nothing
         Me.TXT_Region.Clear()
+        Me.ErrorProvider1.Clear()
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 #End Region
@@ -102,12 +103,13 @@ Public Class FORM_Region
     Public Function IsRegionValid() As Boolean
         Dim bTXT_Pays As Boolean
         Dim bTXT_Region As Boolean
-        ' Both checks always run, so both empty fields are flagged at once. A text of only spaces
-        ' counts as filled.
+        ' Both checks always run, so both empty fields are flagged at once. A region of only spaces
+        ' counts as empty.
         Dim bErr As Boolean = True
         Try
+            Me.ErrorProvider1.Clear()
             bTXT_Pays = Not (String.IsNullOrEmpty(Me.TXT_Pays.Text))
-            bTXT_Region = Not (String.IsNullOrEmpty(Me.TXT_Region.Text))
+            bTXT_Region = Not (String.IsNullOrEmpty(Me.TXT_Region.Text.Trim(" "c)))
 
             If Not bTXT_Pays Then
                 Me.ErrorProvider1.SetError(TXT_Pays, RM.GetString("IsRegionValidMsg1"))
