@@ -109,14 +109,15 @@ Public Class FORM_Vin
 
                     If bUpdatePays Then
                         Dim ssql As String = "UPDATE t_References SET N_region = Null, N_appellation = Null WHERE N_vin = @N_vin"
-                        Dim SQLiteConn As New SQLiteConnection(strDatabaseCon)
-                        SQLiteConn.Open()
-                        Dim SQLitecmd As New SQLiteCommand(ssql, SQLiteConn)
-                        SQLitecmd.Parameters.AddWithValue("@N_vin", f.DG_CaveListeContenu.CurrentRow.Cells("N_vin").Value)
-                        Dim adapt As New SQLiteDataAdapter(SQLitecmd)
-                        SQLitecmd.ExecuteNonQuery()
-                        SQLitecmd.Dispose()
-                        SQLiteConn.Close()
+                        Using SQLiteConn As New SQLiteConnection(strDatabaseCon)
+                            SQLiteConn.Open()
+                            Dim SQLitecmd As New SQLiteCommand(ssql, SQLiteConn)
+                            SQLitecmd.Parameters.AddWithValue("@N_vin", f.DG_CaveListeContenu.CurrentRow.Cells("N_vin").Value)
+                            Dim adapt As New SQLiteDataAdapter(SQLitecmd)
+                            SQLitecmd.ExecuteNonQuery()
+                            SQLitecmd.Dispose()
+                            SQLiteConn.Close()
+                        End Using
                     End If
 
                     drVinCurrent("N_pays") = CInt(CB_Pays.SelectedValue)
@@ -199,6 +200,8 @@ Public Class FORM_Vin
         Dim bAllOK As Boolean = True
 
         Try
+
+            ErrorProvider1.Clear()
 
             ' SelectedValue is Nothing while no country is chosen, for example after SelectedIndex
             ' = -1.
