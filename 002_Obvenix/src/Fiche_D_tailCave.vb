@@ -177,24 +177,25 @@ Partial Public Class FORM_DétailCave
         If e.RowIndex >= 0 AndAlso (e.ColumnIndex = sender.Columns(ColorColumnName).Index) Then
             ' Option Compare Text makes these matches case-insensitive, and the stored text must
             ' match the resource strings of the current UI language. Couleur4 and Couleur9 are
-            ' drawn in ColorPainting instead.
+            ' drawn in ColorPainting instead. The colours go to the style of this formatting
+            ' only, so a changed value keeps none of the previous ones.
             Select Case e.Value
                 Case RM.GetString("Couleur1")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.Yellow
+                    e.CellStyle.BackColor = Color.Yellow
                 Case RM.GetString("Couleur2")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.GreenYellow
+                    e.CellStyle.BackColor = Color.GreenYellow
                 Case RM.GetString("Couleur3")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.Gold
+                    e.CellStyle.BackColor = Color.Gold
                 Case RM.GetString("Couleur5")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.PeachPuff
+                    e.CellStyle.BackColor = Color.PeachPuff
                 Case RM.GetString("Couleur6")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.IndianRed
+                    e.CellStyle.BackColor = Color.IndianRed
                     ' White text keeps the value readable on the dark background.
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.ForeColor = Color.White
+                    e.CellStyle.ForeColor = Color.White
                 Case RM.GetString("Couleur7")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.Crimson
+                    e.CellStyle.BackColor = Color.Crimson
                 Case RM.GetString("Couleur8")
-                    sender.Rows(e.RowIndex).Cells(ColorColumnName).Style.BackColor = Color.Salmon
+                    e.CellStyle.BackColor = Color.Salmon
             End Select
         End If
     End Sub
@@ -203,7 +204,7 @@ Partial Public Class FORM_DétailCave
         If e.RowIndex >= 0 AndAlso (e.ColumnIndex = sender.Columns(ComplementColumnName).Index) Then
             ' The cell shows a fixed resource label, while the RTF content, converted to plain
             ' text, goes to the tooltip.
-            If e.Value <> "" Then
+            If Not IsDBNull(e.Value) AndAlso e.Value <> "" Then
                 sender.Rows(e.RowIndex).Cells(e.ColumnIndex).ToolTipText = Util.Rtf2str(e.Value)
                 e.Value = RM.GetString("DG_CaveListeContenu_CellFormatting")
             End If
@@ -215,20 +216,26 @@ Partial Public Class FORM_DétailCave
             If e.RowIndex >= 0 AndAlso (e.ColumnIndex = sender.Columns(ColorColumnName).Index) Then
                 Select Case e.Value
                     Case RM.GetString("Couleur4") 'Absent, à racheter
-                        e.Graphics.FillRectangle(New System.Drawing.Drawing2D.HatchBrush(HatchStyle.Percent10, Color.Olive, Color.GreenYellow), e.CellBounds)
+                        Using hb As New System.Drawing.Drawing2D.HatchBrush(HatchStyle.Percent10, Color.Olive, Color.GreenYellow)
+                            e.Graphics.FillRectangle(hb, e.CellBounds)
+                        End Using
                         'This example draws the text within the column cells. 
-                        Dim sf As New StringFormat
-                        sf.LineAlignment = StringAlignment.Center
-                        e.Graphics.DrawString(e.Value, e.CellStyle.Font, Brushes.Black, e.CellBounds, sf)
+                        Using sf As New StringFormat
+                            sf.LineAlignment = StringAlignment.Center
+                            e.Graphics.DrawString(e.Value, e.CellStyle.Font, Brushes.Black, e.CellBounds, sf)
+                        End Using
                         ' Handled stops the default painting, which would otherwise draw over the
                         ' hatched background.
                         e.Handled = True
                     Case RM.GetString("Couleur9") 'Périmé
-                        e.Graphics.FillRectangle(New System.Drawing.Drawing2D.HatchBrush(HatchStyle.Percent10, Color.Olive, Color.Yellow), e.CellBounds)
+                        Using hb As New System.Drawing.Drawing2D.HatchBrush(HatchStyle.Percent10, Color.Olive, Color.Yellow)
+                            e.Graphics.FillRectangle(hb, e.CellBounds)
+                        End Using
                         'This example draws the text within the column cells. 
-                        Dim sf As New StringFormat
-                        sf.LineAlignment = StringAlignment.Center
-                        e.Graphics.DrawString(e.Value, e.CellStyle.Font, Brushes.Black, e.CellBounds, sf)
+                        Using sf As New StringFormat
+                            sf.LineAlignment = StringAlignment.Center
+                            e.Graphics.DrawString(e.Value, e.CellStyle.Font, Brushes.Black, e.CellBounds, sf)
+                        End Using
                         e.Handled = True
                 End Select
             End If
@@ -244,7 +251,7 @@ Partial Public Class FORM_DétailCave
             ' ignored.
             If hit.RowIndex > -1 Then
                 dtg.Rows(hit.RowIndex).Selected = True
-                dtg.CurrentCell = dtg.Rows(hit.RowIndex).Cells(hit.ColumnIndex)
+                If hit.ColumnIndex > -1 Then dtg.CurrentCell = dtg.Rows(hit.RowIndex).Cells(hit.ColumnIndex)
                 MAJ_DTGenfants(dtg, hit.RowIndex)
                 Me.TSI_Figer.Tag = hit.ColumnIndex 'sert à figer la colonne
             End If

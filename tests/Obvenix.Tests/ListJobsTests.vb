@@ -118,6 +118,8 @@ Public Class ListJobsTests
     Public Sub NombreEtValeur_AuChargement_VisiblesDansLaBarre()
         Fiche(True)
         Cave({"Domaine A/Margaux", "Château B/Chablis", "Tenuta C"}, 21, 429.5)
+        ' Des compléments absents (NULL) s'affichent vides.
+        Assert.Equal("", f.DG_CaveListeContenu.Rows(0).Cells("Complements").FormattedValue)
         ' Sous Mono, la zone de texte d'une barre d'outils garde la largeur de la ressource.
         Assert.Equal(45, f.TXT_NB.TextBox.Width)
         Assert.Equal(80, f.TXT_Valeur.TextBox.Width)
