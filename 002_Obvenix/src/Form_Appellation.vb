@@ -71,11 +71,15 @@ Public Class FORM_Appellation
                 ErrorProvider1.SetError(TXT_Region, RM.GetString("IsAppellationValidMsg1"))
                 Beep()
                 IsAppellationValid = False
+            Else
+                ErrorProvider1.SetError(TXT_Region, "")
             End If
             If Not IsNomAppellation Then
                 ErrorProvider1.SetError(TXT_Appellation, RM.GetString("IsAppellationValidMsg1"))
                 Beep()
                 IsAppellationValid = False
+            Else
+                ErrorProvider1.SetError(TXT_Appellation, "")
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "IsRegionValid")
