@@ -242,21 +242,25 @@ Partial Public Class FORM_DétailCave
         DTP_MaxDate.Tag = CB_Plage
         DTP_MinDate.Tag = CB_Plage
 
-        ' The end date is reset to today for every choice; only the last-year choice overrides it.
-        DTP_MaxDate.Value = Today
+        ' The end date is reset to today for every preset choice; only the last-year choice overrides it.
+        If CStr(CB_Plage.SelectedItem) <> RM.GetString("CB_PlageCustom") Then DTP_MaxDate.Value = Today
         Dim Connection As SQLiteConnection
         Dim Command As SQLiteCommand
 
         Select Case CB_Plage.SelectedItem
             Case RM.GetString("CB_PlageAllDates")
                 Connection = New SQLiteConnection(Init.strDatabaseCon)
-                Dim request As String = "SELECT min(DateDegust) FROM t_VinsConsom"
-                Connection.Open()
-                Command = New SQLiteCommand(request, Connection)
-                ' min() returns NULL when no tasting exists; Today is passed as the fallback.
-                Dim Mindate As Date = Util.Coalesce(Command.ExecuteScalar, Today)
-                Command.Dispose()
-                DTP_MinDate.Value = Mindate
+                Try
+                    Dim request As String = "SELECT min(DateDegust) FROM t_VinsConsom"
+                    Connection.Open()
+                    Command = New SQLiteCommand(request, Connection)
+                    ' min() returns NULL when no tasting exists; Today is passed as the fallback.
+                    Dim Mindate As Date = Util.Coalesce(Command.ExecuteScalar, Today)
+                    Command.Dispose()
+                    DTP_MinDate.Value = Mindate
+                Finally
+                    Connection.Dispose()
+                End Try
             Case RM.GetString("CB_Plage5lastyears")
                 ' fr-FR makes "01/01/yyyy" parse day first whatever the user's culture; Today.Year
                 ' - 4 counts the current year as one of the five.

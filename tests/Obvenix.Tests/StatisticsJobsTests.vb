@@ -116,12 +116,16 @@ Public Class StatisticsJobsTests
         ' Plage « Année dernière » : du 1er janvier au 31 décembre de l'an passé.
         f.CB_Plage.SelectedIndex = 3
         Assert.Equal({(An - 1) & "=6"}, Points(Degust().Series("Total")))
-        ' Une date choisie : la plage passe à « Personnalisée », qui remet la fin à aujourd'hui.
+        ' Une date de fin choisie : la plage passe à « Personnalisée » et garde cette date.
+        f.DTP_MaxDate.Value = New Date(An, 1, 31)
+        Appeler("DTP_MaxDate_Validated", f.DTP_MaxDate, EventArgs.Empty)
+        Assert.Equal(8, f.CB_Plage.SelectedIndex)
+        Assert.Equal(New Date(An, 1, 31), f.DTP_MaxDate.Value.Date)
+        ' Puis une date de début : par mois, de juillet à janvier.
         f.DTP_MinDate.Value = New Date(An - 1, 7, 1)
         Appeler("DTP_MinDate_Validated", f.DTP_MinDate, EventArgs.Empty)
-        Assert.Equal(8, f.CB_Plage.SelectedIndex)
         f.CB_Colonnes.SelectedIndex = 1
-        Assert.Equal(6 + Today.Month, Degust().Series("Total").Points.Count)
+        Assert.Equal(7, Degust().Series("Total").Points.Count)
         Assert.Equal({New Date(An - 1, 12, 1).ToString("MMM-yyyy") & "=2", New Date(An, 1, 1).ToString("MMM-yyyy") & "=1"},
                      Points(Degust().Series("France")).Where(Function(p) Not p.EndsWith("=0")).ToArray())
     End Sub
