@@ -141,7 +141,7 @@ Partial Class Form_InitBdd
         '
         'Form_InitBdd
         '
-        Me.AcceptButton = Me.Quit_Button
+        Me.AcceptButton = Me.OK_Button
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Quit_Button

@@ -83,6 +83,18 @@ Public Class StartPathTests
         Assert.False(Obvenix.Init.IsDBValid(7, Obvenix.Init.strDatabaseCon))
     End Sub
 
+    ' Entrée dans la zone du dossier vaut OK : la base y est créée.
+    <Fact>
+    Public Sub PremierDemarrage_EntreeDansLeDossier_CreeLaBase()
+        Using fm As New Obvenix.Form_InitBdd
+            fm.Show()
+            fm.TXT_Path.Text = IO.Path.Combine(sDossier, "Cave")
+            fm.TXT_Path.Select()
+            GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fm, {Keys.Enter})
+            Assert.True(IO.File.Exists(IO.Path.Combine(sDossier, "Cave", "BacchData.db")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CultureInfoToDB_NommeCouleursEtPaysDansLaLangueDeLInterface()
         BaseGarnie()
