@@ -88,8 +88,9 @@ Public Class Form_InitBdd
     End Sub
 
     Private Sub BT_Path_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Path.Click
-        FolderBrowserDialog.ShowDialog()
-        TXT_Path.Text = FolderBrowserDialog.SelectedPath
+        If FolderBrowserDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TXT_Path.Text = FolderBrowserDialog.SelectedPath
+        End If
     End Sub
 
 
