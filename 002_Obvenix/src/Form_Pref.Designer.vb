@@ -336,7 +336,7 @@ Partial Class Form_Pref
         '
         'Form_Pref
         '
-        Me.AcceptButton = Me.BT_Annuler
+        Me.AcceptButton = Me.BT_Valider
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.BT_Annuler

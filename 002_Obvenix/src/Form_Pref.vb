@@ -30,8 +30,7 @@ Public Class Form_Pref
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "Form_Pref_Load")
         Finally
-            ' Runs even when loading fails, so focus always starts on Cancel, which is also the
-            ' AcceptButton.
+            ' Runs even when loading fails, so focus always starts on Cancel.
             BT_Annuler.Select()
         End Try
 

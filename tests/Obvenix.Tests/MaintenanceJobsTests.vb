@@ -118,6 +118,10 @@ Public Class MaintenanceJobsTests
             Assert.Equal(DialogResult.None, fm.DialogResult)
             Assert.NotEqual("", fm.ErrorProvider1.GetError(fm.TXT_Path))
             Assert.Equal({IO.Path.Combine(sDossier, "Backup"), "False"}, {Reglage("Backup/BackupPath"), Reglage("Display/FullScreenDisplay")})
+            ' Entrée dans la zone du chemin valide aussi : même refus.
+            fm.TXT_Path.Select()
+            GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fm, {Keys.Enter})
+            Assert.Equal(DialogResult.None, fm.DialogResult)
         End Using
     End Sub
 
