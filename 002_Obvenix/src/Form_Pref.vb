@@ -38,8 +38,9 @@ Public Class Form_Pref
 
     Private Sub BT_Path_Click(sender As System.Object, e As System.EventArgs) Handles BT_Path.Click
 
-        FolderBrowserDialog1.ShowDialog()
-        TXT_Path.Text = FolderBrowserDialog1.SelectedPath
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TXT_Path.Text = FolderBrowserDialog1.SelectedPath
+        End If
 
     End Sub
 
