@@ -33,13 +33,14 @@ Module SettingsManager
         Dim Setting As String() = Nothing
 
         Try
-            Dim xcfg As New Xmlconfig(XMLfullpath, False)
+            Using xcfg As New Xmlconfig(XMLfullpath, False)
 
-            ' Errors here are shown in a message box and not rethrown, so the caller cannot tell
-            ' whether the layout was actually deleted.
-            xcfg.Settings(DTG.Name).Remove()
+                ' Errors here are shown in a message box and not rethrown, so the caller cannot tell
+                ' whether the layout was actually deleted.
+                xcfg.Settings(DTG.Name).Remove()
 
-            xcfg.Save(XMLfullpath)
+                xcfg.Save(XMLfullpath)
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "DeleteUserSettings")
@@ -253,7 +254,13 @@ Module SettingsManager
     ''' is opened outside the Try, so a registry failure there reaches the caller.
     ''' </summary>
     Public Function GetRegistrySetting(Id_setting As String, Optional defaultValue As String = Nothing) As String
-        Dim oRegkey As Microsoft.Win32.RegistryKey =  My.Computer.Registry.CurrentUser.CreateSubKey("Software").CreateSubKey(Application.ProductName)
+        Dim oSoftKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software")
+        Dim oRegkey As Microsoft.Win32.RegistryKey
+        Try
+            oRegkey = oSoftKey.CreateSubKey(Application.ProductName)
+        Finally
+            oSoftKey.Close()
+        End Try
         GetRegistrySetting = Nothing
 
         Try
@@ -265,9 +272,10 @@ Module SettingsManager
             ' With no stored value and no default, CStr of Nothing gives Nothing, so callers must
             ' handle a Nothing result.
             GetRegistrySetting = CStr(oRegkey.GetValue(Id_setting))
-            oRegkey.Close()
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "GetRegistrySetting")
+        Finally
+            oRegkey.Close()
         End Try
     End Function
 
@@ -333,7 +341,8 @@ Module SettingsManager
     ''' <summary>
     ''' Reads one value whose path is sNode joined by "/". For example, ("DG_ListeDegust", "Pays2",
     ''' "Width") gives "DG_ListeDegust/Pays2/Width". An empty value with a non-Nothing default is
-    ''' stored and saved before it is returned. Any failure shows a message and returns Nothing.
+    ''' stored and saved before it is returned. Any failure shows a message; a file access failure
+    ''' returns the default, any other failure returns Nothing.
     ''' </summary>
     Public Function GetXMLSetting(ByVal sPath As String, defaultvalue As Object, ParamArray sNode() As String) As String
         GetXMLSetting = Nothing
@@ -375,7 +384,7 @@ Module SettingsManager
             ' The message uses sParamName, which is still Nothing if the failure happened before
             ' the path was built.
             MessageBox.Show("Le paramètre " & sParamName & " n'a pas pu être sauvegardé", "GetXMLSetting")
-            Return Nothing
+            Return CStr(defaultvalue)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GetXMLSetting")
             Return Nothing
