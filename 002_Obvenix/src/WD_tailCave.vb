@@ -123,47 +123,49 @@ Partial Public Class FORM_DétailCave
                         BN_VinsAchat_DeleteItem.Enabled = (bs_VinsAchat.Count > 1)
                     Case 3
                         Dim SQLCon As New SQLiteConnection(strDatabaseCon)
-
-                        SQLCon.Open()
-                        Dim SQL As String
                         Dim SQLCmd As SQLiteCommand = Nothing
+                        Try
+                            SQLCon.Open()
+                            Dim SQL As String
 
-                        'Update
-                        If _IsNewAchat = False Then
-                            SQL = "UPDATE t_VinsAchat SET N_ref = @RéférenceActive, DateAchat = @DateAchat, Prix = @Prix, LieuAchat = @LieuAchat, QteAchat = @QteAchat WHERE N_achat = @N_achat"
-                            SQLCmd = New SQLiteCommand(SQL, SQLCon)
-                            ' The purchase id is found by filtering dt_VinsAchat on the wine and
-                            ' taking the row at bs_VinsAchat.Position, so the filtered order must
-                            ' match the order in which the binding source lists them.
-                            SQLCmd.Parameters.AddWithValue("@N_achat", CaveDataSet.dt_VinsAchat.Select("N_ref = " & vinRéf).ElementAt(bs_VinsAchat.Position)("N_achat"))
-
-                            'Insert
-                        Else
-                            If _IsNewAchat = True Then
-                                ' A null price is stored as 0 by COALESCE.
-                                SQL = "INSERT INTO t_VinsAchat (N_ref, DateAchat, Prix, LieuAchat, QteAchat) VALUES (@RéférenceActive, @DateAchat, COALESCE(@Prix,0), @LieuAchat, @QteAchat)"
+                            'Update
+                            If _IsNewAchat = False Then
+                                SQL = "UPDATE t_VinsAchat SET N_ref = @RéférenceActive, DateAchat = @DateAchat, Prix = @Prix, LieuAchat = @LieuAchat, QteAchat = @QteAchat WHERE N_achat = @N_achat"
                                 SQLCmd = New SQLiteCommand(SQL, SQLCon)
-                                ' Insert mode is left and delete re-enabled as soon as the insert
-                                ' is prepared, before it runs.
-                                _IsNewAchat = False
-                                BN_VinsAchat_DeleteItem.Enabled = True
+                                ' The purchase id is found by filtering dt_VinsAchat on the wine and
+                                ' taking the row at bs_VinsAchat.Position, so the filtered order must
+                                ' match the order in which the binding source lists them.
+                                SQLCmd.Parameters.AddWithValue("@N_achat", CaveDataSet.dt_VinsAchat.Select("N_ref = " & vinRéf).ElementAt(bs_VinsAchat.Position)("N_achat"))
+
+                                'Insert
+                            Else
+                                If _IsNewAchat = True Then
+                                    ' A null price is stored as 0 by COALESCE.
+                                    SQL = "INSERT INTO t_VinsAchat (N_ref, DateAchat, Prix, LieuAchat, QteAchat) VALUES (@RéférenceActive, @DateAchat, COALESCE(@Prix,0), @LieuAchat, @QteAchat)"
+                                    SQLCmd = New SQLiteCommand(SQL, SQLCon)
+                                    ' Insert mode is left and delete re-enabled as soon as the insert
+                                    ' is prepared, before it runs.
+                                    _IsNewAchat = False
+                                    BN_VinsAchat_DeleteItem.Enabled = True
+                                End If
                             End If
-                        End If
 
-                        With SQLCmd.Parameters
-                            .AddWithValue("@RéférenceActive", vinRéf)
-                            ' The date is written as text with the time forced to midnight, so any
-                            ' time of day in the cell is dropped.
-                            .AddWithValue("@DateAchat", CDate(DG_HistoriqueAchats.Rows(ligne).Cells("DateAchat").Value).ToString("yyyy-MM-dd 00:00:00"))
-                            .AddWithValue("@Prix", DG_HistoriqueAchats.Rows(ligne).Cells("PrixAchat").Value)
-                            .AddWithValue("@LieuAchat", DG_HistoriqueAchats.Rows(ligne).Cells("LieuAchat").Value)
-                            .AddWithValue("@QteAchat", DG_HistoriqueAchats.Rows(ligne).Cells("QteAchat").Value)
+                            With SQLCmd.Parameters
+                                .AddWithValue("@RéférenceActive", vinRéf)
+                                ' The date is written as text with the time forced to midnight, so any
+                                ' time of day in the cell is dropped.
+                                .AddWithValue("@DateAchat", CDate(DG_HistoriqueAchats.Rows(ligne).Cells("DateAchat").Value).ToString("yyyy-MM-dd 00:00:00"))
+                                .AddWithValue("@Prix", DG_HistoriqueAchats.Rows(ligne).Cells("PrixAchat").Value)
+                                .AddWithValue("@LieuAchat", DG_HistoriqueAchats.Rows(ligne).Cells("LieuAchat").Value)
+                                .AddWithValue("@QteAchat", DG_HistoriqueAchats.Rows(ligne).Cells("QteAchat").Value)
 
-                        End With
+                            End With
 
-                        SQLCmd.ExecuteNonQuery()
-                        SQLCmd.Dispose()
-                        SQLCon.Close()
+                            SQLCmd.ExecuteNonQuery()
+                        Finally
+                            If SQLCmd IsNot Nothing Then SQLCmd.Dispose()
+                            SQLCon.Close()
+                        End Try
 
                         'MAJ des données
                         Util.Fill_DataTable(CaveDataSet, "r_Cave_Liste_Contenu", "dt_CaveListeContenu")

@@ -546,6 +546,23 @@ Public Class CellarJobsTests
         Assert.Equal(5L, Sql("SELECT QteAchat FROM t_VinsAchat WHERE DateAchat LIKE '2020-01-10%'"))
     End Sub
 
+    ' Un nouvel achat dont l'insertion échoue n'est plus nouveau : la grille, filtrée sur la référence, ne le
+    ' montre plus, et la saisie suivante modifie l'achat saisi au lieu d'en insérer un autre.
+    <Fact>
+    Public Sub Achat_InsertionEchouee_LaSaisieSuivanteModifieLAchat()
+        Dim g As DataGridView = f.DG_HistoriqueAchats
+        Sql("CREATE TRIGGER tr_Refus BEFORE INSERT ON t_VinsAchat BEGIN SELECT RAISE(ABORT, 'refus'); END")
+        f.BN_VinsAchat_AddNewItem.PerformClick()
+        Saisir(g, "DateAchat", 2, New Date(2022, 3, 12))
+        Saisir(g, "QteAchat", 2, "4")
+        Assert.Single(AvecDialogues(Sub() g.CurrentCell = g.Item(2, 0), OK))
+        Sql("DROP TRIGGER tr_Refus")
+        Assert.Equal(2, g.Rows.Count)
+        Saisir(g, "QteAchat", 0, "5")
+        g.CurrentCell = g.Item(2, 1)
+        Assert.Equal("5,6", Sql("SELECT group_concat(QteAchat) FROM t_VinsAchat WHERE N_ref = 1"))
+    End Sub
+
     <Fact>
     Public Sub Achat_PrixInvalideAnnule_LaGrilleResteUtilisable()
         Dim g As DataGridView = f.DG_HistoriqueAchats
