@@ -82,6 +82,7 @@ Public Class FORM_Achat
 
     Function IsAchatValid() As Boolean
         Try
+            ErrorProvider1.Clear()
             ' Zero or a negative quantity is refused; the price may still be 0.
             If (NUM_QteAchat.Value <= 0) Then
                 ErrorProvider1.SetError(NUM_QteAchat, RM.GetString("AchatInvalideMsg1"))

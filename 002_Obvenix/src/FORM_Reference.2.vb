@@ -15,6 +15,7 @@ Partial Public Class FORM_Référence
         Dim SQLfilter1 As String
 
         Try
+            ErrorProvider1.Clear()
             'VERIFIER LE CONTENU
             bCouleur = Not IsNothing(CB_Couleur.SelectedValue)
             If Not bCouleur Then

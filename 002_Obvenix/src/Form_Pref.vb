@@ -88,6 +88,7 @@ Public Class Form_Pref
             Dim objXmlConfig As New Global.SettingsManager.Xmlconfig(XMLfullpath, False)
 
             'Enregistrement des paramètres
+            ErrorProvider1.Clear()
             If IsValidPath(TXT_Path.Text) Then
                 objXmlConfig.Settings("Backup")("BackupPath").Value = TXT_Path.Text
             Else
