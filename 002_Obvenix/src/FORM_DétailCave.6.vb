@@ -500,8 +500,6 @@ Partial Public Class FORM_DétailCave
     '--------------------------------------------------------------------------
     Private Sub BT_stat_contenu_Click(sender As Object, e As EventArgs) Handles BT_stat_contenu.Click
         '--------------------------------------------------------------------------
-        Dim ctrCouleur As Color
-        '--------------------------------------------------------------------------
         _LabelTitreGraphique.Onglet = RM.GetString("BT_stat_contenu_ClickMsg1")
 
         ' The title joins the tab label, the grouping and the ordinate, separated by spaces.
@@ -541,8 +539,6 @@ Partial Public Class FORM_DétailCave
     End Sub
     '--------------------------------------------------------------------------
     Private Sub BT_stat_consom_Click(sender As Object, e As EventArgs) Handles BT_stat_consom.Click
-        '--------------------------------------------------------------------------
-        Dim ctrCouleur As Color
         '--------------------------------------------------------------------------
         _LabelTitreGraphique.Onglet = RM.GetString("BT_stat_consom_ClickMsg1")
 

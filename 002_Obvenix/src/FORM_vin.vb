@@ -113,7 +113,6 @@ Public Class FORM_Vin
                             SQLiteConn.Open()
                             Dim SQLitecmd As New SQLiteCommand(ssql, SQLiteConn)
                             SQLitecmd.Parameters.AddWithValue("@N_vin", f.DG_CaveListeContenu.CurrentRow.Cells("N_vin").Value)
-                            Dim adapt As New SQLiteDataAdapter(SQLitecmd)
                             SQLitecmd.ExecuteNonQuery()
                             SQLitecmd.Dispose()
                             SQLiteConn.Close()
