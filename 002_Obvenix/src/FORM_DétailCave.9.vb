@@ -220,7 +220,7 @@ Partial Public Class FORM_DétailCave
     Private Sub TSI_ReinitDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSI_ReinitDB.Click
 
         If InitialiseDB(True) Then
-            If Not IsDBValid(6, strDatabaseCon) Then
+            If Not IsDBValid(VERSION_BDD, strDatabaseCon) Then
                 Form_Import.Show()
                 ImportUserDB()
                 Form_Import.Close()
@@ -246,7 +246,7 @@ Partial Public Class FORM_DétailCave
 
             System.IO.File.Copy(FilenameDim.FileName, Path.Combine(DBfolder, "BacchData.db"), True)
 
-            If Not IsDBValid(6, strDatabaseCon) Then
+            If Not IsDBValid(VERSION_BDD, strDatabaseCon) Then
                 Form_Import.Show()
                 ImportUserDB()
                 Form_Import.Close()

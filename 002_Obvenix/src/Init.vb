@@ -22,10 +22,10 @@ Module Init
     Public XMLfullpath As String = IO.Path.Combine(XMLfolder, "BacchSetting.xml")
 
 #Region "Const for Backup Database and settings"
-    Const DEFAULT_IS_PERIODIC_BACKUP As Boolean = True
-    Const DEFAULT_BACKUP_FREQUENCY As Integer = 1
-    Const DEFAULT_IS_DELETE_OLD_BACKUP As Boolean = True
-    Const DEFAULT_BACKUP_MAX_OLDNESS As Integer = 30
+    Friend Const DEFAULT_IS_PERIODIC_BACKUP As Boolean = True
+    Friend Const DEFAULT_BACKUP_FREQUENCY As Integer = 1
+    Friend Const DEFAULT_IS_DELETE_OLD_BACKUP As Boolean = True
+    Friend Const DEFAULT_BACKUP_MAX_OLDNESS As Integer = 30
 #End Region
 
     <STAThread()> _
@@ -58,7 +58,7 @@ Module Init
 
                         'Importer les données utilisateurs avant la bonne version
                         frmSplash.Show()
-                        If Init.IsDBValid(6, strDatabaseCon) = False Then
+                        If Init.IsDBValid(VERSION_BDD, strDatabaseCon) = False Then
                             ImportUserDB()
 
                         End If

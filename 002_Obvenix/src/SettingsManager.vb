@@ -302,19 +302,19 @@ Module SettingsManager
         If xcfg.Settings.Item("Backup").Item("IsPeriodicBackup").Value = vbNullString Then
             ' Under Option Strict Off, True, False and the numbers below go through Value's own
             ' type by implicit conversion.
-            xcfg.Settings.Item("Backup").Item("IsPeriodicBackup").Value = True
+            xcfg.Settings.Item("Backup").Item("IsPeriodicBackup").Value = DEFAULT_IS_PERIODIC_BACKUP
         End If
 
         If xcfg.Settings.Item("Backup").Item("BackupFrequency").Value = vbNullString Then
-            xcfg.Settings.Item("Backup").Item("BackupFrequency").Value = 1
+            xcfg.Settings.Item("Backup").Item("BackupFrequency").Value = DEFAULT_BACKUP_FREQUENCY
         End If
 
         If xcfg.Settings.Item("Backup").Item("IsDeleteOldBackup").Value = vbNullString Then
-            xcfg.Settings.Item("Backup").Item("IsDeleteOldBackup").Value = True
+            xcfg.Settings.Item("Backup").Item("IsDeleteOldBackup").Value = DEFAULT_IS_DELETE_OLD_BACKUP
         End If
 
         If xcfg.Settings.Item("Backup").Item("BackupMaxOldness").Value = vbNullString Then
-            xcfg.Settings.Item("Backup").Item("BackupMaxOldness").Value = 30
+            xcfg.Settings.Item("Backup").Item("BackupMaxOldness").Value = DEFAULT_BACKUP_MAX_OLDNESS
         End If
 
         If xcfg.Settings.Item("Network").Item("HasProxy").Value = vbNullString Then
