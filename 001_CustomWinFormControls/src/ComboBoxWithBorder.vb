@@ -117,24 +117,24 @@ Public Class ComboBoxWithBorder
 
     Protected Overrides Sub WndProc(ByRef m As Message)
 
-        Dim bRedraw As IntPtr
+        Dim hdc As IntPtr
         Dim g As Graphics
 
         Select Case (m.Msg)
             Case WM_PAINT
-                bRedraw = System.IntPtr.Zero
+                hdc = System.IntPtr.Zero
                 g = Nothing
                 ' The base paints first. The button and border are then drawn on top through the
                 ' window DC, in window coordinates.
                 MyBase.WndProc(m)
 
-                bRedraw = GetWindowDC(m.HWnd.ToInt32)
-                g = Graphics.FromHdc(bRedraw)
+                hdc = GetWindowDC(m.HWnd.ToInt32)
+                g = Graphics.FromHdc(hdc)
 
                 OverrideDropDown(g)
                 OverrideControlBorder(g, _currentcolor, _currentpenwidth)
 
-                ReleaseDC(m.HWnd.ToInt32, bRedraw.ToInt32)
+                ReleaseDC(m.HWnd.ToInt32, hdc.ToInt32)
                 g.Dispose()
 
             Case Else

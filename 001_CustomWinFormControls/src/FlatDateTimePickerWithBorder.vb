@@ -139,7 +139,7 @@ Public Property BorderColorOnMouseEnter As Color
 
     Protected Overrides Sub WndProc(ByRef m As Message)
 
-        Dim bRedraw As IntPtr = IntPtr.Zero
+        Dim hdc As IntPtr = IntPtr.Zero
         Dim g As Graphics = Nothing
 
         Select Case m.Msg
@@ -147,14 +147,14 @@ Public Property BorderColorOnMouseEnter As Color
             ' paint, and the border goes on last so it sits on top. Returning 1 without calling
             ' the base keeps the default frame from painting over it.
             Case WM_NC_PAINT
-                bRedraw = GetWindowDC(m.HWnd.ToInt32)
-                g = Graphics.FromHdc(bRedraw)
-                SendMessage(Me.Handle.ToInt32, WM_ERASEBKGND, bRedraw.ToInt32, 0)
+                hdc = GetWindowDC(m.HWnd.ToInt32)
+                g = Graphics.FromHdc(hdc)
+                SendMessage(Me.Handle.ToInt32, WM_ERASEBKGND, hdc.ToInt32, 0)
                 SendPrintClientMsg()
                 SendMessage(Me.Handle.ToInt32, WM_PAINT, IntPtr.Zero.ToInt32(), 0)
                 OverrideControlBorder(g, _currentcolor, _currentpenwidth)
                 m.Result = New IntPtr(1)
-                ReleaseDC(m.HWnd.ToInt32, bRedraw.ToInt32)
+                ReleaseDC(m.HWnd.ToInt32, hdc.ToInt32)
                 g.Dispose()
             Case WM_PAINT
                 ' The base paints first so its drawing cannot cover the button and border drawn
@@ -162,13 +162,13 @@ Public Property BorderColorOnMouseEnter As Color
                 ' below are in window coordinates.
                 MyBase.WndProc(m)
 
-                bRedraw = GetWindowDC(m.HWnd.ToInt32)
-                g = Graphics.FromHdc(bRedraw)
+                hdc = GetWindowDC(m.HWnd.ToInt32)
+                g = Graphics.FromHdc(hdc)
 
                 OverrideDropDown(g)
                 OverrideControlBorder(g, _currentcolor, _currentpenwidth)
 
-                ReleaseDC(m.HWnd.ToInt32, bRedraw.ToInt32)
+                ReleaseDC(m.HWnd.ToInt32, hdc.ToInt32)
                 g.Dispose()
 
             Case WM_SETCURSOR

@@ -146,14 +146,14 @@ Public Property BorderColorOnMouseEnter As Color
         End Select
         Dim Myborder As Rectangle = _
             New Rectangle(mypenwidth - mypenwidth1, mypenwidth - mypenwidth1, Width - mypenwidth2, Height - mypenwidth2)
-        Dim handle As IntPtr = GetWindowDC(Me.Handle)
-        Dim g As Graphics = Graphics.FromHdc(handle)
+        Dim hdc As IntPtr = GetWindowDC(Me.Handle)
+        Dim g As Graphics = Graphics.FromHdc(hdc)
         Dim _Mypen As New Pen(mycolor, mypenwidth)
         g.DrawRectangle(_Mypen, Myborder)
 
         _Mypen.Dispose()
         g.Dispose()
-        ReleaseDC(Me.Handle, handle)
+        ReleaseDC(Me.Handle, hdc)
     End Sub
 
 
