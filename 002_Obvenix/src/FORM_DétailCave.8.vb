@@ -242,7 +242,8 @@ Partial Public Class FORM_DétailCave
         DTP_MaxDate.Tag = CB_Plage
         DTP_MinDate.Tag = CB_Plage
 
-        ' The end date is reset to today for every preset choice; only the last-year choice overrides it.
+        ' The end date is reset to today for every preset choice, not for Custom, which keeps the
+        ' chosen one; only the last-year choice overrides it.
         If CStr(CB_Plage.SelectedItem) <> RM.GetString("CB_PlageCustom") Then DTP_MaxDate.Value = Today
         Dim Connection As SQLiteConnection
         Dim Command As SQLiteCommand

@@ -300,7 +300,7 @@ Module SettingsManager
         End If
 
         If xcfg.Settings.Item("Backup").Item("IsPeriodicBackup").Value = vbNullString Then
-            ' Under Option Strict Off, True, False and the numbers below go through Value's own
+            ' Under Option Strict Off, the Boolean and Integer defaults below go through Value's own
             ' type by implicit conversion.
             xcfg.Settings.Item("Backup").Item("IsPeriodicBackup").Value = DEFAULT_IS_PERIODIC_BACKUP
         End If
