@@ -25,7 +25,7 @@ Public Class Form_Update
             Dim zipPath As String = Application.ProductName & "-" & sAvailableVersion & "-silent.exe.zip"
             AddHandler oWebClient.DownloadProgressChanged, AddressOf oWebClient_ProgressChanged
             AddHandler oWebClient.DownloadFileCompleted, AddressOf oWebClient_DownloadCompleted
-            oWebClient.DownloadFileAsync(New Uri("http://www.downloads.example/download/downloadsilent.php?vers=" & sAvailableVersion), System.IO.Path.Combine(DBfolderpath, zipPath))
+            oWebClient.DownloadFileAsync(New Uri("https://www.downloads.example/download/downloadsilent.php?vers=" & sAvailableVersion), System.IO.Path.Combine(DBfolderpath, zipPath))
             Timer1.Start()
         Catch ex As Exception
             oWebClient.CancelAsync()

@@ -6,7 +6,8 @@
 ' hands to a prefix with the wildcard host, so it listens on every interface of <port> and
 ' answers only this machine (loopback) clients.
 '   /download/lastversion.php              the highest version among the <product>-<version>-silent.exe.zip files of <folder>
-'   /download/downloadsilent.php?vers=<v>  that version's file (404 if there is none)
+'   /download/downloadsilent.php?vers=<v>  that version's file (404 if there is none), over plain HTTP only:
+'                                          the program asks for it over HTTPS, which this server does not serve
 '   /contact/cfg-contactform-4/inc/form-validation.php   the activation-key request: always refused (403)
 Module UpdateServer
 

@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Côté programme de la mise à jour : sLastVersion par le serveur de remplacement (stubs/UpdateServer)
-''' joint en proxy, Util.Dezip, et la règle du 407 de bTestConnexion.
+''' joint en proxy, le téléchargement de Form_Update, Util.Dezip, et la règle du 407 de bTestConnexion.
 ''' Init et Util sont des modules Friend : on passe par la réflexion.
 ''' </summary>
 Public Class UpdateTests
@@ -57,6 +57,33 @@ Public Class UpdateTests
 
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
         Assert.Equal("1.2.3", Appeler("Init", "sLastVersion"))
+    End Sub
+
+    ''' <summary>
+    ''' Le téléchargement de la nouvelle version passe par TLS : le proxy reçoit un tunnel vers le port 443,
+    ''' pas la requête en clair.
+    ''' </summary>
+    <Fact>
+    Public Sub Telechargement_ParUnTunnelChiffre()
+        Dim sSettings As String = IO.Path.Combine(sDossier, "BacchSetting.xml")
+        IO.File.WriteAllText(sSettings, "<Settings><DBfolder>" & sDossier & "</DBfolder></Settings>")
+        Programme.GetType("Obvenix.Init").GetField("XMLfullpath").SetValue(Nothing, sSettings)
+        Dim port As Integer = PortLibre()
+        Dim proxy As New Sockets.TcpListener(IPAddress.Loopback, port)
+        proxy.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+
+        Using fm As New Obvenix.Form_Update With {.Tag = "1.2.3"}
+            fm.Show()
+            Dim attente As Task(Of Sockets.TcpClient) = proxy.AcceptTcpClientAsync()
+            Do Until attente.Wait(50)
+                Application.DoEvents()
+            Loop
+            Using client As Sockets.TcpClient = attente.Result, lecteur As New IO.StreamReader(client.GetStream())
+                Assert.StartsWith("CONNECT www.downloads.example:443 ", lecteur.ReadLine())
+            End Using
+        End Using
+        proxy.Stop()
     End Sub
 
     <Fact>
