@@ -96,9 +96,9 @@ Public Class DataGridViewStarRateCell
         Dim x0 As Integer
         Dim y0 As Integer
 
-        ' An empty value gives 0 and negative values give no stars. Fractions round to even,
-        ' so 2.5 gives 2 and 3.5 gives 4.
-        Dim stars As Integer = CInt(value)
+        ' An empty value (Nothing, or DBNull from a bound null field) gives 0 and negative values
+        ' give no stars. Fractions round to even, so 2.5 gives 2 and 3.5 gives 4.
+        Dim stars As Integer = If(IsDBNull(value), 0, CInt(value))
         Dim ellipssize As SizeF = graphics.MeasureString("...", cellStyle.Font)
 
         Dim alignment As DataGridViewContentAlignment

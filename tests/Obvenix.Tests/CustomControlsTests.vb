@@ -1,5 +1,5 @@
 ''' <summary>
-''' Contrôles de CustomWinFormControls (001) : la notation StarRate et la colonne date de
+''' Contrôles de CustomWinFormControls (001) : la notation StarRate, sa colonne de grille et la colonne date de
 ''' DG_HistoriqueAchats.
 ''' </summary>
 Public Class CustomControlsTests
@@ -34,6 +34,24 @@ Public Class CustomControlsTests
         sr.Cliquer(65)
 
         Assert.Equal(2, sr.Value)
+    End Sub
+
+    <Fact>
+    Public Sub NoteDansLaGrille_ValeurNullePeinteSansEtoile()
+        Dim dt As New System.Data.DataTable
+        dt.Columns.Add("Rating", GetType(Long))
+        dt.Rows.Add(DBNull.Value)
+
+        Using f As New Form
+            Dim dg As New DataGridView With {.AutoGenerateColumns = False}
+            dg.Columns.Add(New CustomWinFormControls.DataGridViewStarRateColumn With {.DataPropertyName = "Rating"})
+            f.Controls.Add(dg)
+            dg.DataSource = dt
+            f.Show()
+            Using bmp As New Drawing.Bitmap(dg.Width, dg.Height)
+                dg.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, dg.Width, dg.Height))
+            End Using
+        End Using
     End Sub
 
     <Fact>
