@@ -22,7 +22,7 @@ Partial Public Class FORM_DétailCave
 
         Try
             ' Screen redraw is frozen while the tables and lists are refilled, and released again
-            ' before leaving the Try block.
+            ' in the Finally block, like the refill flag, even when the refill fails.
             LockWindowUpdate(Me.Handle.ToInt32)
 
             'Mise à jour des DataTataset
@@ -68,10 +68,11 @@ Partial Public Class FORM_DétailCave
             If idx = 0 Then
                 MAJ_DTGenfants(DG_CaveListeContenu, idx)
             End If
-
-            LockWindowUpdate(0)
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "TSI_ModifierReference_Click")
+        Finally
+            _Reinit = False
+            LockWindowUpdate(0)
         End Try
 
     End Sub

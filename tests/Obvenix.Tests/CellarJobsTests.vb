@@ -239,6 +239,22 @@ Public Class CellarJobsTests
         Assert.Equal(14L, Sql("SELECT N_cep FROM t_RefCep WHERE N_ref = 1"))
     End Sub
 
+    ''' <summary>
+    ''' Modifier la référence, puis la liste des régions ne se recharge pas (une région que la base a reçue
+    ''' d'ailleurs, qui ne diffère que par la casse) : le message, puis les filtres de la liste répondent.
+    ''' </summary>
+    <Fact>
+    Public Sub Reference_ModifieeRechargementEnEchec_LesFiltresRepondent()
+        Dim vues As List(Of String) = AvecDialogues(Sub() Appeler(f, "TSI_ModifierReference_Click", f, EventArgs.Empty),
+                                                    Sub(fm)
+                                                        Sql("INSERT INTO t_Regions (Region, N_pays) VALUES ('bordeaux', 1)")
+                                                        CType(fm, Obvenix.FORM_Référence).BT_Annuler.PerformClick()
+                                                    End Sub, OK)
+        Assert.Equal({"FORM_Référence", "MessageBoxForm"}, vues)
+        f.CB_Région.SelectedIndex = f.CB_Région.FindStringExact("Bourgogne")
+        Assert.Equal({2L}, f.bs_CaveListeContenu.Cast(Of DataRowView).Select(Function(r) CLng(r("N_ref"))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub Cepage_NomChoisiEnregistreSonNumero()
         Dim r As Obvenix.FORM_Référence = Reference("UpdateReference")
