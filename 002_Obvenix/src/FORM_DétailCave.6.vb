@@ -30,7 +30,7 @@ Partial Public Class FORM_DétailCave
             Util.Fill_DataTable(CaveDataSet, "r_ListeDegust", "dt_ListeDegust")
 
             ' _Reinit stays True while the region and appellation lists are rebuilt. It is cleared
-            ' only once their selections have been restored.
+            ' once their selections have been restored, or in the Finally block if the refill fails.
             _Reinit = True
 
             ' The current selections are captured before the lists are refilled and are put back

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Contrôles de CustomWinFormControls (001) : la notation StarRate, sa colonne de grille et la colonne date de
-''' DG_HistoriqueAchats.
+''' Contrôles de CustomWinFormControls (001) : la notation StarRate, sa colonne de grille et la
+''' colonne date de DG_HistoriqueAchats.
 ''' </summary>
 Public Class CustomControlsTests
 
